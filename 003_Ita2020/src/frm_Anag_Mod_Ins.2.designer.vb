@@ -1,0 +1,56 @@
+Partial Class frm_Anag_Mod_Ins
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tim_Ritar As System.Windows.Forms.Timer
+    Friend WithEvents lbl_Sig_Con As System.Windows.Forms.Label
+    Friend WithEvents lbl_Contin As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents cmb_Zon As System.Windows.Forms.ComboBox
+    Friend WithEvents lbl_Desc_Con As System.Windows.Forms.Label
+    Friend WithEvents btn_Find_M As System.Windows.Forms.Button
+    Friend WithEvents lbl_Call As System.Windows.Forms.Label
+    Friend WithEvents lbl_Call_M2 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Coun_Rtx_I As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Anno As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents btn_oper_I As System.Windows.Forms.Button
+    Friend WithEvents lbl_Coun_Res_I As System.Windows.Forms.Label
+    Friend WithEvents btn_Clear_I As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents lbl_At_I As System.Windows.Forms.Label
+    Friend WithEvents lbl_Onor As System.Windows.Forms.Label
+    Friend WithEvents lbl_As As System.Windows.Forms.Label
+    Friend WithEvents lbl_Awc As System.Windows.Forms.Label
+    Friend WithEvents lbl_Wd As System.Windows.Forms.Label
+    Friend WithEvents lbl_Ita As System.Windows.Forms.Label
+    Friend WithEvents lbl_Naz As System.Windows.Forms.Label
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Reg_Rt_I As System.Windows.Forms.Label
+    Friend WithEvents lbl_Reg_Re_I As System.Windows.Forms.Label
+    Friend WithEvents btn_Usit_02 As System.Windows.Forms.Button
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Abi As System.Windows.Forms.Label
+    Friend WithEvents lbl_Cr As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents txt_Ita_Est_I As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents txt_Cap_Rt_I As System.Windows.Forms.TextBox
+    Private WithEvents lbl_Conf_E As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents txt_Ema_2_I As System.Windows.Forms.TextBox
+    Friend WithEvents txt_Ema_1_I As System.Windows.Forms.TextBox
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents cmb_Pvre As System.Windows.Forms.ComboBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents txt_Cap_Re_I As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_Call_I As System.Windows.Forms.Label
+    Friend WithEvents txt_Gen_I As System.Windows.Forms.TextBox
+End Class

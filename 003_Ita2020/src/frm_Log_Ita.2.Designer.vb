@@ -1,0 +1,64 @@
+Partial Class frm_Log_Ita
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents txt_Unit As System.Windows.Forms.TextBox
+    Friend WithEvents cms_Lo As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents tsm_Log1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lbl_Log As System.Windows.Forms.Label
+    Friend WithEvents tst_New_Cou_P As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tst_New_Country As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents txt_Prog_R As System.Windows.Forms.TextBox
+    Friend WithEvents tst_Internet As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripStatusLabel5 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel6 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tst_New_P20 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tst_Score As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel3 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents btn_Ch As System.Windows.Forms.Button
+    Friend WithEvents sts_Log As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripStatusLabel7 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tst_Ok As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents sts_Time As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents cmb_Time As System.Windows.Forms.ComboBox
+    Friend WithEvents cmb_Ora As System.Windows.Forms.ComboBox
+    Friend WithEvents lbl_Reg_Col As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Pv_Col As System.Windows.Forms.Label
+    Friend WithEvents pcb_Vol As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_Oper_L As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents tsm_File As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsm_Esci As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btn_Find As System.Windows.Forms.Button
+    Friend WithEvents btn_Uscit As System.Windows.Forms.Button
+    Friend WithEvents pic_Static As System.Windows.Forms.PictureBox
+    Friend WithEvents dgv_Log As System.Windows.Forms.DataGridView
+    Friend WithEvents pic_Coll As System.Windows.Forms.PictureBox
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents tsm_Log As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsm_Log2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsm_log3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsm_Gest_Abb As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsm_Impost As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsm_Option As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsm_Uti As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BackupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsm_Guida As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsm_Inf As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents btn_Clear As System.Windows.Forms.Button
+    Friend WithEvents lbl_Prg As System.Windows.Forms.Label
+    Friend WithEvents btn_Mod As System.Windows.Forms.Button
+    Friend WithEvents btn_Inserim As System.Windows.Forms.Button
+    Friend WithEvents btn_Del As System.Windows.Forms.Button
+    Friend WithEvents btn_Sav As System.Windows.Forms.Button
+
+End Class
