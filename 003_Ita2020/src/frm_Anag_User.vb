@@ -2,7 +2,6 @@ Imports System.Data
 Imports System.Data.SqlTypes
 Imports System.Data.SqlServerCe
 Imports System.Math
-Imports System.String
 Imports System.Drawing
 Imports System.Drawing.Drawing2D
 

@@ -1,7 +1,7 @@
 Option Strict On
 Option Explicit On
 
-Namespace My.Resources
+Namespace Ita_2020.My.Resources
 
     Partial Public Module Resources
 

@@ -1,4 +1,4 @@
-Namespace My.Resources
+Namespace Ita_2020.My.Resources
 
     Partial Public Module Resources
 
