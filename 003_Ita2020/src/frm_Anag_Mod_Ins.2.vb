@@ -317,6 +317,7 @@ Partial Public Class frm_Anag_Mod_Ins
         End If
 
         X_Riprist = False
+        X_Delet = False
 
         If lbl_Call_M2.Text = "" Then
             btn_Delet.Enabled = False

@@ -14,7 +14,7 @@ Partial Public Class frm_Anag_Mod_Ins
             Allinea_Log()
         ElseIf X_Riprist = True Then
             Crea_sSQL(2)
-            X_Cmd = New SqlServerCe.SqlCeCommand(sSQL(2), X_Con_Dbg)
+            X_Cmd = Crea_Cmd(sSQL(2), X_Con_Dbg)
             ' The connection is opened only if closed and closed afterwards, so it is not left
             ' open after the restore.
             If X_Con_Dbg.State = ConnectionState.Closed Then X_Con_Dbg.Open()

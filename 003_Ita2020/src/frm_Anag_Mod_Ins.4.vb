@@ -317,7 +317,7 @@ Partial Public Class frm_Anag_Mod_Ins
         ' row's PROV_NAM wins.
         Dim wrk_desc As String = "", rsT As SqlCeDataReader
         Crea_sSQL(0)
-        X_Cmd = New SqlCeCommand(sSQL(0), X_Con_Dbg)
+        X_Cmd = Crea_Cmd(sSQL(0), X_Con_Dbg)
         If X_Con_Dbg.State = ConnectionState.Closed Then
             ' The connection is opened only when closed but closed after every completed lookup,
             ' so it is not left open between hovers.
@@ -374,7 +374,7 @@ Partial Public Class frm_Anag_Mod_Ins
 
         Dim wrk_desc As String = "", rsT As SqlCeDataReader
         Crea_sSQL(0)
-        X_Cmd = New SqlCeCommand(sSQL(0), X_Con_Dbg)
+        X_Cmd = Crea_Cmd(sSQL(0), X_Con_Dbg)
         If X_Con_Dbg.State = ConnectionState.Closed Then
             X_Con_Dbg.Open()
         End If

@@ -35,7 +35,8 @@ Partial Public Class frm_Anag_Mod_Ins
 
     Private Sub lbl_Coun_Res_I_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_Coun_Res_I.Click
         ' CInt raises an exception when the prefix box is empty or not numeric.
-        Legge_Country(CInt(txt_Pref_I.Text))
+        X_Pref_C = CInt(txt_Pref_I.Text)
+        Legge_Country(1)
     End Sub
 
     Private Sub cmb_Anni_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmb_Anni.KeyPress
