@@ -1,0 +1,79 @@
+''' <summary>frm_Main and the program's start (issue 3).</summary>
+Public Class MainTests
+    Implements IDisposable
+
+    Public Sub New()
+        NewDataDir()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAll()
+    End Sub
+
+    ''' <summary>Closes frm_Regist as a completed registration does, so that the start goes on.</summary>
+    Private Shared Sub Registra(ByVal X_Frm As Form)
+        X_Frm.GetType.GetField("X_Esci", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(X_Frm, True)
+        X_Frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub First_Start_Asks_For_Registration_Before_The_Splash()
+        Using X_Dlg As New Dialogs
+            X_Dlg.OnDialog("frm_Regist") = AddressOf Registra
+            X_Dlg.OnDialog("frm_Init") = Sub(f) f.Close()
+            Forms.frm_Main.Show()
+            Assert.True(X_First)
+            Assert.Equal({"frm_Regist", "frm_Init"}, X_Dlg.Seen.Take(2))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Start_With_A_Log_In_Use_Shows_The_User_And_Opens_The_Log_Form()
+        Sql("Ita_db", "INSERT INTO REG_USER (CALL, OPER, COD_CONTEST, CLUB, PREFIX, UNIT) VALUES ('1AT5', 'MARIO', 3, 'AT', 1, 5)")
+        Sql("Ita_db", "INSERT INTO ELENCO_LOG (LOG_NUM, CALL_LOG, OPER_LOG, YEAR_LOG, TIPO_CONTEST, PROG_LOG, CART_LOG, KEY_LOG, " &
+            "NAME_LOG, LOG_USE, LOG_ANNUL, SCORE, PREF_LOG, CALL_M1, CALL_M2) VALUES (3, '1AT5', 'MARIO', 2020, 2, 7, 'N', 'N', " &
+            "'1AT5_3.2020', 'Y', 'N', 42, 1, '1AT6', '')")
+        Using X_Dlg As New Dialogs
+            X_Dlg.OnDialog("frm_Init") = Sub(f) f.Close()
+            X_Dlg.OnDialog("frm_Auto_Agg") = Sub(f) f.Close()
+            X_Dlg.OnDialog("frm_Log_Ita") = Sub(f) f.Hide()
+            Dim X_Main As frm_Main = Forms.frm_Main
+            X_Main.Show()
+            Assert.False(X_First)
+            Assert.Equal("User: 1AT5 MARIO", X_Main.tst_Reg.Text)
+            Assert.Equal("1AT5", X_Call_Use)
+            Assert.Equal(3, CInt(X_N_Log_Use))
+            Assert.Equal(7, CInt(X_Log_Prog))
+            Assert.Equal(42, CInt(X_Score))
+            Assert.Equal("1AT6", X_Mult(1))
+            Dim X_End As Date = Date.Now.AddSeconds(30)
+            Do Until X_Dlg.Seen.Contains("frm_Log_Ita") OrElse Date.Now > X_End
+                Pump(100)
+            Loop
+            Assert.Contains("frm_Log_Ita", X_Dlg.Seen)
+        End Using
+    End Sub
+
+    ''' <summary>DATE_CONTEST holds a window of today; the clock then sets the light and X_Ft as it ticks.</summary>
+    <Theory>
+    <InlineData(0, -60, 0, 60, "N")>
+    <InlineData(0, 2, 1, 0, "A")>
+    <InlineData(-1, 0, 0, -2, "P")>
+    Public Sub The_Clock_Sets_The_Contest_Light_From_The_Date_Contest_Window(X_Day_From As Integer, X_From As Integer,
+                                                                             X_Day_To As Integer, X_To As Integer, X_Atteso As String)
+        Dim X_Now As Date = Date.Now
+        If X_Now.Hour < 1 OrElse X_Now.Hour >= 23 Then Return
+        Sql("Ita_db", "UPDATE DATE_CONTEST SET DAY_NUM_INI = @p0, DAY_NUM_OUT = @p1, TIM_COD_INI = @p2, TIM_COD_OUT = @p3",
+            X_Now.DayOfYear + X_Day_From, X_Now.DayOfYear + X_Day_To, X_Now.AddMinutes(X_From).ToString("HHmm"), X_Now.AddMinutes(X_To).ToString("HHmm"))
+        Using X_Dlg As New Dialogs
+            X_Dlg.OnDialog("frm_Regist") = AddressOf Registra
+            X_Dlg.OnDialog("frm_Init") = Sub(f) f.Close()
+            Dim X_Main As frm_Main = Forms.frm_Main
+            X_Main.Show()
+            X_Ft = ""
+            Pump(1500)
+            Assert.Equal(X_Atteso, X_Ft)
+            Assert.NotNull(X_Main.tst_Abil.Image)
+        End Using
+    End Sub
+End Class
