@@ -87,6 +87,16 @@ Friend Module TestEnv
         Return CInt(Sql("Ita_db", "SELECT MAX(ID_LOG) FROM ELENCO_LOG").Rows(0)(0))
     End Function
 
+    ''' <summary>Clicks a control as the user does: its Click event runs even while the control is hidden.</summary>
+    Friend Sub Click(ByVal X_Ctl As Object)
+        X_Ctl.GetType.GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(X_Ctl, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Presses a key on a form (or control): its KeyDown handlers run.</summary>
+    Friend Sub Press(ByVal X_Ctl As Control, ByVal X_Key As Keys)
+        X_Ctl.GetType.GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(X_Ctl, {New KeyEventArgs(X_Key)})
+    End Sub
+
     ''' <summary>Lets the forms' timers and events run for a while.</summary>
     Friend Sub Pump(ByVal X_Ms As Integer)
         Dim X_End As Date = Date.Now.AddMilliseconds(X_Ms)
