@@ -76,4 +76,54 @@ Public Class MainTests
             Assert.NotNull(X_Main.tst_Abil.Image)
         End Using
     End Sub
+
+    ''' <summary>Each menu item opens its form, modally, and the main window goes on once the form has closed.</summary>
+    <Fact>
+    Public Sub The_Menu_Opens_Every_Form()
+        SeedStation(1, "AT", 5, "MARIO")
+        Sql("Ita_db", "INSERT INTO REG_USER (CALL, OPER, COD_CONTEST, CLUB, PREFIX, UNIT) VALUES ('1AT5', 'MARIO', 3, 'AT', 1, 5)")
+        Sql("Ita_db", "UPDATE OPTION_PROG SET MULTI_LOG = 'Y'")
+        SeedLog(1, "AT", 5, "MARIO", 1)
+        Dim X_Main As frm_Main = Forms.frm_Main
+        Dim X_Voci As New Dictionary(Of ToolStripMenuItem, String) From {
+            {X_Main.tsm_Log_Ita, "frm_Log_Ita"}, {X_Main.tsm_Crea_Log, "frm_Crea_Log"}, {X_Main.tsm_Gest_Log, "frm_Gest_Log"},
+            {X_Main.tsm_Import, "frm_Import_Log"}, {X_Main.tsm_Export, "frm_Export"}, {X_Main.tsm_Print, "frm_Print"}, {X_Main.tsm_Ftp_Send, "frm_Ftp_Send"},
+            {X_Main.GestioneMultilogToolStripMenuItem, "frm_Gest_Abbin"},
+            {X_Main.tsm_Anag_User, "frm_Anag_User"}, {X_Main.tsm_Anag_Int_Log, "frm_Anag_Int_Log"},
+            {X_Main.tsm_Partecip, "frm_Partecip"}, {X_Main.tsm_Option, "frm_Option"}, {X_Main.tsm_Volume, "frm_Volume"},
+            {X_Main.tsm_Backup, "frm_Backup"}, {X_Main.tsm_Restore, "frm_Restore"}, {X_Main.tsm_Auto_Agg, "frm_Auto_Agg"},
+            {X_Main.tsm_Agg_Man, "frm_Agg_Man"}, {X_Main.tsm_Indir_Util, "frm_Indir_Util"}, {X_Main.tsm_Inf, "frm_Info"}}
+        Dim X_Errori As New List(Of String)
+        Using X_Dlg As New Dialogs
+            X_Dlg.OnDialog("frm_Init") = Sub(f) f.Close()
+            X_Dlg.OnDialog("frm_Auto_Agg") = AddressOf Chiudi
+            X_Dlg.OnDialog("frm_Log_Ita") = AddressOf Chiudi
+            X_Main.Show()
+            Pump(500)
+            X_Main.tim_Open.Enabled = False
+            X_Main.tim_Agg_Start.Enabled = False
+            For Each X_Voce As KeyValuePair(Of ToolStripMenuItem, String) In X_Voci
+                X_Dlg.OnDialog(X_Voce.Value) = AddressOf Chiudi
+                Try
+                    Assert.True(X_Voce.Key.Enabled, "disabled")
+                    Click(X_Voce.Key)
+                    Assert.Contains(X_Voce.Value, X_Dlg.Seen)
+                Catch ex As Exception
+                    X_Errori.Add(X_Voce.Value & ": " & If(ex.InnerException, ex).Message)
+                End Try
+                X_Errori.AddRange(X_Dlg.Errors.Select(Function(ex) X_Voce.Value & ": " & ex.Message))
+                X_Dlg.Errors.Clear()
+                X_Dlg.Seen.Clear()
+            Next
+        End Using
+        Assert.Empty(X_Errori)
+    End Sub
+
+    ''' <summary>Closes a form as its own exit does: forms that refuse to close unless X_Esci get it set.</summary>
+    Private Shared Sub Chiudi(ByVal X_Frm As Form)
+        Dim X_Esci As FieldInfo = X_Frm.GetType.GetField("X_Esci", BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.IgnoreCase)
+        If X_Esci IsNot Nothing Then X_Esci.SetValue(X_Frm, True)
+        X_Frm.Close()
+        If Application.OpenForms.Cast(Of Form).Contains(X_Frm) Then X_Frm.Dispose()
+    End Sub
 End Class

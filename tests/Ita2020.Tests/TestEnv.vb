@@ -130,8 +130,16 @@ Friend Class Dialogs
     Private ReadOnly X_Known As New HashSet(Of Form)
     Private WithEvents X_Timer As New Timer With {.Interval = 50}
 
+    ''' <summary>The exceptions that escaped the program's event handlers while the test ran.</summary>
+    Friend ReadOnly Errors As New List(Of Exception)
+
     Friend Sub New()
+        AddHandler Application.ThreadException, AddressOf Errore
         X_Timer.Start()
+    End Sub
+
+    Private Sub Errore(ByVal sender As Object, ByVal e As Threading.ThreadExceptionEventArgs)
+        Errors.Add(e.Exception)
     End Sub
 
     Private Sub X_Timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles X_Timer.Tick
@@ -151,6 +159,7 @@ Friend Class Dialogs
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        RemoveHandler Application.ThreadException, AddressOf Errore
         X_Timer.Dispose()
     End Sub
 End Class
