@@ -503,7 +503,7 @@ Partial Public Class frm_Anag_Mod_Ins
 
     Private Sub Legge_Pos()
         Crea_sSQL(10)
-        X_Cmd = New SqlCeCommand(sSQL(10), X_Con_Ita)
+        X_Cmd = Crea_Cmd(sSQL(10), X_Con_Ita)
         If X_Con_Ita.State = ConnectionState.Closed Then
             X_Con_Ita.Open()
         End If
@@ -521,7 +521,7 @@ Partial Public Class frm_Anag_Mod_Ins
     End Sub
     Private Sub Salva_Pos()
         Crea_sSQL(11)
-        X_Cmd = New SqlCeCommand(sSQL(11), X_Con_Ita)
+        X_Cmd = Crea_Cmd(sSQL(11), X_Con_Ita)
         If X_Con_Ita.State = ConnectionState.Closed Then
             X_Con_Ita.Open()
         End If

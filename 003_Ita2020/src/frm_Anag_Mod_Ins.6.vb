@@ -481,12 +481,16 @@ Partial Public Class frm_Anag_Mod_Ins
                 X_Par("@ANNO_LOG") = X_Anno
             Case 10
                 sSQL(10) = "SELECT * FROM POS_FORM "
-                sSQL(10) = sSQL(10) & "WHERE NUM_FORM = " & X_Form_Num
+                sSQL(10) = sSQL(10) & "WHERE NUM_FORM = @NUM_FORM"
+                X_Par("@NUM_FORM") = X_Form_Num
             Case 11
                 sSQL(11) = "UPDATE POS_FORM SET "
-                sSQL(11) = sSQL(11) & "POS_X = " & X_Pos_Form_X & ", "
-                sSQL(11) = sSQL(11) & "POS_Y = " & X_Pos_Form_Y & " "
-                sSQL(11) = sSQL(11) & "WHERE NUM_FORM = " & X_Form_Num
+                sSQL(11) = sSQL(11) & "POS_X = @POS_X, "
+                sSQL(11) = sSQL(11) & "POS_Y = @POS_Y "
+                sSQL(11) = sSQL(11) & "WHERE NUM_FORM = @NUM_FORM"
+                X_Par("@POS_X") = X_Pos_Form_X
+                X_Par("@POS_Y") = X_Pos_Form_Y
+                X_Par("@NUM_FORM") = X_Form_Num
             Case 12
                 ' Every province code, XX (unknown) and IE (abroad) included.
                 sSQL(12) = "SELECT DISTINCT PROV_SIG FROM PROV_ITA ORDER BY PROV_SIG"
