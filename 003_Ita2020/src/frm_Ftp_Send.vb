@@ -841,13 +841,13 @@ Public Class frm_Ftp_Send
                 ' Trova Numero Qso Originali
                 sSQL(2) = "SELECT COUNT (*) AS X_Tot FROM LOG_ITA WHERE CALL_USER = @CALL_USE "
                 sSQL(2) = sSQL(2) & "AND COL_ANN = 'N' "
-                sSQL(2) = sSQL(2) & "AND NUM_LOG = " & X_N_Log_Use
+                sSQL(2) = sSQL(2) & "AND NUM_LOG = " & X_N_Log_Use & " "
                 sSQL(2) = sSQL(2) & "AND ANNO_LOG = " & X_Anno_Use
             Case 3
                 'Trova Numero Qso Annullati
                 sSQL(3) = "SELECT COUNT (*) AS X_Tot FROM LOG_ITA WHERE CALL_USER = @CALL_USE "
                 sSQL(3) = sSQL(3) & "AND COL_ANN = 'Y' "
-                sSQL(3) = sSQL(3) & "AND NUM_LOG = " & X_N_Log_Use
+                sSQL(3) = sSQL(3) & "AND NUM_LOG = " & X_N_Log_Use & " "
                 sSQL(3) = sSQL(3) & "AND ANNO_LOG = " & X_Anno_Use
             Case 5
                 ' aggiorna elenco log con avvenuto invio
@@ -1172,6 +1172,11 @@ Public Class frm_Ftp_Send
             X_Error = True
         End Try
 
+    End Sub
+
+    Private Sub tim_Pgb_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tim_Pgb.Tick
+        ' Activity indicator while a send is under way: the bar runs up to 100 and starts again.
+        If pgb_Stat.Value >= 100 Then pgb_Stat.Value = 1 Else pgb_Stat.Value += 1
     End Sub
 
 #End Region
