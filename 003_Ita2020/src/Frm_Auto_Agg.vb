@@ -93,10 +93,9 @@ Public Class frm_Auto_Agg
         Call Internet_Test()
         If X_Internet = True Then
             Call Controllo_Aggiorn()
-        ElseIf Me.X_Error = True Then
+        Else
             rtb_Text.Text = "Collegamento ad Internet Mancante o non Funzionante"
             tim_Rit.Enabled = True
-        Else
         End If
     End Sub
     Private Sub frm_Auto_Agg_LocationChanged(sender As Object, e As System.EventArgs) Handles MyBase.LocationChanged
@@ -190,7 +189,7 @@ Public Class frm_Auto_Agg
                 sSQL(2) = "SELECT * FROM AGG_STATUS WHERE CONTEST_TIPO = 2 AND TIPO_AGG = 'L' AND AGG_YEAR = " & X_Anno_Use
             Case 3
                 sSQL(3) = "UPDATE AGG_STATUS SET "
-                sSQL(3) &= "AGG_NUM_D = " & X_Num_Agg_D & ","
+                sSQL(3) &= "AGG_NUM_D = '" & Format(X_Num_Agg_D, "0000") & "',"
                 sSQL(3) &= "AGG_CONT = 'Y',"
                 sSQL(3) &= "AGG_YEAR = " & CInt(X_Agg_Value_D(1)) & ", "
                 sSQL(3) &= "DAT_AGG_COD = @DAT_AGG_COD, "
@@ -203,7 +202,7 @@ Public Class frm_Auto_Agg
                 sSQL(5) &= "AND TIPO_CONTEST = 1"
             Case 6
                 sSQL(6) = "UPDATE AGG_STATUS SET "
-                sSQL(6) &= "AGG_NUM_L = " & X_Num_Agg_L & ","
+                sSQL(6) &= "AGG_NUM_L = '" & Format(X_Num_Agg_L, "0000") & "',"
                 sSQL(6) &= "AGG_CONT = 'Y',"
                 sSQL(6) &= "AGG_YEAR = " & CInt(X_Agg_Value_D(1)) & ", "
                 sSQL(6) &= "FILE_AGG = @FILE_AGG "
@@ -328,6 +327,7 @@ Public Class frm_Auto_Agg
             stream = response.GetResponseStream()
             streamReader = New StreamReader(stream)
             X_Agg_Str(0) = streamReader.ReadLine
+            response.Close()
         Catch ex As Exception
             Me.X_Error = True
         End Try
@@ -343,6 +343,7 @@ Public Class frm_Auto_Agg
             stream = response.GetResponseStream()
             streamReader = New StreamReader(stream)
             X_Agg_Str(1) = streamReader.ReadLine
+            response.Close()
         Catch ex As Exception
             rtb_Text.Text = My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(54 + X_Lang_V))) & System.Environment.NewLine
             rtb_Text.AppendText(My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(34 + X_Lang_V))))
@@ -439,8 +440,8 @@ Public Class frm_Auto_Agg
                 X_File_Agg = ""
 
             Case 1
-                X_Val_Num_L = Me.X_Num_Agg_L
-                X_File_Agg = X_Web_Addr(11) & Me.X_File_Agg_L
+                X_Val_Num_L = CInt(X_Num)
+                X_File_Agg = Me.X_File_Agg_L
 
                 If X_Val_Num_L < 10 Then
                     X_File_Agg = X_File_Agg & "_0" & Trim(Str(X_Val_Num_L)) & "_" & Trim(Str(X_Anno)) & ".dat"
@@ -487,6 +488,7 @@ Public Class frm_Auto_Agg
                 X_Str_Ins_D = ""
                 Do While X_Riga IsNot Nothing
                     X_Riga = X_Get_Strm_D.ReadLine
+                    If X_Riga Is Nothing Then Exit Do
                     If X_Riga IsNot Nothing Then
                         X_Riga_Dett = Split(X_Riga, "<")
                         Dim X_Ubound As Integer = UBound(X_Riga_Dett)
@@ -537,6 +539,7 @@ Public Class frm_Auto_Agg
                 X_Str_Ins_L = ""
                 Do While X_Riga IsNot Nothing
                     X_Riga = X_Get_Strm_L.ReadLine
+                    If X_Riga Is Nothing Then Exit Do
                     If X_Riga IsNot Nothing Then
                         X_Riga_Dett = Split(X_Riga, "<")
                         Dim X_Ubound As Integer = UBound(X_Riga_Dett)
@@ -624,6 +627,7 @@ Public Class frm_Auto_Agg
         Dim X_str_dati(60) As String
         Dim X_tipo_dati(60) As String
 
+        Call Carica_Stringhe_old(X_Sc)
         Select Case X_Sc
             Case 1
                 X_Key = "SELECT * FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = 'DIR_GEN' AND DATA_TYPE <> 'int'"

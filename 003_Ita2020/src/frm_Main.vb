@@ -140,8 +140,7 @@ Public Class frm_Main
     End Sub
 
     ''' <summary>
-    ''' The update check at start: frm_Auto_Agg opens only with Internet, since without it that form
-    ''' never closes by itself.
+    ''' The update check at start: frm_Auto_Agg opens only with Internet.
     ''' </summary>
     Private Sub tim_Agg_Start_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tim_Agg_Start.Tick
         tim_Agg_Start.Enabled = False
