@@ -96,8 +96,8 @@ Public Class frm_Agg_Man
         If ofd_Agg.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Try
                 X_File_Name = ofd_Agg.FileName
-                X_File_Name = X_File_Name.Substring(X_File_Name.LastIndexOf("\") + 1)
-                X_Agg_Es = X_File_Name & ".dat"
+                X_File_Name = IO.Path.GetFileName(X_File_Name)
+                X_Agg_Es = ofd_Agg.FileName
             Catch ex As Exception
                 rtb_Text.Text = "Impossibile Proseguire"
                 btn_Eseg.Enabled = False
@@ -131,13 +131,14 @@ Public Class frm_Agg_Man
             Exit Sub
         Finally
         End Try
+        X_Agg_Es = X_Path_Dow & X_File_Man
         rtb_Text.Text = "Download Completato con Successo" & Chr(13) & "Premi Esegui per Aggiornare"
         btn_Eseg.Enabled = True
 
     End Sub
 
     Private Sub btn_Eseg_Click(sender As Object, e As EventArgs) Handles btn_Eseg.Click
-        Dim X_File_Att As String = X_Path_Dow & X_File_Man
+        Dim X_File_Att As String = If(X_Agg_Es, X_Path_Dow & X_File_Man)
 
         If My.Computer.FileSystem.FileExists(X_File_Att) = True Then
             prb_Agg.Visible = True
@@ -310,6 +311,7 @@ Public Class frm_Agg_Man
                             End If
                             cmd.ExecuteNonQuery()
                     End Select
+                    X_Com = ""
                 End If
             End If
 
@@ -359,7 +361,7 @@ Public Class frm_Agg_Man
                     X_Cod_Cond(1) = myReader2.Item("CONDIZ_01").ToString
                     X_Cod_Cond(2) = myReader2.Item("CONDIZ_02").ToString
                     X_Cod_Cond(3) = myReader2.Item("CONDIZ_03").ToString
-                    X_Cod_Cond(4) = myReader2.Item("CONDIZ_03").ToString
+                    X_Cod_Cond(4) = myReader2.Item("CONDIZ_04").ToString
                     X_Cod_Cond(5) = myReader2.Item("CONDIZ_05").ToString
                 End While
         End Select
