@@ -255,6 +255,9 @@ Public Class frm_Export
 
     Private Sub btn_Exp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Exp.Click
 
+        ' With no format chosen (F9) nothing runs and nothing is disabled.
+        If X_Export_Tip = 0 Then Exit Sub
+
         ' Every choice and button is disabled for the duration of the export, so another export
         ' cannot be started by mouse.
         btn_Exp.Enabled = False
@@ -274,10 +277,6 @@ Public Class frm_Export
         rdb_Tras.Enabled = False
 
         Select Case X_Export_Tip
-
-            Case 0
-
-                Exit Sub
 
             Case 1
 
@@ -949,6 +948,10 @@ Public Class frm_Export
                 oSheet.Cells(X_Esit, 12).borders.Weight = 2
 
                 oSheet.Cells(X_Esit, 13).borders.LineStyle = 1
+
+                oSheet.Cells(X_Esit, 13).borders.Weight = 2
+
+                oSheet.Cells(X_Esit, 14).borders.LineStyle = 1
 
                 oSheet.Cells(X_Esit, 14).borders.Weight = 2
 

@@ -695,7 +695,8 @@ Public Class frm_Import_Log
 
         myDR = X_Cmd.ExecuteReader()
         Do While myDR.Read()
-            X_Log_Num = ((myDR.Item("X_Num")).ToString)
+            ' With no log yet MAX is NULL: Val gives 0, so the first log is number 1.
+            X_Log_Num = Val((myDR.Item("X_Num")).ToString)
         Loop
 
         ' The next log number is the highest LOG_NUM plus one, e.g. 7 becomes 8.
@@ -737,6 +738,9 @@ Public Class frm_Import_Log
     Private Sub Crea_Log()
         Dim X_Dat_Log As String
 
+        ' The INSERT is built first: a header field that fails to convert then leaves the log in use as it was.
+        Call Crea_sSQL(4)
+
         Call Crea_sSQL(6)
 
         X_Cmd = New SqlCeCommand(sSQL(6), X_Con_Naz)
@@ -745,8 +749,6 @@ Public Class frm_Import_Log
             X_Con_Naz.Open()
         End If
         X_Cmd.ExecuteNonQuery()
-
-        Call Crea_sSQL(4)
 
         X_Cmd = New SqlCeCommand(sSQL(4), X_Con_Naz)
 

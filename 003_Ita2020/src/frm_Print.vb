@@ -252,6 +252,9 @@ Public Class frm_Print
                 print_PD.ShowDialog()
 
         End Select
+        ' Mono's preview leaves its own controller on the document (.NET puts the old one back): without a
+        ' standard one again, a print after a preview would reach no printer.
+        print_PD.Document.PrintController = New System.Drawing.Printing.StandardPrintController
 
         chb_Ante.Checked = False
     End Sub
@@ -264,6 +267,7 @@ Public Class frm_Print
         Conta_Qso()
         Select Case X_Scelta
             Case 0
+                print_Dc.DefaultPageSettings.Landscape = True
                 prd_Log.Document = print_Dc
                 If prd_Log.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                     prd_Log.Document.Print()
@@ -919,8 +923,8 @@ Public Class frm_Print
                     X_Fine_Log = True
                 End If
             Case 2
-                ' Two-column layout. Row r of the page shows PROG_INV r on the left in slots 0–5
-                ' and PROG_INV r + X_Lin_Pag on the right in slots 6–11. With 48 rows, row 5 of
+                ' Two-column layout. Row r of the page shows PROG_INV r on the left in slots 0–5, 12, 14
+                ' and PROG_INV r + X_Lin_Pag on the right in slots 6–11, 13, 15. With 48 rows, row 5 of
                 ' the first page pairs contact 5 with contact 53.
                 X_Prog_cerc = X_r
                 If X_Prog_cerc <= X_Tot_Rec Then
@@ -982,8 +986,8 @@ Public Class frm_Print
                             X_str(9) = ((objReader_2("NOME_OPER").ToString))
                             X_str(10) = ((objReader_2("COL_ANN").ToString))
                             X_str(11) = ((objReader_2("GEN_OPE").ToString))
-                            X_str(12) = ((objReader_2("PROV_COL_SIG").ToString))
-                            X_str(14) = ((objReader_2("PRI_20").ToString))
+                            X_str(13) = ((objReader_2("PROV_COL_SIG").ToString))
+                            X_str(15) = ((objReader_2("PRI_20").ToString))
                         Loop
                         X_Con_Ita.Close()
                     Else
@@ -1013,10 +1017,10 @@ Public Class frm_Print
         print_Dc.DefaultPageSettings.Landscape = True
         ' logoup.png must exist in the application folder, since Image.FromFile throws if it is
         ' missing. A new image is loaded for every drawing.
-        e.Graphics.DrawImage(System.Drawing.Image.FromFile(Application.StartupPath & "\logoup.png"), 50, 35, 90, 80)
+        e.Graphics.DrawImage(System.Drawing.Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "logoup.png")), 50, 35, 90, 80)
         e.Graphics.DrawString("LOG By " & X_Name, Font2, Brushes.Blue, 572, 50, X_cent)
         e.Graphics.DrawString(X_String_Print(0) & "Contest Italia ed Italiani all'estero", Font2, Brushes.Red, 572, 75, X_cent)
-        e.Graphics.DrawImage(System.Drawing.Image.FromFile(Application.StartupPath & "\logoup.png"), 1000, 35, 90, 80)
+        e.Graphics.DrawImage(System.Drawing.Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "logoup.png")), 1000, 35, 90, 80)
         '
         'Stampa il Riepilogo
         '
@@ -1071,6 +1075,7 @@ Public Class frm_Print
             X_Pag_Dc = 0
             X_Rec_Dc = 0
             X_Fine_Doc = False
+            X_Fine_Log = False
 
             '
             'Stampa il Log
@@ -1222,10 +1227,10 @@ Public Class frm_Print
         'Dichiara la presenza del Logo voluto dall'OW che verrà inserito
         '
         print_Dn.DefaultPageSettings.Landscape = False
-        e.Graphics.DrawImage(System.Drawing.Image.FromFile(Application.StartupPath & "\logoup.png"), 50, 35, 90, 80)
+        e.Graphics.DrawImage(System.Drawing.Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "logoup.png")), 50, 35, 90, 80)
         e.Graphics.DrawString("LOG By " & X_Name, Font2, Brushes.Blue, 372, 50, X_cent)
         e.Graphics.DrawString(X_String_Print(0) & "Contest Italia ed Italiani all'estero", Font2, Brushes.Red, 372, 75, X_cent)
-        e.Graphics.DrawImage(System.Drawing.Image.FromFile(Application.StartupPath & "\logoup.png"), 675, 35, 90, 80)
+        e.Graphics.DrawImage(System.Drawing.Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "logoup.png")), 675, 35, 90, 80)
         '
         'Stampa il Riepilogo
         '
@@ -1280,6 +1285,7 @@ Public Class frm_Print
             X_Pag_Dn = 0
             X_Rec_Dn = 0
             X_Fine_Doc = False
+            X_Fine_Log = False
             '
             'Stampa il Log
             '
@@ -1349,7 +1355,7 @@ Public Class frm_Print
                     e.Graphics.DrawString(X_str(12), Font4, Brushes.Blue, 745, 177 + X_Pos_y)
 
                 End If
-                If X_str(11) = "Y" Then
+                If X_str(12) = "Y" Then
                     e.Graphics.DrawString(X_str(0), Font4, Brushes.Red, 77, 177 + X_Pos_y, X_cent)
                     e.Graphics.DrawString(X_str(1), Font4, Brushes.Red, 107, 177 + X_Pos_y, X_cent)
                     e.Graphics.DrawString(X_str(2), Font4, Brushes.Red, 125, 177 + X_Pos_y)
@@ -1358,12 +1364,12 @@ Public Class frm_Print
                     e.Graphics.DrawString(X_str(4), Font4, Brushes.Red, 328, 177 + X_Pos_y)
                     e.Graphics.DrawString(X_str(5), Font4, Brushes.Red, 362, 177 + X_Pos_y)
                     e.Graphics.DrawString(X_str(6), Font4, Brushes.Red, 400, 177 + X_Pos_y)
-                    e.Graphics.DrawString(X_str(12), Font4, Brushes.Red, 462, 177 + X_Pos_y)
-                    e.Graphics.DrawString(X_str(7), Font4, Brushes.Red, 492, 177 + X_Pos_y)
-                    e.Graphics.DrawString(X_str(8), Font4, Brushes.Red, 545, 177 + X_Pos_y)
-                    e.Graphics.DrawString(X_str(9), Font4, Brushes.Red, 603, 177 + X_Pos_y)
-                    e.Graphics.DrawString(X_str(10), Font4, Brushes.Red, 675, 177 + X_Pos_y)
-                    e.Graphics.DrawString(X_str(11), Font4, Brushes.Red, 745, 177 + X_Pos_y)
+                    e.Graphics.DrawString(X_str(14), Font4, Brushes.Red, 459, 177 + X_Pos_y)
+                    e.Graphics.DrawString(X_str(9), Font4, Brushes.Red, 493, 177 + X_Pos_y)
+                    e.Graphics.DrawString(X_str(8), Font4, Brushes.Red, 552, 177 + X_Pos_y)
+                    e.Graphics.DrawString(X_str(10), Font4, Brushes.Red, 603, 177 + X_Pos_y)
+                    e.Graphics.DrawString(X_str(11), Font4, Brushes.Red, 673, 177 + X_Pos_y)
+                    e.Graphics.DrawString(X_str(12), Font4, Brushes.Red, 745, 177 + X_Pos_y)
 
                 End If
 
@@ -1405,10 +1411,10 @@ Public Class frm_Print
         'Dichiara la presenza del Logo voluto dall'OW che verrà inserito
         '
         print_Dn.DefaultPageSettings.Landscape = False
-        e.Graphics.DrawImage(System.Drawing.Image.FromFile(Application.StartupPath & "\logoup.png"), 50, 35, 90, 80)
+        e.Graphics.DrawImage(System.Drawing.Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "logoup.png")), 50, 35, 90, 80)
         e.Graphics.DrawString("LOG By " & X_Name, Font2, Brushes.Blue, 382, 50, X_cent)
         e.Graphics.DrawString(X_String_Print(0) & "Contest Italia ed Italiani all'estero", Font2, Brushes.Red, 382, 75, X_cent)
-        e.Graphics.DrawImage(System.Drawing.Image.FromFile(Application.StartupPath & "\logoup.png"), 700, 35, 90, 80)
+        e.Graphics.DrawImage(System.Drawing.Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "logoup.png")), 700, 35, 90, 80)
         '
         'Stampa il Riepilogo
         '
@@ -1463,6 +1469,7 @@ Public Class frm_Print
             X_Pag_Dm = 0
             X_Rec_Dm = 0
             X_Fine_Doc = False
+            X_Fine_Log = False
             '
             'Stampa il Log
             '
@@ -1545,8 +1552,8 @@ Public Class frm_Print
                         e.Graphics.DrawString(X_str(7), Font6, Brushes.Black, 471, 177 + X_Pos_y, X_cent)
                         e.Graphics.DrawString(X_str(8), Font6, Brushes.Black, 495, 177 + X_Pos_y)
                         e.Graphics.DrawString(X_str(9), Font6, Brushes.Black, 607, 177 + X_Pos_y)
-                        e.Graphics.DrawString(X_str(5), Font6, Brushes.Black, 687, 177 + X_Pos_y)
-                        e.Graphics.DrawString(X_str(14), Font6, Brushes.Black, 707, 177 + X_Pos_y)
+                        e.Graphics.DrawString(X_str(13), Font6, Brushes.Black, 687, 177 + X_Pos_y)
+                        e.Graphics.DrawString(X_str(15), Font6, Brushes.Black, 707, 177 + X_Pos_y)
                         e.Graphics.DrawString(X_str(10), Font6, Brushes.Black, 738, 177 + X_Pos_y)
                     Else
                         e.Graphics.DrawString(X_str(6), Font4, Brushes.Blue, 441, 177 + X_Pos_y, X_cent)
@@ -1570,6 +1577,8 @@ Public Class frm_Print
 
 
             Next
+            ' The right column printed the next X_Lin_Pag contacts: the next page starts after them.
+            X_Rec_Dm += X_Lin_Pag
 
             X_Pag_Dm += 1
             e.Graphics.DrawString(X_String_Print(5) & " n." & X_Pag_Dm, Font6, Brushes.Black, 650, 1100)
