@@ -37,6 +37,9 @@ Friend Module TestEnv
             End Using
         Next
         AppDomain.CurrentDomain.SetData("DataDirectory", X_Dir)
+        ' mod_Log (the .exp/.log writer) keeps the connection it made on first use: it gets one to this directory.
+        GetType(frm_Main).Assembly.GetType("Ita_2020.mod_Log").GetField("X_Con_Ita", BindingFlags.NonPublic Or BindingFlags.Static) _
+            .SetValue(Nothing, New System.Data.SqlServerCe.SqlCeConnection("Data Source=|DataDirectory|\Ita_db.sdf"))
         For Each X_Sub As String In {"Backup", "Export", "Log", "Download", "Download_Old"}
             Directory.CreateDirectory(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Ita2020", X_Sub))
         Next
