@@ -226,7 +226,7 @@ Public Class frm_Backup
             X_Zip.AddFile(X_Path & "\Ita_db.sdf")
             ' ReadMe must already exist, which btn_Back_Click ensures by calling Scrive_ReadMe
             ' first.
-            X_Zip.AddFile(X_Path & "\Readme.txt")
+            X_Zip.AddFile(X_Path & "\ReadMe.txt")
             X_Zip.Comment = "File di Backup Creato il: " & X_Date & " - " & X_Time
             ' Archive name is Ita_Bak_ followed by X_Date_Cod and X_Time_Cod, placed in
             ' X_Per_Backup.
@@ -278,7 +278,7 @@ Public Class frm_Backup
         X_Line(1) = "@INI"
         X_Line(2) = "Nome File    >" & X_Name_Bak & ".zip"
         X_Line(3) = "Applicazione >" & Application.StartupPath & "\"
-        X_Line(4) = "Processo     >Italiano.exe"
+        X_Line(4) = "Processo     >" & GetFileName(Reflection.Assembly.GetExecutingAssembly().Location)
         X_Line(5) = "Percorso     >" & X_Per_Backup & "\"
         X_Line(6) = "Lingua       >0"
         X_Line(7) = "Auto         >Y"

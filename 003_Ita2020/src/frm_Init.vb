@@ -135,8 +135,8 @@ Public Class frm_Init
         X_Day = DateTime.Now.DayOfYear
 
         ' Reset to "N" (inside the window) on each call. "Ya" means before the start and "Yd"
-        ' means after it. Load reads this value right after this call to choose the indicator
-        ' images.
+        ' means after the end. Load reads this value right after this call to choose the
+        ' indicator images.
         X_Fuori_Term = "N"
 
         If X_Day < X_Day_Ini Then
@@ -145,7 +145,7 @@ Public Class frm_Init
             lbl_Day.Text = "- " & Trim(Str(X_Day_Ini - X_Day))
             X_Fuori_Term = "Ya"
 
-        ElseIf X_Day > X_Day_Ini Then
+        ElseIf X_Day > X_Day_Out Then
 
             lbl_Desc.Text = "Giorni"
             lbl_Day.Text = "+ " & Trim(Str(X_Day - X_Day_Ini))
@@ -153,14 +153,14 @@ Public Class frm_Init
 
         Else
 
-            If X_Day = X_Day_Ini And CInt(X_Time_I(0)) < CInt(X_Time_Cod) Then
+            If X_Day = X_Day_Ini And CInt(X_Time_I(0)) > CInt(X_Time_Cod) Then
 
                 '  è il giorno di ingresso ma non controlla l'ora
 
                 lbl_Day.Visible = True
                 lbl_Desc.Visible = True
 
-                X_Ora_Calcc = X_Time_Cod.Substring(0, 2)
+                X_Ora_Calcc = X_Time_I(0).Substring(0, 2)
 
                 ' With more than one hour left, hours are shown, so 14 minus 12 gives "- 2" Ore.
                 ' Otherwise it shows the minutes to the next full hour, so X_Minut 35 gives "-
@@ -181,8 +181,6 @@ Public Class frm_Init
 
             End If
 
-            ' This branch runs only when today is the start day, so it matches only when X_Day_Out
-            ' equals X_Day_Ini.
             If X_Day = X_Day_Out And CInt(X_Time_I(1)) < CInt(X_Time_Cod) Then
 
                 '  è il giorno di scadenza ma non controlla l'ora

@@ -107,7 +107,7 @@ Public Class frm_Restore
         Legge_Ini()
 
         If X_Error = True Then
-
+            btn_Avv_Rest.Enabled = False
         End If
     End Sub
 
@@ -181,8 +181,9 @@ Public Class frm_Restore
 
         X_Source = Application.StartupPath
 
-        ' Rest.ini must sit in the startup folder, and it must have at most 11 lines in all, since
-        ' the last line's index is used as an X_Ini slot.
+        ' Rest.ini sits in the startup folder once a backup is made, and it must have at most 11
+        ' lines in all, since the last line's index is used as an X_Ini slot.
+        If File.Exists(X_Source & "\Rest.ini") Then
         Using sr As System.IO.StreamReader = New System.IO.StreamReader(X_Source & "\Rest.ini")
             Dim riga As String = ""
             riga = ""
@@ -201,6 +202,7 @@ Public Class frm_Restore
                 X_Righe += 1
             Loop
         End Using
+        End If
 
         ' An empty or missing sixth line means no automatic backup.
         If X_Ini(5) = "" Then

@@ -200,7 +200,9 @@ Public Class frm_Volume
         Me.X_Con_Ita.Close()
     End Sub
     Public Sub btn_Meno_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Meno.Click
-        ' Stops at 0. Button clicks and Ctrl+Shift+Down both end here.
+        ' Stops at 0. Button clicks and Ctrl+Shift+Down both end here; the keys of the other forms
+        ' reach a form never shown, which takes the saved level first.
+        If Not Me.IsHandleCreated Then Carica_Value()
         If Me.X_Vol_New = 0 Then
         Else
             ' The button stays disabled until tim_Rit ticks after 500 ms, which allows at most one
@@ -220,6 +222,7 @@ Public Class frm_Volume
 
     Public Sub btn_Aumen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Aumen.Click
         ' Stops at 100.
+        If Not Me.IsHandleCreated Then Carica_Value()
         If Me.X_Vol_New = 100 Then
         Else
             Me.btn_Aumen.Enabled = False
