@@ -310,6 +310,9 @@ Partial Public Class frm_Crea_Log
         txt_Uni.Enabled = False
         Assegna_Dati_New_Log()
         Nome_Log()
+        ' Shown again: a failed search hid them, and Insert repeats the search once the record is in.
+        btn_Modif.Visible = True
+        btn_Crea.Visible = True
         btn_Modif.Enabled = True
         btn_Crea.Enabled = True
 
@@ -378,6 +381,7 @@ Partial Public Class frm_Crea_Log
         End If
 
         Assegna_Dati_Multi(1)
+        btn_Crea.Visible = True
         btn_Crea.Enabled = True
         btn_Mod_2o.Enabled = True
         ' The second operator's fields and search open only after the first operator is accepted.

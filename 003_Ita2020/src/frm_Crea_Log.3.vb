@@ -98,6 +98,7 @@ Partial Public Class frm_Crea_Log
         ' The third operator can be modified only after a successful search.
         btn_Mod_3o.Enabled = True
 
+        btn_Crea.Visible = True
         btn_Crea.Enabled = True
         btn_Crea.Focus()
         Exit Sub

@@ -35,6 +35,7 @@ Partial Public Class frm_Crea_Log
             X_Dat_D(3) = X_Dir("UNIT").ToString
             X_Dat_D(4) = X_Dir("OPER").ToString
             X_Dat_D(5) = X_Dir("M_F").ToString
+            X_Dat_D(8) = X_Dir("COUNTRY_RES").ToString
             X_Dat_D(22) = X_Dir("PROV_RTX_SIG_IT").ToString
             X_Dat_D(6) = X_Dir("PROV_RES_SIG").ToString
             X_Dat_D(15) = X_Dir("REG_RTX_SIG_IT").ToString
@@ -147,17 +148,17 @@ Partial Public Class frm_Crea_Log
         X_Error = False
         Select Case X_Sc
             Case 1
-                ' When the check passes, X_Ricerca_Call is replaced by the call just checked, so a
-                ' following check compares against that call rather than the main one. Case 3
-                ' compares the two multi calls directly.
-                If X_Ricerca_Call = X_Rice_M1 Then
+                ' Cases 1 and 2 compare the multi call with the main one (X_Rice); when the check
+                ' passes, X_Ricerca_Call takes the call just checked for Legge_Dir. Case 3 compares
+                ' the two multi calls directly.
+                If X_Rice = X_Rice_M1 Then
                     lbl_Avvi.Text = "Nominativo Già presente nella Multi"
                     X_Error = True
                 Else
                     X_Ricerca_Call = X_Rice_M1
                 End If
             Case 2
-                If X_Ricerca_Call = X_Rice_M2 Then
+                If X_Rice = X_Rice_M2 Then
                     lbl_Avvi.Text = "Nominativo Già presente nella Multi"
                     X_Error = True
                 Else
@@ -499,7 +500,6 @@ Partial Public Class frm_Crea_Log
         If X_Last_chr = "@" Then
             X_Control_Ema = True
         End If
-        Assegna_Dati_New_Log()
 
     End Sub
 
