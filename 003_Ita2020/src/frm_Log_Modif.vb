@@ -116,6 +116,8 @@ Public Class frm_Log_Modif
     ''' Keep the current location before Legge_Pos moves the form.
     ''' </summary>
     Private Sub frm_Log_Modif_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' X_Delete is shared: a Delete chosen in an earlier opening must not stay set.
+        X_Delete = False
         'assegna la posizione di caricamento cosi non si sposta
         X_Agg_Pos_X = Me.Location.X
         X_Agg_Pos_Y = Me.Location.Y
@@ -214,6 +216,7 @@ Public Class frm_Log_Modif
             'annulla log 02.
             Crea_sSQL(8)
             X_Cmd = New SqlCeCommand(sSQL(8), X_Con_Ita)
+            X_Cmd.Parameters.AddWithValue("@CALL_USER", Trim(lbl_Call_M.Text))
             If X_Con_Ita.State = ConnectionState.Closed Then
                 X_Con_Ita.Open()
             End If
@@ -282,7 +285,10 @@ Public Class frm_Log_Modif
     End Sub
 
     Private Sub btn_Clear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Clear.Click
-        'qui riabilito i btn
+        'qui riabilito i btn e azzero la modalità scelta
+        X_Delete = False
+        X_Ann_Log = False
+        X_Vuota_Log = False
         btn_Ann.Enabled = True
         btn_Del.Enabled = True
         btn_Empty.Enabled = True
@@ -405,7 +411,7 @@ Public Class frm_Log_Modif
             Case 5
                 sSQL(5) = "DELETE ELENCO_LOG WHERE ID_LOG = " & CInt(lbl_Id_Log.Text)
                 Exit Select
-            ' The caller must add @CALL_USER before running this command.
+            ' The caller must add @CALL_USER before running this command (also case 8).
             Case 6
                 sSQL(6) = "DELETE LOG_ITA "
                 sSQL(6) = sSQL(6) & "WHERE CALL_USER = @CALL_USER "
@@ -417,7 +423,7 @@ Public Class frm_Log_Modif
                 Exit Select
             Case 8
                 sSQL(8) = "UPDATE LOG_ITA SET COL_ANN = 'Y' "
-                sSQL(8) = sSQL(8) & "WHERE CALL_USER = '' "
+                sSQL(8) = sSQL(8) & "WHERE CALL_USER = @CALL_USER "
                 sSQL(8) = sSQL(8) & "AND ANNO_LOG = " & CInt(lbl_Anno.Text) & " "
                 sSQL(8) = sSQL(8) & "AND NUM_LOG = " & CInt(lbl_Num_Log.Text)
                 Exit Select
@@ -494,11 +500,11 @@ Public Class frm_Log_Modif
     Private Sub Elimina_File()
 
         Dim Fn_File As String
-        'verifica x_per_log la cartella
-        Fn_File = X_Per_Log & "\" & lbl_N_Log.Text
-        ' Any failure, including a missing file, is ignored so the database change already made
-        ' stays.
+        ' Any failure, including a missing file or a name the writer could not have made, is
+        ' ignored so the database change already made stays.
         Try
+            'verifica x_per_log la cartella: il file ha il nome dato dal writer del log
+            Fn_File = X_Per_Log & "\" & Nome_File_Log(lbl_N_Log.Text, ".log")
             My.Computer.FileSystem.DeleteFile(Fn_File)
         Catch ex As Exception
             'se errore niente ..

@@ -145,18 +145,12 @@ Module mod_Log
             Exit Sub
         End If
         '''''''''' Crea il nome del file ''''''''''
-        Dim X_N_7 As Integer = 0
-        ' Index of the first dot. The name must contain a dot: InStr gives 0 otherwise, and
-        ' Substring(0, -1) throws. Example: "LOG1.a.txt" becomes "LOG1.log".
-        X_N_7 = InStr(X_St_Log, ".", CompareMethod.Text) - 1
         Select Case X_Sc
             Case 1
-                X_St_Log = X_St_Log.Substring(0, X_N_7) + ".log"
+                X_St_Log = Nome_File_Log(X_St_Log, ".log")
             Case 2
-                X_St_Log = X_St_Log.Substring(0, X_N_7) + ".exp"
+                X_St_Log = Nome_File_Log(X_St_Log, ".exp")
         End Select
-        ' Slashes would be read as folder separators, so "A/B.log" becomes "A-B.log".
-        X_St_Log = Replace(X_St_Log, "/", "-")
         X_Percorso = X_Percorso_Log & "\" & X_St_Log
         X_Line(0) = X_Dat_Str(0)
         X_Line(1) = "Log Numero   :" & X_Dat_Str(1)
@@ -225,6 +219,15 @@ Module mod_Log
         X_Sw_File_Exp.Close()
 
     End Sub
+
+    ''' <summary>
+    ''' The file name of a NAME_LOG: cut at the first dot, which the name must contain (InStr gives 0
+    ''' otherwise, and Substring(0, -1) throws), the extension added, and slashes, which would be read
+    ''' as folder separators, made "-". Example: "15/1AT5_Ita_S_ 2020.log" becomes "15-1AT5_Ita_S_ 2020.log".
+    ''' </summary>
+    Public Function Nome_File_Log(ByVal X_St_Log As String, ByVal X_Ext As String) As String
+        Return Replace(X_St_Log.Substring(0, InStr(X_St_Log, ".", CompareMethod.Text) - 1) & X_Ext, "/", "-")
+    End Function
 
     ''''''''''''''''''''''''' Scrive il Corpo del Log '''''''''''''''''''
     Public Sub Scrive_Corpo_Log()
@@ -318,9 +321,9 @@ Module mod_Log
     ''''''''''''''''''''''''''''' Scrive Commento ''''''''''''''''''''''''
 
     Public Sub Scrive_Comment()
-        ' The target is NAME_LOG exactly as read, not the ".log" name built by Scrive_Intest_Log.
-        ' Legge_Intest_Log must have filled slot 13.
-        Dim X_st As String = X_Per_Log & "\" & X_Dat_Str(13)
+        ' The target is the ".log" file that Scrive_Intest_Log wrote for the NAME_LOG in slot 13,
+        ' which Legge_Intest_Log must have filled.
+        Dim X_st As String = X_Per_Log & "\" & Nome_File_Log(X_Dat_Str(13), ".log")
 
         ''''''''''''''' Scrive Commento sul log '''''''''''
         Using Sw_Comment As StreamWriter = File.AppendText(X_st)
@@ -333,7 +336,7 @@ Module mod_Log
 
     ''''''''''''''''''''''''''''' Aggiunge la nuova Email nel Log '''''''''''''''''''''''''''''''
     Public Sub Scrive_New_Ema()
-        Dim X_st As String = X_Per_Log & "\" & X_Dat_Str(13)
+        Dim X_st As String = X_Per_Log & "\" & Nome_File_Log(X_Dat_Str(13), ".log")
 
         ''''''''''' Scrive Nuova email sul Log ''''''''''''''''
         Using Sw_Comment As StreamWriter = File.AppendText(X_st)
