@@ -24,7 +24,7 @@ Partial Public Class Frm_Log_Ita_Sit
             Case 1
                 '   sSQL(1) Per Variabile X_Sc = 1
                 '   Prelettura del Direttorio Generale
-                sSQL(1) = "SELECT * FROM DIR_GEN WHERE CALL = '" & X_Rice_New & "' "
+                sSQL(1) = "SELECT * FROM DIR_GEN WHERE CALL = '" & Replace(X_Rice_New, "'", "''") & "' "
 
             Case 2
                 '   sSQL(2) Per Variabile X_Sc = 2
@@ -71,42 +71,42 @@ Partial Public Class Frm_Log_Ita_Sit
                 sSQL(2) = sSQL(2) & ") VALUES ("
                 sSQL(2) = sSQL(2) & X_Log_N(0) & ","
                 sSQL(2) = sSQL(2) & X_Log_N(1) & ","
-                sSQL(2) = sSQL(2) & "'" & X_Log_S(0) & "',"
-                sSQL(2) = sSQL(2) & "'" & X_Log_S(1) & "',"
-                sSQL(2) = sSQL(2) & "'" & X_Log_S(2) & "',"
-                sSQL(2) = sSQL(2) & "'" & X_Log_S(3) & "',"
-                sSQL(2) = sSQL(2) & "'" & X_Log_S(4) & "',"
-                sSQL(2) = sSQL(2) & "'" & X_Log_S(5) & "',"
-                sSQL(2) = sSQL(2) & "'" & X_Log_S(6) & "',"
-                sSQL(2) = sSQL(2) & "'" & X_Log_S(7) & "',"
+                sSQL(2) = sSQL(2) & "'" & Replace(X_Log_S(0), "'", "''") & "',"
+                sSQL(2) = sSQL(2) & "'" & Replace(X_Log_S(1), "'", "''") & "',"
+                sSQL(2) = sSQL(2) & "'" & Replace(X_Log_S(2), "'", "''") & "',"
+                sSQL(2) = sSQL(2) & "'" & Replace(X_Log_S(3), "'", "''") & "',"
+                sSQL(2) = sSQL(2) & "'" & Replace(X_Log_S(4), "'", "''") & "',"
+                sSQL(2) = sSQL(2) & "'" & Replace(X_Log_S(5), "'", "''") & "',"
+                sSQL(2) = sSQL(2) & "'" & Replace(X_Log_S(6), "'", "''") & "',"
+                sSQL(2) = sSQL(2) & "'" & Replace(X_Log_S(7), "'", "''") & "',"
                 sSQL(2) = sSQL(2) & X_Anno_Use & ","
-                sSQL(2) = sSQL(2) & "'" & X_Log_S(11) & "',"
-                sSQL(2) = sSQL(2) & "'" & X_Log_S(12) & "',"
-                sSQL(2) = sSQL(2) & "'" & X_Log_S(13) & "',"
+                sSQL(2) = sSQL(2) & "'" & Replace(X_Log_S(11), "'", "''") & "',"
+                sSQL(2) = sSQL(2) & "'" & Replace(X_Log_S(12), "'", "''") & "',"
+                sSQL(2) = sSQL(2) & "'" & Replace(X_Log_S(13), "'", "''") & "',"
                 sSQL(2) = sSQL(2) & X_N_Log_Use & ","
                 sSQL(2) = sSQL(2) & "'" & X_Date_Cod & X_Time_Cod & "',"
                 sSQL(2) = sSQL(2) & "'0',"
                 sSQL(2) = sSQL(2) & "'" & "N" & "',"
                 sSQL(2) = sSQL(2) & X_Log_N(5) & ","
                 sSQL(2) = sSQL(2) & 0 & ","
-                sSQL(2) = sSQL(2) & "'" & X_Log_S(14) & "',"
+                sSQL(2) = sSQL(2) & "'" & Replace(X_Log_S(14), "'", "''") & "',"
                 sSQL(2) = sSQL(2) & X_Log_N(2) & ","
-                sSQL(2) = sSQL(2) & "'" & X_Log_S(15) & "',"
+                sSQL(2) = sSQL(2) & "'" & Replace(X_Log_S(15), "'", "''") & "',"
                 sSQL(2) = sSQL(2) & X_Log_N(3) & ","
                 sSQL(2) = sSQL(2) & 0 & ","
-                sSQL(2) = sSQL(2) & "'" & X_Log_S(10) & "',"
-                sSQL(2) = sSQL(2) & "'" & X_Log_S(19) & "',"
+                sSQL(2) = sSQL(2) & "'" & Replace(X_Log_S(10), "'", "''") & "',"
+                sSQL(2) = sSQL(2) & "'" & Replace(X_Log_S(19), "'", "''") & "',"
                 sSQL(2) = sSQL(2) & X_Log_N(6) & ","
-                sSQL(2) = sSQL(2) & "'" & X_Log_S(16) & "',"
-                sSQL(2) = sSQL(2) & "'" & X_Log_S(17) & "',"
-                sSQL(2) = sSQL(2) & "'" & X_Log_S(18) & "',"
-                sSQL(2) = sSQL(2) & "'" & X_Log_S(20) & "',"
-                sSQL(2) = sSQL(2) & "'" & X_Log_S(21) & "',"
-                sSQL(2) = sSQL(2) & "'" & X_Log_S(22) & "',"
-                sSQL(2) = sSQL(2) & "'" & X_Log_S(23) & "',"
-                sSQL(2) = sSQL(2) & "'" & X_Log_S(24) & "',"
-                sSQL(2) = sSQL(2) & "'" & X_Log_S(25) & "',"
-                sSQL(2) = sSQL(2) & "'" & X_Qso_S(9) & "')"
+                sSQL(2) = sSQL(2) & "'" & Replace(X_Log_S(16), "'", "''") & "',"
+                sSQL(2) = sSQL(2) & "'" & Replace(X_Log_S(17), "'", "''") & "',"
+                sSQL(2) = sSQL(2) & "'" & Replace(X_Log_S(18), "'", "''") & "',"
+                sSQL(2) = sSQL(2) & "'" & Replace(X_Log_S(20), "'", "''") & "',"
+                sSQL(2) = sSQL(2) & "'" & Replace(X_Log_S(21), "'", "''") & "',"
+                sSQL(2) = sSQL(2) & "'" & Replace(X_Log_S(22), "'", "''") & "',"
+                sSQL(2) = sSQL(2) & "'" & Replace(X_Log_S(23), "'", "''") & "',"
+                sSQL(2) = sSQL(2) & "'" & Replace(X_Log_S(24), "'", "''") & "',"
+                sSQL(2) = sSQL(2) & "'" & Replace(X_Log_S(25), "'", "''") & "',"
+                sSQL(2) = sSQL(2) & "'" & Replace(X_Qso_S(9), "'", "''") & "')"
 
             Case 3
                 '   sSQL(3) Per Variabile X_Sc = 3
@@ -117,14 +117,14 @@ Partial Public Class Frm_Log_Ita_Sit
                 Else
                     sSQL(3) = sSQL(3) & "WHERE PREFIX = " & CInt(Trim(txt_Prefix.Text)) & " "
                 End If
-                sSQL(3) = sSQL(3) & "AND PROV_SIG = '" & Trim(lbl_Pv_Col.Text) & "' "
+                sSQL(3) = sSQL(3) & "AND PROV_SIG = '" & Replace(Trim(lbl_Pv_Col.Text), "'", "''") & "' "
             Case 4
                 '   sSQL(4) Per Variabile X_Sc = 4
                 '   aggiorna Record Progressivo
                 sSQL(4) = "UPDATE ELENCO_LOG SET PROG_LOG = " & CInt(lbl_Prog_I.Text) & ","
                 sSQL(4) = sSQL(4) & "SCORE =" & CInt(tst_Score.Text) & " "
-                sSQL(4) = sSQL(4) & "WHERE LOG_NUM = " & X_Log_N(4) & " "
-                sSQL(4) = sSQL(4) & "AND CALL_LOG = '" & X_Call_Use & "' "
+                sSQL(4) = sSQL(4) & "WHERE LOG_NUM = " & X_N_Log_Use & " "
+                sSQL(4) = sSQL(4) & "AND CALL_LOG = '" & Replace(X_Call_Use, "'", "''") & "' "
                 sSQL(4) = sSQL(4) & "AND YEAR_LOG = " & X_Anno_Use & " "
             Case 5
                 '   sSQL(5) Per Variabile X_Sc = 5
@@ -142,16 +142,16 @@ Partial Public Class Frm_Log_Ita_Sit
                 '   sSQL(8) Per Variabile X_Sc = 8
                 '   Prelettura dei record del QSO per il Controllo Dati
                 sSQL(8) = "SELECT * FROM LOG_ITA "
-                sSQL(8) = sSQL(8) & "WHERE CALL_COL LIKE '%" & X_Rice_New & "' "
-                sSQL(8) = sSQL(8) & "AND CALL_USER = '" & X_Call_Use & "' "
+                sSQL(8) = sSQL(8) & "WHERE CALL_COL LIKE '%" & Replace(X_Rice_New, "'", "''") & "' "
+                sSQL(8) = sSQL(8) & "AND CALL_USER = '" & Replace(X_Call_Use, "'", "''") & "' "
                 sSQL(8) = sSQL(8) & "AND ANNO_LOG =" & X_Anno_Use & " "
                 sSQL(8) = sSQL(8) & "AND NUM_LOG = " & X_N_Log_Use & " "
                 sSQL(8) = sSQL(8) & "AND COL_ANN = 'N' "
             Case 9
                 '   sSQL(9) Per Variabile X_Sc = 9
                 '   Ricerca delle Province Collegate
-                sSQL(9) = "SELECT COUNT(*) AS X_Prov FROM LOG_ITA WHERE PROV_COL_SIG = '" & X_Qso_S(4) & "' "
-                sSQL(9) = sSQL(9) & "AND CALL_USER = '" & X_Call_Use & "' "
+                sSQL(9) = "SELECT COUNT(*) AS X_Prov FROM LOG_ITA WHERE PROV_COL_SIG = '" & Replace(X_Qso_S(4), "'", "''") & "' "
+                sSQL(9) = sSQL(9) & "AND CALL_USER = '" & Replace(X_Call_Use, "'", "''") & "' "
                 sSQL(9) = sSQL(9) & "AND ANNO_LOG =" & X_Anno_Use & " "
                 sSQL(9) = sSQL(9) & "AND NUM_LOG = " & X_N_Log_Use & " "
                 sSQL(9) = sSQL(9) & "AND COL_ANN = 'N' "
@@ -171,20 +171,20 @@ Partial Public Class Frm_Log_Ita_Sit
                 '   sSQL(12) Per Variabile X_Sc = 12
                 '   Conteggio dei Collegamenti per Prefisso
                 sSQL(12) = "SELECT COUNT(*) AS X_Cou FROM LOG_ITA WHERE PREFIX_COL = " & CInt(X_Rice_Cou) & " "
-                sSQL(12) = sSQL(12) & "AND CALL_USER = '" & X_Call_Use & "' "
+                sSQL(12) = sSQL(12) & "AND CALL_USER = '" & Replace(X_Call_Use, "'", "''") & "' "
                 sSQL(12) = sSQL(12) & "AND ANNO_LOG =" & X_Anno_Use & " "
                 sSQL(12) = sSQL(12) & "AND NUM_LOG = " & X_N_Log_Use & " "
                 sSQL(12) = sSQL(12) & "AND COL_ANN = 'N' "
             Case 13
                 '   sSQL(13) Per Variabile X_Sc = 13
                 '   Prelettura del Call Log dalla Tabella ELENCO_LOG
-                sSQL(13) = "SELECT * FROM ELENCO_LOG WHERE KEY_LOG = '" & X_Key_log & "' "
+                sSQL(13) = "SELECT * FROM ELENCO_LOG WHERE KEY_LOG = '" & Replace(X_Key_log, "'", "''") & "' "
                 sSQL(13) = sSQL(13) & "AND YEAR_LOG = " & X_Anno_Use
             Case 14
                 '   sSQL(14) Per Variabile X_Sc = 14
                 '   Prelettura dei Primi-20
                 sSQL(14) = "SELECT COUNT(*) AS X_Pventi FROM LOG_ITA WHERE PRI_20 = 'Y' "
-                sSQL(14) = sSQL(14) & "AND CALL_USER = '" & X_Call_Log & "' "
+                sSQL(14) = sSQL(14) & "AND CALL_USER = '" & Replace(X_Call_Use, "'", "''") & "' "
                 sSQL(14) = sSQL(14) & "AND ANNO_LOG =" & X_Anno_Use & " "
                 sSQL(14) = sSQL(14) & "AND NUM_LOG = " & X_N_Log_Use & " "
             Case 15
@@ -241,7 +241,7 @@ Partial Public Class Frm_Log_Ita_Sit
                 '   Totale Stazioni Collegate LOG-UTENTE
                 sSQL(24) = "SELECT COUNT(*) AS X_Np FROM LOG_ITA "
                 sSQL(24) = sSQL(24) & "WHERE COL_ANN = 'Y' "
-                sSQL(24) = sSQL(24) & "AND ANNO_LOG = " & X_Anno & " "
+                sSQL(24) = sSQL(24) & "AND ANNO_LOG = " & X_Anno_Use & " "
                 sSQL(24) = sSQL(24) & "AND CALL_USER = '" & X_Call_Use & "' "
                 sSQL(24) = sSQL(24) & "AND NUM_LOG = " & X_N_Log_Use
                 '-----------------------------------------------
@@ -250,7 +250,7 @@ Partial Public Class Frm_Log_Ita_Sit
                 '   Elenco Collegamenti Locali Per Provincia
                 sSQL(25) = "SELECT  DISTINCT PROV_COL_SIG FROM LOG_ITA "
                 sSQL(25) = sSQL(25) & "WHERE COL_ANN = 'N' "
-                sSQL(25) = sSQL(25) & "AND ANNO_LOG = " & X_Anno & " "
+                sSQL(25) = sSQL(25) & "AND ANNO_LOG = " & X_Anno_Use & " "
                 sSQL(25) = sSQL(25) & "AND CALL_USER = '" & X_Call_Use & "' "
                 sSQL(25) = sSQL(25) & "AND NUM_LOG = " & X_N_Log_Use
                 '------------------------------------------------
@@ -260,7 +260,7 @@ Partial Public Class Frm_Log_Ita_Sit
                 sSQL(26) = "SELECT COUNT(PRI_20) AS X_Pnum FROM LOG_ITA "
                 sSQL(26) = sSQL(26) & "WHERE PRI_20 = 'Y' "
                 sSQL(26) = sSQL(26) & "AND COL_ANN = 'N' "
-                sSQL(26) = sSQL(26) & "AND ANNO_LOG = " & X_Anno & " "
+                sSQL(26) = sSQL(26) & "AND ANNO_LOG = " & X_Anno_Use & " "
                 sSQL(26) = sSQL(26) & "AND CALL_USER = '" & X_Call_Use & "' "
                 sSQL(26) = sSQL(26) & "AND NUM_LOG = " & X_N_Log_Use
                 '-------------------------------------------------

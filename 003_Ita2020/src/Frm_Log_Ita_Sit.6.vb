@@ -60,9 +60,9 @@ Partial Public Class Frm_Log_Ita_Sit
         Else
             X_Log_S(19) = "N"
         End If
-        X_Log_S(20) = X_Qso_S(26) 'Cont
-        X_Log_S(21) = X_Qso_S(27) 'Zona
-        X_Log_S(22) = X_Qso_S(28) 'Desc
+        X_Log_S(20) = If(X_Stroke, X_Qso_S(26), "") 'Cont
+        X_Log_S(21) = If(X_Stroke, X_Qso_S(27), "") 'Zona
+        X_Log_S(22) = If(X_Stroke, X_Qso_S(28), "") 'Desc
         ' This is an exact, case-sensitive comparison on the untrimmed club text.
         If txt_Club.Text = "AT" Then
             X_Log_S(23) = "A" 'AT
@@ -150,6 +150,8 @@ Partial Public Class Frm_Log_Ita_Sit
             End If
             cmb_Time.Items.Add(X_Tmp)
         Next
+        cmb_Date.Items.Add(X_Date_I(0))
+        cmb_Date.Items.Add(X_Date_I(1))
         cmb_Date.Text = "Select Date"
         cmb_Ora.Text = "00"
         cmb_Time.Text = "00"
@@ -499,15 +501,15 @@ Partial Public Class Frm_Log_Ita_Sit
         Loop
         X_Con_Ita.Close()
 
-        ' Only CALL_M0 is compared. The checks run in this order: a match there gives error 1, a
-        ' match with X_Mult(1) gives error 2, and X_Mult(2) gives error 3.
+        ' The checks run in this order: a match with CALL_M0 gives error 1, a match with CALL_M1
+        ' gives error 2, and CALL_M2 gives error 3.
         If X_User_Dbg(1) = X_Rice_New Then
             X_Error = True
             X_Err_Num = 1
-        ElseIf X_Rice_New = X_Mult(1) Then
+        ElseIf X_Rice_New = X_User_Dbg(2) Then
             X_Error = True
             X_Err_Num = 2
-        ElseIf X_Rice_New = X_Mult(2) Then
+        ElseIf X_Rice_New = X_User_Dbg(3) Then
             X_Error = True
             X_Err_Num = 3
         Else
@@ -540,8 +542,8 @@ Partial Public Class Frm_Log_Ita_Sit
 
     End Sub
     ''' <summary>
-    ''' A zero count from each query marks the province or the country as new, and each adds
-    ''' X_Punt_C1(3) to X_Point_Qso. An early contact adds X_Punt_C1(4).
+    ''' A zero count from each query marks the province or the country as new: a new province adds
+    ''' X_Punt_C1(3) to X_Point_Qso, a new country X_Punt_C1(5). An early contact adds X_Punt_C1(4).
     ''' </summary>
     Private Sub Controllo_News()
         Dim X_Pr As Integer = 0
@@ -579,7 +581,7 @@ Partial Public Class Frm_Log_Ita_Sit
         X_Con_Ita.Close()
         If X_Co = 0 Then
             tst_New_Cou_P.BackColor = Color.Red
-            X_Point_Qso = X_Point_Qso + X_Punt_C1(3)
+            X_Point_Qso = X_Point_Qso + X_Punt_C1(5)
         Else
             tst_New_Cou_P.BackColor = Color.DarkGray
         End If

@@ -77,7 +77,7 @@ Partial Public Class Frm_Log_Ita_Sit
     End Sub
 
     Private Sub cmb_Mode_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmb_Mode.SelectedIndexChanged
-
+        lbl_Mode.Text = cmb_Mode.Text
     End Sub
 
     Private Sub ControlloVolumeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ControlloVolumeToolStripMenuItem.Click

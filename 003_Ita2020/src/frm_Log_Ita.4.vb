@@ -354,6 +354,7 @@ Partial Public Class frm_Log_Ita
         X_Key_log = "F12"
         Legge_Elenco_Log()
         If X_Error = True Then Exit Sub
+        frm_Gest_Log.btn_Sel_Click(sender, e)
         lbl_K_Log.Text = "F12"
         If X_Log_Cart_Use = True Then
             btn_Cambia_Data.Visible = True
@@ -385,6 +386,7 @@ Partial Public Class frm_Log_Ita
     Private Sub tsm_Option_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsm_Option.Click
 
         Me.Visible = False
+        frm_Option.ShowDialog()
         Me.Visible = True
         Me.Refresh()
 

@@ -133,7 +133,7 @@ Partial Public Class frm_Log_Ita
                 sSQL(4) = "UPDATE ELENCO_LOG SET PROG_LOG = " & CInt(lbl_Prog_I.Text) & ","
                 ' lbl_Prog_I and tst_Score must both hold integer text here.
                 sSQL(4) = sSQL(4) & "SCORE =" & CInt(tst_Score.Text) & " "
-                sSQL(4) = sSQL(4) & "WHERE LOG_NUM = " & X_Log_N(4) & " "
+                sSQL(4) = sSQL(4) & "WHERE LOG_NUM = " & X_N_Log_Use & " "
                 sSQL(4) = sSQL(4) & "AND CALL_LOG = '" & Replace(X_Call_Use, "'", "''") & "' "
                 sSQL(4) = sSQL(4) & "AND YEAR_LOG = " & X_Anno_Use & " "
             Case 5
@@ -184,7 +184,7 @@ Partial Public Class frm_Log_Ita
             Case 14
                 ' Conta i pri 20 collegati
                 sSQL(14) = "SELECT COUNT(*) AS X_Pventi FROM LOG_ITA WHERE PRI_20 = 'Y' "
-                sSQL(14) = sSQL(14) & "AND CALL_USER = '" & Replace(X_Call_Log, "'", "''") & "' "
+                sSQL(14) = sSQL(14) & "AND CALL_USER = '" & Replace(X_Call_Use, "'", "''") & "' "
                 sSQL(14) = sSQL(14) & "AND ANNO_LOG =" & X_Anno_Use & " "
                 sSQL(14) = sSQL(14) & "AND NUM_LOG = " & X_N_Log_Use & " "
             Case 15
@@ -359,9 +359,9 @@ Partial Public Class frm_Log_Ita
         Else
             X_Log_S(19) = "N"
         End If
-        X_Log_S(20) = X_Qso_S(26)
-        X_Log_S(21) = X_Qso_S(27)
-        X_Log_S(22) = X_Qso_S(28)
+        X_Log_S(20) = If(X_Stroke, X_Qso_S(26), "")
+        X_Log_S(21) = If(X_Stroke, X_Qso_S(27), "")
+        X_Log_S(22) = If(X_Stroke, X_Qso_S(28), "")
         ' The text is compared untrimmed and case-sensitive, so only exactly "AT" gives "A".
         If txt_Club.Text = "AT" Then
             X_Log_S(23) = "A"
@@ -447,6 +447,8 @@ Partial Public Class frm_Log_Ita
         Dim Dr_Elenco_Log As SqlCeDataReader
         Dr_Elenco_Log = X_Cmd.ExecuteReader
         Do While Dr_Elenco_Log.Read()
+            frm_Gest_Log.lbl_N_Log.Text = Dr_Elenco_Log.Item("NAME_LOG").ToString
+            frm_Gest_Log.lbl_Id_Log.Text = Dr_Elenco_Log.Item("ID_LOG").ToString
             X_Error = False
         Loop
         X_Con_Ita.Close()

@@ -48,6 +48,8 @@ Partial Public Class frm_Log_Ita
             cmb_Time.Items.Add(X_Txt)
         Next
 
+        cmb_Date.Items.Add(X_Date_I(0))
+        cmb_Date.Items.Add(X_Date_I(1))
         cmb_Date.Text = "Select Date"
         cmb_Ora.Text = "00"
         cmb_Time.Text = "00"
@@ -368,8 +370,8 @@ Partial Public Class frm_Log_Ita
 
         While X_Con1.Read
 
-            ' A count of 0 for this country means it is new. It scores X_Punt_C1(3), the same
-            ' index as a new province.
+            ' A count of 0 for this country means it is new. It scores X_Punt_C1(5), the
+            ' new-country weight.
             X_Record_Count = CInt(X_Con1.Item("X_Cou").ToString())
 
         End While
@@ -385,7 +387,7 @@ Partial Public Class frm_Log_Ita
 
             'Conteggio Punteggio Log
 
-            X_Point_Qso = X_Point_Qso + X_Punt_C1(3)
+            X_Point_Qso = X_Point_Qso + X_Punt_C1(5)
 
         Else
 

@@ -329,6 +329,7 @@ Public Class frm_Mod_Qso
             frm_Log_Ita_Sit.Calcolo_Score()
 
             Call btn_Uscit_Click(sender, e)
+            Exit Sub
         End If
         If X_Modif = True Then
 
@@ -477,7 +478,8 @@ Public Class frm_Mod_Qso
 
     Private Sub cmb_Mode_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmb_Mode.SelectedIndexChanged
         If X_Init = False Then
-            If lbl_Mod.Text = X_Old_Mod(4) Then
+            lbl_Mode.Text = cmb_Mode.Text
+            If lbl_Mode.Text = X_Old_Mod(4) Then
 
                 Exit Sub
 
@@ -703,7 +705,7 @@ Public Class frm_Mod_Qso
 
                 If lbl_Data.Text <> "N" Then
                     If lbl_Data.Text <> X_Old_Mod(12) + " " + X_Old_Mod(13) Then
-                        If X_Mod_Code = "" Then
+                        If X_Mod_Code = "N" Then
                             X_Mod_Code = "MDT"
                             X_Num_Mod = X_Num_Mod + 1
                             X_Mod_Desc = "Cambio Data Time Qso"
@@ -892,6 +894,8 @@ Public Class frm_Mod_Qso
 
         X_Con_Dbg.Close()
 
+        cmb_Date.Items.Add(X_Date_I(0))
+        cmb_Date.Items.Add(X_Date_I(1))
         cmb_Date.Text = "Select Date"
         cmb_Ora.Text = "00"
         cmb_Time.Text = "00"
