@@ -240,7 +240,7 @@ Public Class frm_Anag_User
     ''' other prefix clears them so they are chosen again.
     ''' </summary>
     Private Sub cmb_Country_F_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmb_Country_F.SelectedIndexChanged
-        If CInt(cmb_Country_F.Text) = X_Pref_Use Then
+        If CInt(cmb_Country_F.Text) = X_Old_S(9) Then
             Call Legge_Country()
             ' Carica_Cmb_Rtx clears cmb_Pvrt_U.Text, so the stored province can only be restored
             ' after this call.
@@ -772,7 +772,8 @@ Public Class frm_Anag_User
                 sSQL(11) = sSQL(11) & "WHERE NUM_FORM = " & X_Form_Num
             Case 12
                 sSQL(12) = "SELECT * FROM PROV_ITA "
-                sSQL(12) = sSQL(12) & "WHERE PREFIX = " & X_Pref_Use & " "
+                sSQL(12) = sSQL(12) & "WHERE PREFIX = (SELECT PREFIX FROM DIR_GEN WHERE CALL = @CALL) "
+                X_Par("@CALL") = X_first_Call
                 sSQL(12) = sSQL(12) & "AND PROV_SIG <> 'IE' "
                 sSQL(12) = sSQL(12) & "ORDER BY PROV_SIG"
             Case 13
@@ -794,7 +795,7 @@ Public Class frm_Anag_User
                 ' Open logs are those not cancelled (LOG_ANNUL = 'N') for the current year and
                 ' call.
                 sSQL(16) = sSQL(16) & "AND YEAR_LOG = " & X_Anno_Use
-                X_Par("@CALL_LOG") = X_Call_Use
+                X_Par("@CALL_LOG") = X_first_Call
             Case 17
                 sSQL(17) = "UPDATE LOG_ITA SET "
                 sSQL(17) = sSQL(17) & "NAME_USER = @NAME_USER,"
@@ -820,7 +821,7 @@ Public Class frm_Anag_User
                 X_Par("@PV_RTX_SIG") = X_Update_S(3)
                 X_Par("@REG_RTX_SIG") = X_Update_S(5)
                 X_Par("@COUNTRY_RTX") = X_Update_S(7)
-                X_Par("@CALL_LOG") = X_Call_Use
+                X_Par("@CALL_LOG") = X_first_Call
 
             Case 19
         End Select
@@ -991,7 +992,7 @@ Public Class frm_Anag_User
             X_Old_S(10) = ((X_Reader("STAZ_ONOR")).ToString())
             X_Old_S(11) = ((X_Reader("ITA_ESTERO")).ToString())
             X_Old_S(12) = ((X_Reader("CAP_RES")).ToString())
-            X_Old_S(13) = ((X_Reader("CAP_RTX_WD")).ToString())
+            X_Old_S(13) = ((X_Reader("CAP_RTX_ITA")).ToString())
             X_Old_S(14) = ((X_Reader("E_MAIL_1")).ToString())
             X_Old_S(15) = ((X_Reader("E_MAIL_2")).ToString())
             X_Old_S(16) = ((X_Reader("ITA_ESTERO")).ToString())
@@ -1051,7 +1052,7 @@ Public Class frm_Anag_User
     End Sub
     ''' <summary>
     ''' Stops at the first differing field and leaves X_Modif True. The name is compared through
-    ''' X_Nome, untrimmed. The country is compared with X_Pref_Use rather than X_Old_S(9). Region
+    ''' X_Nome, untrimmed. The country is compared with the stored PREFIX, X_Old_S(9). Region
     ''' labels are not compared; they change only through their provinces.
     ''' </summary>
     Private Sub Controllo_Modifiche()
@@ -1103,7 +1104,7 @@ Public Class frm_Anag_User
             X_Modif = True
             Exit Sub
         End If
-        If CInt(cmb_Country_F.Text) = X_Pref_Use Then
+        If CInt(cmb_Country_F.Text) = X_Old_S(9) Then
             X_Modif = False
         Else
             X_Modif = True

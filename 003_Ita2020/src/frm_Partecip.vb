@@ -457,6 +457,7 @@ Public Class frm_Partecip
                 sSQL(11) = "UPDATE POS_FORM SET "
                 sSQL(11) = sSQL(11) & "POS_X = " & X_Pos_Form_X & ", "
                 sSQL(11) = sSQL(11) & "POS_Y = " & X_Pos_Form_Y & " "
+                sSQL(11) = sSQL(11) & "WHERE NUM_FORM = " & X_Form_Num
 
         End Select
     End Sub

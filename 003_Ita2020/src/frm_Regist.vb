@@ -27,7 +27,6 @@ Public Class frm_Regist
     Dim X_Contr_Ita_Est As Boolean = False 
     Dim X_Onor_Call As String = ""
     Dim X_AT_yn As String 
-    Dim X_Date As String
     Dim X_Form_Num As Integer = 4
     Dim X_Country_Del As Boolean
     Dim X_Code_Abil As Integer
@@ -60,9 +59,9 @@ Public Class frm_Regist
             Case Keys.F7
             Case Keys.F8
             Case Keys.F9
-                ' The handler is called directly, so btn_Regis.Enabled does not gate F9. Only a
-                ' non-empty X_Rice, set by a lookup, does.
-                If Len(X_Rice) = 0 Then
+                ' The handler is called directly, so F9 checks btn_Regis.Enabled itself: a refused
+                ' station leaves it disabled.
+                If Len(X_Rice) = 0 Or Not btn_Regis.Enabled Then
                     txt_Pref_R.Focus()
                     Exit Sub
                 End If
@@ -115,6 +114,9 @@ Public Class frm_Regist
     Private Sub btn_Find_R_Click(sender As Object, e As EventArgs) Handles btn_Find_R.Click
         Dim X_Contr As Control
         Dim myReader As SqlCeDataReader
+        ' The callsign key is the three fields joined with no separator, so "12", "AT" and
+        ' "345" give "12AT345". Assegna_Dati builds X_Dat_D(0) the same way.
+        X_Rice = Trim(txt_Pref_R.Text) & Trim(txt_Club_R.Text) & Trim(txt_Uni_R.Text)
         ' After a miss, the clearing and empty-field checks are skipped, so a repeat lookup after
         ' Anagrafica or Aggiorna keeps the fields on screen.
         If X_No_Dir = False Then
@@ -130,9 +132,6 @@ Public Class frm_Regist
             X_First_Oper = ""
             X_Ita_Est = "N"
             btn_Regis.Enabled = False
-            ' The callsign key is the three fields joined with no separator, so "12", "AT" and
-            ' "345" give "12AT345". Assegna_Dati builds X_Dat_D(0) the same way.
-            X_Rice = Trim(txt_Pref_R.Text) & Trim(txt_Club_R.Text) & Trim(txt_Uni_R.Text)
             If Len(X_Rice) = 0 Then
                 txt_Pref_R.Focus()
                 Exit Sub
@@ -183,8 +182,11 @@ Public Class frm_Regist
         End If
         myReader = X_X_Cmd.ExecuteReader
         ' X_No_Dir is set before reading and cleared by any row, so it stays True only when
-        ' DIR_GEN has no row for X_Rice. With several rows, the last one fills the fields.
+        ' DIR_GEN has no row for X_Rice. With several rows, the last one fills the fields. The two
+        ' flags are not Tag "X": they are emptied here so that a miss shows none of an earlier row.
         X_No_Dir = True
+        lbl_Abil.Text = ""
+        Lbl_Abil_Ita.Text = ""
         While myReader.Read
             X_first_Call = myReader("CALL").ToString
             X_First_Oper = myReader("OPER").ToString
