@@ -9,26 +9,16 @@ Namespace System.Data.SqlServerCe
     Public Class SqlCeConnection
         Implements IDisposable
 
-        Friend ReadOnly Inner As SqliteConnection
-        Private ReadOnly X_File As String
+        Friend ReadOnly Inner As New SqliteConnection
+        Private ReadOnly X_Source As String = ""
 
-        ''' <summary>
-        ''' "Data Source=|DataDirectory|\X.sdf;Password=..." opens the SQLite file X.sdf in the data
-        ''' directory (the AppDomain's "DataDirectory", else the program's folder). Password is ignored.
-        ''' </summary>
         Public Sub New(ByVal connectionString As String)
-            Dim X_Source As String = ""
             For Each X_Part As String In connectionString.Split(";"c)
                 Dim X_Eq As Integer = X_Part.IndexOf("="c)
                 If X_Eq > 0 AndAlso X_Part.Substring(0, X_Eq).Trim.ToUpperInvariant = "DATA SOURCE" Then
                     X_Source = X_Part.Substring(X_Eq + 1).Trim
                 End If
             Next
-            Dim X_Dir As String = TryCast(AppDomain.CurrentDomain.GetData("DataDirectory"), String)
-            If String.IsNullOrEmpty(X_Dir) Then X_Dir = AppDomain.CurrentDomain.BaseDirectory
-            X_Source = X_Source.Replace("|DataDirectory|", X_Dir.TrimEnd("\"c, "/"c) & "\")
-            X_File = X_Source.Replace("\"c, Path.DirectorySeparatorChar)
-            Inner = New SqliteConnection("Data Source=" & X_File & ";Version=3")
         End Sub
 
         Public ReadOnly Property State As ConnectionState
@@ -37,11 +27,20 @@ Namespace System.Data.SqlServerCe
             End Get
         End Property
 
-        ''' <summary>Like SQL Server Compact, refuses a database file that does not exist.</summary>
+        ''' <summary>
+        ''' "Data Source=|DataDirectory|\X.sdf;Password=..." opens the SQLite file X.sdf in the data directory (the
+        ''' AppDomain's "DataDirectory" as it is when the connection opens, else the program's folder). Password is
+        ''' ignored. Like SQL Server Compact, it refuses a database file that does not exist.
+        ''' </summary>
         Public Sub Open()
+            Dim X_Dir As String = TryCast(AppDomain.CurrentDomain.GetData("DataDirectory"), String)
+            If String.IsNullOrEmpty(X_Dir) Then X_Dir = AppDomain.CurrentDomain.BaseDirectory
+            Dim X_File As String = X_Source.Replace("|DataDirectory|", X_Dir.TrimEnd("\"c, "/"c) & "\") _
+                                           .Replace("\"c, Path.DirectorySeparatorChar)
             If Not File.Exists(X_File) Then
                 Throw New InvalidOperationException("The database file cannot be found: " & X_File)
             End If
+            Inner.ConnectionString = "Data Source=" & X_File & ";Version=3"
             Inner.Open()
             Using X_Pragma As New SqliteCommand("PRAGMA busy_timeout = 10000", Inner)
                 X_Pragma.ExecuteNonQuery()

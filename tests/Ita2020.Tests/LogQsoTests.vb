@@ -10,22 +10,13 @@ Public Class LogQsoTests
 
     Public Sub New()
         NewDataDir()
-        ' mod_Log keeps one connection for the whole run: it has to look at this test's data directory.
-        GetType(frm_Main).Assembly.GetType("Ita_2020.mod_Log").GetField("X_Con_Ita", BindingFlags.NonPublic Or BindingFlags.Static).
-            SetValue(Nothing, New System.Data.SqlServerCe.SqlCeConnection("Data Source=|DataDirectory|\Ita_db.sdf"))
         Sql("Ita_db", "INSERT INTO REG_USER (CALL, OPER, COD_CONTEST, CLUB, PREFIX, UNIT) VALUES ('1AT7', 'PAOLO', 3, 'AT', 1, 7)")
         SeedStation(1, "AT", 5, "D'ANGELO")
         SeedLog(1, "AT", 7, "PAOLO", 1)
     End Sub
 
-    ''' <summary>Closes the forms; the ones the log forms use unseen (Frm_Log_Ita_Sit, frm_Gest_Log...) are dropped too.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         CloseAll()
-        For Each X_F As FieldInfo In Forms.GetType.GetFields(BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance)
-            If GetType(Form).IsAssignableFrom(X_F.FieldType) AndAlso X_F.GetValue(Forms) IsNot Nothing Then
-                Forms.GetType.GetProperty(X_F.Name.Substring(2)).SetValue(Forms, Nothing)
-            End If
-        Next
     End Sub
 
 #Region "Helpers"

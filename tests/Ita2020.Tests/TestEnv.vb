@@ -37,9 +37,6 @@ Friend Module TestEnv
             End Using
         Next
         AppDomain.CurrentDomain.SetData("DataDirectory", X_Dir)
-        ' mod_Log (the .exp/.log writer) keeps the connection it made on first use: it gets one to this directory.
-        GetType(frm_Main).Assembly.GetType("Ita_2020.mod_Log").GetField("X_Con_Ita", BindingFlags.NonPublic Or BindingFlags.Static) _
-            .SetValue(Nothing, New System.Data.SqlServerCe.SqlCeConnection("Data Source=|DataDirectory|\Ita_db.sdf"))
         For Each X_Sub As String In {"Backup", "Export", "Log", "Download", "Download_Old"}
             Directory.CreateDirectory(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Ita2020", X_Sub))
         Next
@@ -109,10 +106,18 @@ Friend Module TestEnv
         Loop
     End Sub
 
-    ''' <summary>Closes every open form, so that the next test starts with fresh default instances.</summary>
+    ''' <summary>
+    ''' Closes every open form and drops every default instance, also the ones created unseen, so that the next test
+    ''' starts with fresh forms.
+    ''' </summary>
     Friend Sub CloseAll()
         For Each X_Frm As Form In Application.OpenForms.Cast(Of Form).ToList
             X_Frm.Dispose()
+        Next
+        For Each X_F As FieldInfo In Forms.GetType.GetFields(BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance)
+            If GetType(Form).IsAssignableFrom(X_F.FieldType) AndAlso X_F.GetValue(Forms) IsNot Nothing Then
+                Forms.GetType.GetProperty(X_F.Name.Substring(2)).SetValue(Forms, Nothing)
+            End If
         Next
         Pump(50)
     End Sub
