@@ -48,13 +48,6 @@ Public Class AnagModInsTests
         X_F.txt_Ema_2_I.Text = X_Ema2
     End Sub
 
-    Private Shared Sub Aspetta(ByVal X_Cond As Func(Of Boolean))
-        Dim X_End As Date = Date.Now.AddSeconds(5)
-        Do Until X_Cond() OrElse Date.Now > X_End
-            Pump(50)
-        Loop
-    End Sub
-
     ''' <summary>Clicks the opener; when frm_Anag_Mod_Ins shows (modal), X_Job runs in it, then its Exit closes it.</summary>
     Private Sub Apri(ByVal X_Opener As Control, ByVal X_Job As Action(Of frm_Anag_Mod_Ins))
         Using X_Dlg As New Dialogs
@@ -88,7 +81,7 @@ Public Class AnagModInsTests
         Dim X_Crea As frm_Crea_Log = Crea_Log(X_Unit)
         Assert.True(X_Crea.btn_Modif.Enabled)
         Apri(X_Crea.btn_Modif, Sub(X_F)
-                                   Aspetta(Function() X_F.lbl_Id.Text <> "")
+                                   Attendi(Function() X_F.lbl_Id.Text <> "", 5)
                                    X_Job(X_F)
                                End Sub)
     End Sub
@@ -143,7 +136,7 @@ Public Class AnagModInsTests
                           Click(X_F.btn_Delet)
                           Click(X_F.btn_Salv_02)
                           X_Avviso = X_F.lbl_Avvi_I.Text
-                          Aspetta(Function() X_F.lbl_Call_M2.Text = "")
+                          Attendi(Function() X_F.lbl_Call_M2.Text = "", 5)
                           X_Dopo = X_F.txt_Oper_I.Text & X_F.lbl_Call_M2.Text
                       End Sub)
         Assert.Equal("", Riga("1AT5", "CALL"))

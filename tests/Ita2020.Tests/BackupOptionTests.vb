@@ -42,19 +42,6 @@ Public Class BackupOptionTests
                End Sub
     End Function
 
-    ''' <summary>Lets a form close as its own exit does (its X_Esci flag set).</summary>
-    Private Shared Sub Chiudi(ByVal X_Frm As Form)
-        X_Frm.GetType.GetField("X_Esci", BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.IgnoreCase).SetValue(X_Frm, True)
-        X_Frm.Close()
-    End Sub
-
-    ''' <summary>The program's start, with a registered user; the splash is closed at once.</summary>
-    Private Shared Function Avvia(ByVal X_Dlg As Dialogs) As frm_Main
-        If Not X_Dlg.OnDialog.ContainsKey("frm_Init") Then X_Dlg.OnDialog("frm_Init") = AddressOf Chiudi
-        Forms.frm_Main.Show()
-        Return Forms.frm_Main
-    End Function
-
     ''' <summary>The program's folder holds its databases and AT_Restore.EXE (with the DotNetZip it uses), as the build leaves them.</summary>
     Private Sub Prepara_Cartella()
         Dim X_Data As String = CStr(AppDomain.CurrentDomain.GetData("DataDirectory"))

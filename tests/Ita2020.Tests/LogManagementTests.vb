@@ -67,18 +67,6 @@ Public Class LogManagementTests
             End Sub))
     End Function
 
-    ''' <summary>Starts the program (registered, splash closed) without its start timers, which would open the log form.</summary>
-    Private Shared Function Avvia(ByVal X_Dlg As Dialogs) As frm_Main
-        Dim X_Main As frm_Main = Forms.frm_Main
-        If Not X_Main.Visible Then
-            X_Dlg.OnDialog("frm_Init") = Sub(f) f.Close()
-            X_Main.Show()
-            X_Main.tim_Open.Enabled = False
-            X_Main.tim_Agg_Start.Enabled = False
-        End If
-        Return X_Main
-    End Function
-
     ''' <summary>Opens a form from frm_Main's menu, as the user does, acts on it while it is shown, and checks that no
     ''' event handler failed meanwhile.</summary>
     Private Sub Dal_Menu(Of T As Form)(ByVal X_Dlg As Dialogs, ByVal X_Voce As Func(Of frm_Main, ToolStripItem), ByVal X_Azione As Action(Of T))

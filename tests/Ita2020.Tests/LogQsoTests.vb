@@ -31,9 +31,7 @@ Public Class LogQsoTests
                        X_Act(f)
                    Catch ex As Exception
                        If X_Err Is Nothing Then X_Err = ex
-                       Dim X_Esci As FieldInfo = f.GetType.GetField("X_Esci", BindingFlags.NonPublic Or BindingFlags.Instance)
-                       If X_Esci IsNot Nothing Then X_Esci.SetValue(f, True)
-                       f.Close()
+                       Chiudi(f)
                    End Try
                End Sub
     End Function
@@ -41,19 +39,6 @@ Public Class LogQsoTests
     Private Sub Fine()
         If X_Err IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(X_Err).Throw()
     End Sub
-
-    ''' <summary>
-    ''' Starts the program as the registered user with the log in use: the splash closes itself at once instead of after
-    ''' four seconds, and the start timers (update check, log form) stay off.
-    ''' </summary>
-    Private Shared Function Avvia(ByVal X_Dlg As Dialogs) As frm_Main
-        X_Dlg.OnDialog("frm_Init") = Sub(f) DirectCast(f, frm_Init).tim_Exit.Interval = 1
-        Dim X_Main As frm_Main = Forms.frm_Main
-        X_Main.Show()
-        X_Main.tim_Open.Enabled = False
-        X_Main.tim_Agg_Start.Enabled = False
-        Return X_Main
-    End Function
 
     ''' <summary>
     ''' Opens the log form from frm_Main's menu (Frm_Log_Ita_Sit after Situazione Si) and runs X_Azione on it; the dialogs it

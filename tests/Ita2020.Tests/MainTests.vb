@@ -10,17 +10,11 @@ Public Class MainTests
         CloseAll()
     End Sub
 
-    ''' <summary>Closes frm_Regist as a completed registration does, so that the start goes on.</summary>
-    Private Shared Sub Registra(ByVal X_Frm As Form)
-        X_Frm.GetType.GetField("X_Esci", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(X_Frm, True)
-        X_Frm.Close()
-    End Sub
-
     <Fact>
     Public Sub First_Start_Asks_For_Registration_Before_The_Splash()
         Using X_Dlg As New Dialogs
-            X_Dlg.OnDialog("frm_Regist") = AddressOf Registra
-            X_Dlg.OnDialog("frm_Init") = Sub(f) f.Close()
+            X_Dlg.OnDialog("frm_Regist") = AddressOf Chiudi
+            X_Dlg.OnDialog("frm_Init") = AddressOf Chiudi
             Forms.frm_Main.Show()
             Assert.True(X_First)
             Assert.Equal({"frm_Regist", "frm_Init"}, X_Dlg.Seen.Take(2))
@@ -34,7 +28,7 @@ Public Class MainTests
             "NAME_LOG, LOG_USE, LOG_ANNUL, SCORE, PREF_LOG, CALL_M1, CALL_M2) VALUES (3, '1AT5', 'MARIO', 2020, 2, 7, 'N', 'N', " &
             "'1AT5_3.2020', 'Y', 'N', 42, 1, '1AT6', '')")
         Using X_Dlg As New Dialogs
-            X_Dlg.OnDialog("frm_Init") = Sub(f) f.Close()
+            X_Dlg.OnDialog("frm_Init") = AddressOf Chiudi
             X_Dlg.OnDialog("frm_Auto_Agg") = Sub(f) f.Close()
             X_Dlg.OnDialog("frm_Log_Ita") = Sub(f) f.Hide()
             Dim X_Main As frm_Main = Forms.frm_Main
@@ -46,10 +40,7 @@ Public Class MainTests
             Assert.Equal(7, CInt(X_Log_Prog))
             Assert.Equal(42, CInt(X_Score))
             Assert.Equal("1AT6", X_Mult(1))
-            Dim X_End As Date = Date.Now.AddSeconds(30)
-            Do Until X_Dlg.Seen.Contains("frm_Log_Ita") OrElse Date.Now > X_End
-                Pump(100)
-            Loop
+            Attendi(Function() X_Dlg.Seen.Contains("frm_Log_Ita"))
             Assert.Contains("frm_Log_Ita", X_Dlg.Seen)
         End Using
     End Sub
@@ -66,8 +57,8 @@ Public Class MainTests
         Sql("Ita_db", "UPDATE DATE_CONTEST SET DAY_NUM_INI = @p0, DAY_NUM_OUT = @p1, TIM_COD_INI = @p2, TIM_COD_OUT = @p3",
             X_Now.DayOfYear + X_Day_From, X_Now.DayOfYear + X_Day_To, X_Now.AddMinutes(X_From).ToString("HHmm"), X_Now.AddMinutes(X_To).ToString("HHmm"))
         Using X_Dlg As New Dialogs
-            X_Dlg.OnDialog("frm_Regist") = AddressOf Registra
-            X_Dlg.OnDialog("frm_Init") = Sub(f) f.Close()
+            X_Dlg.OnDialog("frm_Regist") = AddressOf Chiudi
+            X_Dlg.OnDialog("frm_Init") = AddressOf Chiudi
             Dim X_Main As frm_Main = Forms.frm_Main
             X_Main.Show()
             X_Ft = ""
@@ -95,13 +86,7 @@ Public Class MainTests
             {X_Main.tsm_Agg_Man, "frm_Agg_Man"}, {X_Main.tsm_Indir_Util, "frm_Indir_Util"}, {X_Main.tsm_Inf, "frm_Info"}}
         Dim X_Errori As New List(Of String)
         Using X_Dlg As New Dialogs
-            X_Dlg.OnDialog("frm_Init") = Sub(f) f.Close()
-            X_Dlg.OnDialog("frm_Auto_Agg") = AddressOf Chiudi
-            X_Dlg.OnDialog("frm_Log_Ita") = AddressOf Chiudi
-            X_Main.Show()
-            Pump(500)
-            X_Main.tim_Open.Enabled = False
-            X_Main.tim_Agg_Start.Enabled = False
+            Avvia(X_Dlg)
             For Each X_Voce As KeyValuePair(Of ToolStripMenuItem, String) In X_Voci
                 X_Dlg.OnDialog(X_Voce.Value) = AddressOf Chiudi
                 Try
@@ -117,13 +102,5 @@ Public Class MainTests
             Next
         End Using
         Assert.Empty(X_Errori)
-    End Sub
-
-    ''' <summary>Closes a form as its own exit does: forms that refuse to close unless X_Esci get it set.</summary>
-    Private Shared Sub Chiudi(ByVal X_Frm As Form)
-        Dim X_Esci As FieldInfo = X_Frm.GetType.GetField("X_Esci", BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.IgnoreCase)
-        If X_Esci IsNot Nothing Then X_Esci.SetValue(X_Frm, True)
-        X_Frm.Close()
-        If Application.OpenForms.Cast(Of Form).Contains(X_Frm) Then X_Frm.Dispose()
     End Sub
 End Class

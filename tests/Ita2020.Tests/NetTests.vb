@@ -95,23 +95,6 @@ Public Class NetTests
             "(2, 7, '1AT7', 'PAOLO', 'N', 2020, '1AT5', 'MARIO', 1, 'CW', '80')")
     End Sub
 
-    ''' <summary>frm_Main's start; the log form and (unless X_Agg) the update check that its timers open are left out.</summary>
-    Private Shared Function Avvia(ByVal X_Dlg As Dialogs, Optional ByVal X_Agg As Boolean = False) As frm_Main
-        X_Dlg.OnDialog("frm_Init") = Sub(f) f.Close()
-        Dim X_Main As frm_Main = Forms.frm_Main
-        X_Main.Show()
-        X_Main.tim_Open.Enabled = False
-        X_Main.tim_Agg_Start.Enabled = X_Agg AndAlso X_Main.tim_Agg_Start.Enabled
-        Return X_Main
-    End Function
-
-    Private Shared Sub Attendi(ByVal X_Cond As Func(Of Boolean), Optional ByVal X_Sec As Integer = 30)
-        Dim X_End As Date = Date.Now.AddSeconds(X_Sec)
-        Do Until X_Cond() OrElse Date.Now > X_End
-            Pump(100)
-        Loop
-    End Sub
-
     Private Shared Function Luce(ByVal X_Img As Drawing.Image) As Integer
         Return DirectCast(X_Img, Drawing.Bitmap).GetPixel(8, 8).ToArgb
     End Function

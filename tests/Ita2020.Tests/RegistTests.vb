@@ -17,15 +17,9 @@ Public Class RegistTests
         Click(X_F.btn_Find_R)
     End Sub
 
-    ''' <summary>Leaves frm_Regist without its Exit (which ends the program): it refuses any other close.</summary>
-    Private Shared Sub Lascia(ByVal X_F As Form)
-        X_F.GetType.GetField("X_Esci", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(X_F, True)
-        X_F.Close()
-    End Sub
-
     ''' <summary>Shows frm_Regist as frm_Main's start does, runs the action on it and leaves it.</summary>
     Private Shared Sub Con_Regist(ByVal X_Act As Action(Of frm_Regist))
-        Nel_Dialogo("frm_Regist", Sub(f) X_Act(CType(f, frm_Regist)), Sub(f) If Not f.IsDisposed Then Lascia(f),
+        Nel_Dialogo("frm_Regist", Sub(f) X_Act(CType(f, frm_Regist)), Sub(f) If Not f.IsDisposed Then Chiudi(f),
                     Sub() Forms.frm_Regist.ShowDialog())
     End Sub
 
@@ -90,9 +84,9 @@ Public Class RegistTests
             X_Dlg.OnDialog("frm_Regist") = Sub(f)
                                                Dim X_F As frm_Regist = CType(f, frm_Regist)
                                                Cerca(X_F, "1", "AT", "5")
-                                               If X_F.btn_Regis.Enabled Then Click(X_F.btn_Regis) Else Lascia(f)
+                                               If X_F.btn_Regis.Enabled Then Click(X_F.btn_Regis) Else Chiudi(f)
                                            End Sub
-            X_Dlg.OnDialog("frm_Init") = Sub(f) f.Close()
+            X_Dlg.OnDialog("frm_Init") = AddressOf Chiudi
             Forms.frm_Main.Show()
         End Using
         Dim X_Row As DataRow = Sql("Ita_db", "SELECT * FROM REG_USER").Rows.Cast(Of DataRow).Single
@@ -148,7 +142,7 @@ Public Class RegistTests
                                                Cerca(X_F, "1", "AT", "5")
                                                X_F.BeginInvoke(New Action(Sub()
                                                                               Click(X_F.Controls(X_Button))
-                                                                              If X_F.btn_Regis.Enabled Then Click(X_F.btn_Regis) Else Lascia(X_F)
+                                                                              If X_F.btn_Regis.Enabled Then Click(X_F.btn_Regis) Else Chiudi(X_F)
                                                                           End Sub))
                                            End Sub
             Forms.frm_Regist.ShowDialog()

@@ -97,6 +97,40 @@ Friend Module TestEnv
         X_Ctl.GetType.GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(X_Ctl, {New KeyEventArgs(X_Key)})
     End Sub
 
+    ''' <summary>
+    ''' The program's start as a registered user runs it, the splash closed at once; the start timers are stopped (the
+    ''' log form's, and the update check's unless X_Agg).
+    ''' </summary>
+    Friend Function Avvia(ByVal X_Dlg As Dialogs, Optional ByVal X_Agg As Boolean = False) As frm_Main
+        Dim X_Main As frm_Main = Forms.frm_Main
+        If Not X_Main.Visible Then
+            If Not X_Dlg.OnDialog.ContainsKey("frm_Init") Then X_Dlg.OnDialog("frm_Init") = AddressOf Chiudi
+            X_Main.Show()
+            X_Main.tim_Open.Enabled = False
+            X_Main.tim_Agg_Start.Enabled = X_Agg AndAlso X_Main.tim_Agg_Start.Enabled
+        End If
+        Return X_Main
+    End Function
+
+    ''' <summary>
+    ''' Closes a form as its own exit does: the forms that refuse to close until X_Esci is set get it set; one that
+    ''' still stays open is disposed.
+    ''' </summary>
+    Friend Sub Chiudi(ByVal X_Frm As Form)
+        Dim X_Esci As FieldInfo = X_Frm.GetType.GetField("X_Esci", BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.IgnoreCase)
+        If X_Esci IsNot Nothing Then X_Esci.SetValue(X_Frm, True)
+        X_Frm.Close()
+        If Application.OpenForms.Cast(Of Form).Contains(X_Frm) Then X_Frm.Dispose()
+    End Sub
+
+    ''' <summary>Lets the program run until X_Cond holds, for X_Sec seconds at most.</summary>
+    Friend Sub Attendi(ByVal X_Cond As Func(Of Boolean), Optional ByVal X_Sec As Integer = 30)
+        Dim X_End As Date = Date.Now.AddSeconds(X_Sec)
+        Do Until X_Cond() OrElse Date.Now > X_End
+            Pump(50)
+        Loop
+    End Sub
+
     ''' <summary>Lets the forms' timers and events run for a while.</summary>
     Friend Sub Pump(ByVal X_Ms As Integer)
         Dim X_End As Date = Date.Now.AddMilliseconds(X_Ms)

@@ -41,11 +41,7 @@ Public Class TransferTests
     ''' </summary>
     Private Sub Dal_Menu(ByVal X_Dlg As Dialogs, ByVal X_Voce As Func(Of frm_Main, ToolStripMenuItem), ByVal X_Nome As String,
                          ByVal X_Azione As Action(Of Form))
-        X_Dlg.OnDialog("frm_Init") = Sub(f) f.Close()
-        Dim X_Main As frm_Main = Forms.frm_Main
-        X_Main.Show()
-        X_Main.tim_Open.Enabled = False
-        X_Main.tim_Agg_Start.Enabled = False
+        Dim X_Main As frm_Main = Avvia(X_Dlg)
         X_Errore = Nothing
         ' Posted, not run in the helper's timer tick: Mono's timer does not tick again inside its own tick, and the
         ' dialogs that X_Azione opens need it.
