@@ -365,6 +365,8 @@ Partial Public Class frm_Log_Ita
         'imposto punto inserimento
         Assegna_Stringhe()
         Show_Data()
+        Frm_Log_Ita_Sit.Carica_Punti()
+        Frm_Log_Ita_Sit.Calcolo_Score()
         Conta_P20()
         Colora_Dgv_Log()
         Me.Refresh()

@@ -408,9 +408,7 @@ Public Class frm_Partecip
             Case 8  ' Find singolo Partecipante Nat.
                 sSQL(8) = "SELECT CALL,OPER,M_F,PROV_RTX_SIG_IT,REG_RTX_SIG_IT,COUNTRY_RTX_IT,"
                 sSQL(8) = sSQL(8) & "ABIL_ITA,ABIL_SOSPESA,PRIMI_20_ITA,PREFIX,UNIT,PROV_RES_SIG,REG_RES_SIG FROM DIR_GEN "
-                ' The search queries filter on ABIL_NAZ, while the list queries filter on
-                ' ABIL_ITA.
-                sSQL(8) = sSQL(8) & "WHERE ABIL_NAZ = 'Y' "
+                sSQL(8) = sSQL(8) & "WHERE ABIL_ITA = 'Y' "
                 sSQL(8) = sSQL(8) & "AND ABIL_SOSPESA = 'N' "
                 sSQL(8) = sSQL(8) & "AND UNIT > 0 "
 
@@ -440,7 +438,7 @@ Public Class frm_Partecip
             Case 9  ' Find singolo Partecipante Nat per Unit
                 sSQL(9) = "SELECT CALL,OPER,M_F,PROV_RTX_SIG_IT,REG_RTX_SIG_IT,COUNTRY_RTX_IT,"
                 sSQL(9) = sSQL(9) & "ABIL_ITA,ABIL_SOSPESA,PRIMI_20_ITA,PREFIX,UNIT,PROV_RES_SIG,REG_RES_SIG FROM DIR_GEN "
-                sSQL(9) = sSQL(9) & "WHERE ABIL_NAZ = 'Y' "
+                sSQL(9) = sSQL(9) & "WHERE ABIL_ITA = 'Y' "
                 sSQL(9) = sSQL(9) & "AND ABIL_SOSPESA = 'N' "
                 sSQL(9) = sSQL(9) & "AND UNIT > 0 "
                 ' Example: X_Ma_Mu ">" and text "15" give "AND UNIT > 15". The keypress filter

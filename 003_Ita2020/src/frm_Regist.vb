@@ -336,9 +336,9 @@ Public Class frm_Regist
         frm_Anag_Mod_Ins.txt_Pref_I.Text = txt_Pref_R.Text
         frm_Anag_Mod_Ins.txt_Uni_I.Text = txt_Uni_R.Text
         frm_Anag_Mod_Ins.txt_Club_I.Text = txt_Club_R.Text
-        frm_Anag_Mod_Ins.btn_Delet.Enabled = False
         X_Return_Old = True
         frm_Anag_Mod_Ins.btn_Find_M_Click(sender, e)
+        frm_Anag_Mod_Ins.btn_Delet.Enabled = False
         frm_Anag_Mod_Ins.ShowDialog()
         btn_Find_R_Click(sender, e)
         Me.Visible = True

@@ -373,7 +373,10 @@ Public Class LogQsoTests
         End Using
     End Sub
 
-    ''' <summary>Job 8: with Multi Log on and three logs linked to the keys as frm_Gest_Abbin links them, F12, F10 and F11 make each the log in use.</summary>
+    ''' <summary>
+    ''' Job 8: with Multi Log on and three logs linked to the keys as frm_Gest_Abbin links them, F10, F12 and F11 make each the
+    ''' log in use and show its score (only log 1 has a QSO).
+    ''' </summary>
     <Theory>
     <InlineData(False)>
     <InlineData(True)>
@@ -381,17 +384,21 @@ Public Class LogQsoTests
         Sql("Ita_db", "UPDATE OPTION_PROG SET MULTI_LOG = 'Y'")
         SeedLog(1, "AT", 7, "PAOLO", 2)
         SeedLog(1, "AT", 7, "PAOLO", 3)
+        Qso(1, "1AT5", 1, "RM", "LAZ")
         Sql("Ita_db", "UPDATE ELENCO_LOG SET ABBIN_LOG = 'Y', KEY_LOG = 'F' || (9 + LOG_NUM), PROG_LOG = 10 + LOG_NUM, LOG_USE = 'N'")
         Sql("Ita_db", "UPDATE ELENCO_LOG SET LOG_USE = 'Y' WHERE LOG_NUM = 2")
+        Dim X_Scores As New List(Of String)
         Nel_Log(X_Sit, Sub(f, d)
-                           For Each X_Case As (Key As Keys, Num As Integer) In {(Keys.F12, 3), (Keys.F10, 1), (Keys.F11, 2)}
+                           For Each X_Case As (Key As Keys, Num As Integer) In {(Keys.F10, 1), (Keys.F12, 3), (Keys.F11, 2)}
                                Press(f, X_Case.Key)
                                Assert.Equal(X_Case.Num, CInt(Sql("Ita_db", "SELECT LOG_NUM FROM ELENCO_LOG WHERE LOG_USE = 'Y'").Rows(0)(0)))
                                Assert.Equal(X_Case.Num, CInt(X_N_Log_Use))
                                Assert.Equal(X_Case.Key.ToString, CStr(Ctl(f, "lbl_K_Log").Text))
                                Assert.Equal(CStr(10 + X_Case.Num), CStr(Ctl(f, "lbl_Prog_I").Text))
+                               X_Scores.Add(CStr(Ctl(f, "tst_Score").Text))
                            Next
                        End Sub)
+        Assert.Equal({"11", "0", "0"}, X_Scores)
     End Sub
 
     ''' <summary>

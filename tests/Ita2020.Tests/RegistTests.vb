@@ -119,18 +119,20 @@ Public Class RegistTests
     End Sub
 
     ''' <summary>
-    ''' Anagrafica (a call not in the directory) and Modifica anagrafica open frm_Anag_Mod_Ins; what is saved there is
-    ''' looked up again and registered. The button is clicked from the message queue, as a user's click comes: a
-    ''' dialog opened inside the Dialogs timer's tick takes the test host down on Mono.
+    ''' Anagrafica (a call not in the directory) and Modifica anagrafica open frm_Anag_Mod_Ins, with Delete off there; what
+    ''' is saved there is looked up again and registered. The button is clicked from the message queue, as a user's click
+    ''' comes: a dialog opened inside the Dialogs timer's tick takes the test host down on Mono.
     ''' </summary>
     <Theory>
     <InlineData(False, "btn_Anag")>
     <InlineData(True, "btn_Mod_Anag")>
     Public Sub A_Station_Written_Through_Anagrafica_Is_Registered(ByVal X_Seed As Boolean, ByVal X_Button As String)
         If X_Seed Then SeedStation(1, "AT", 5, "MARIO")
+        Dim X_Delete As Boolean = True
         Using X_Dlg As New Dialogs
             X_Dlg.OnDialog("frm_Anag_Mod_Ins") = Sub(f)
                                                      Dim X_A As frm_Anag_Mod_Ins = CType(f, frm_Anag_Mod_Ins)
+                                                     X_Delete = X_A.btn_Delet.Enabled
                                                      X_A.txt_Oper_I.Text = "LUIGI"
                                                      X_A.cmb_Pvre.SelectedItem = "RM"
                                                      X_A.cmb_Country_I.SelectedItem = "1"
@@ -148,6 +150,7 @@ Public Class RegistTests
             Forms.frm_Regist.ShowDialog()
         End Using
         Assert.Equal("1AT5 LUIGI", Campo("Ita_db", "SELECT CALL || ' ' || OPER FROM REG_USER"))
+        Assert.False(X_Delete)
     End Sub
 
     ''' <summary>
@@ -233,7 +236,8 @@ Public Class RegistTests
 
     ''' <summary>
     ''' The list with its count, then each filter family in turn: P20, Non AT, province, region, prefix; operator exact,
-    ''' starting, ending, containing; unit =, &gt;, &lt;; last a row's details.
+    ''' starting, ending, containing; unit =, &gt;, &lt;; last a row's details. ANTONIO is enabled for this contest only
+    ''' (ABIL_NAZ 'N'): the searches find him as the lists do.
     ''' </summary>
     <Fact>
     Public Sub Partecip_Lists_And_Filters_The_Eligible_Stations()
@@ -245,6 +249,7 @@ Public Class RegistTests
         SeedStation(15, "AT", 3, "MARINO", "TI", "TIC")
         Sql("Db_Gen.db", "UPDATE DIR_GEN SET PRIMI_20_ITA = 'Y' WHERE CALL = '1AT12'")
         Sql("Db_Gen.db", "UPDATE DIR_GEN SET AT_NOAT = 'N' WHERE CALL = '1IK8'")
+        Sql("Db_Gen.db", "UPDATE DIR_GEN SET ABIL_NAZ = 'N' WHERE CALL = '165AT30'")
         Sql("Db_Gen.db", "UPDATE DIR_GEN SET ABIL_ITA = 'N', ABIL_NAZ = 'N' WHERE CALL = '15AT3'")
         Dim X_Seen As New List(Of String)
         Dal_Menu(Forms.frm_Main.tsm_Partecip, "frm_Partecip",
