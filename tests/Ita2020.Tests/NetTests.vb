@@ -6,7 +6,9 @@
 Public Class NetTests
     Implements IDisposable
 
-    Private Const NOME_LOG As String = "1AT5_Ita_2_ 2020.log"
+    ''' <summary>The year of the log in use: it is made today, as frm_Crea_Log makes one.</summary>
+    Private Shared ReadOnly X_Anno_Log As Integer = Date.Now.Year
+    Private Shared ReadOnly NOME_LOG As String = "1AT5_Ita_2_ " & X_Anno_Log & ".log"
     Private ReadOnly X_Dir As String = NewDataDir()
     Private ReadOnly X_Http As Integer = Porta_Libera()
     Private ReadOnly X_Ftp As Integer = Porta_Libera()
@@ -62,12 +64,12 @@ Public Class NetTests
         Loop
     End Sub
 
-    ''' <summary>The FTP server of DATA_FTP (user and password ita2020), serving X_Dir/ftp with 2020/Logs made.</summary>
+    ''' <summary>The FTP server of DATA_FTP (user and password ita2020), serving X_Dir/ftp with the log year's Logs made, as the README's setup does.</summary>
     Private Function Avvia_Ftp() As String
         Dim X_Root As String = Path.Combine(X_Dir, "ftp")
-        Directory.CreateDirectory(Path.Combine(X_Root, "2020", "Logs"))
+        Directory.CreateDirectory(Path.Combine(X_Root, CStr(X_Anno_Log), "Logs"))
         Avvia_Server(X_Ftp, String.Format("-m pyftpdlib -i 127.0.0.1 -p {0} -u ita2020 -P ita2020 -w -d ""{1}""", X_Ftp, X_Root))
-        Return Path.Combine(X_Root, "2020", "Logs", NOME_LOG)
+        Return Path.Combine(X_Root, CStr(X_Anno_Log), "Logs", NOME_LOG)
     End Function
 
     ''' <summary>Writes the update files (name relative to the web root, then its lines) and serves X_Dir/web.</summary>
@@ -89,10 +91,10 @@ Public Class NetTests
     ''' <summary>The log in use as frm_Crea_Log names it, with two QSOs.</summary>
     Private Shared Sub Seed_Log_Con_Qso()
         SeedLog(1, "AT", 5, "MARIO", 1)
-        Sql("Ita_db", "UPDATE ELENCO_LOG SET NAME_LOG = @p0, EMAIL = 'mario@example.org'", NOME_LOG)
+        Sql("Ita_db", "UPDATE ELENCO_LOG SET NAME_LOG = @p0, EMAIL = 'mario@example.org', YEAR_LOG = @p1", NOME_LOG, X_Anno_Log)
         Sql("Ita_db", "INSERT INTO LOG_ITA (PROG_INV, PROG_RIC, CALL_COL, NOME_OPER, COL_ANN, ANNO_LOG, CALL_USER, NAME_USER, NUM_LOG, " &
-            "QSO_MODE, QSO_BAND) VALUES (1, 4, '1AT6', 'LUIGI', 'N', 2020, '1AT5', 'MARIO', 1, 'SSB', '40'), " &
-            "(2, 7, '1AT7', 'PAOLO', 'N', 2020, '1AT5', 'MARIO', 1, 'CW', '80')")
+            "QSO_MODE, QSO_BAND) VALUES (1, 4, '1AT6', 'LUIGI', 'N', @p0, '1AT5', 'MARIO', 1, 'SSB', '40'), " &
+            "(2, 7, '1AT7', 'PAOLO', 'N', @p0, '1AT5', 'MARIO', 1, 'CW', '80')", X_Anno_Log)
     End Sub
 
     Private Shared Function Luce(ByVal X_Img As Drawing.Image) As Integer
@@ -150,14 +152,16 @@ Public Class NetTests
             Dim X_Main As frm_Main = Avvia(X_Dlg)
             For X_N As Integer = 1 To 4
                 Dim X_Abil As Boolean
-                X_Dlg.OnDialog("frm_Ftp_Send") = Sub(f)
-                                                     Dim X_Frm As frm_Ftp_Send = DirectCast(f, frm_Ftp_Send)
-                                                     X_Frm.rtb_Comment.Text = "Saluti da Roma"
-                                                     Dim X_Btn As Button = If(X_Frm.btn_Send_R.Visible, X_Frm.btn_Send_R, X_Frm.btn_Send)
-                                                     X_Abil = X_Btn.Enabled
-                                                     If X_Abil Then Click(X_Btn)
-                                                     Click(X_Frm.btn_Uscit)
-                                                 End Sub
+                ' Posted, so that a refused send's message is answered and the test fails instead of waiting.
+                X_Dlg.OnDialog("frm_Ftp_Send") = Sub(f) f.BeginInvoke(New MethodInvoker(
+                    Sub()
+                        Dim X_Frm As frm_Ftp_Send = DirectCast(f, frm_Ftp_Send)
+                        X_Frm.rtb_Comment.Text = "Saluti da Roma"
+                        Dim X_Btn As Button = If(X_Frm.btn_Send_R.Visible, X_Frm.btn_Send_R, X_Frm.btn_Send)
+                        X_Abil = X_Btn.Enabled
+                        If X_Abil Then Click(X_Btn)
+                        Click(X_Frm.btn_Uscit)
+                    End Sub))
                 Click(X_Main.tsm_Ftp_Send)
                 Dim X_Riga As DataRow = Sql("Ita_db", "SELECT SEND_LOG, NUM_SEND FROM ELENCO_LOG").Rows(0)
                 Assert.Equal({"Y", CStr(Math.Min(X_N, 3))}, {CStr(X_Riga(0)), CStr(X_Riga(1))})
@@ -276,7 +280,7 @@ Public Class NetTests
         SeedStation(1, "AT", 5, "MARIO")
         SeedStation(1, "AT", 5, "LUIGI")
         Sql("Naz.db", "UPDATE AGGIORN_STRING SET CONDIZ_04 = 'AND OPER = ''MARIO''' WHERE ACTION = 'DEL_01'")
-        Avvia_Http({"Agg_Man/File_Agg_Man_2020.dat", "Aggiornamento manuale", "DB_AGG", "INS_01<" & Stazione("1AT9", "GINO"),
+        Avvia_Http({"Agg_Man/File_Agg_Man_" & X_Anno_Log & ".dat", "Aggiornamento manuale", "DB_AGG", "INS_01<" & Stazione("1AT9", "GINO"),
                     "AGG_DB<SELECT * FROM sqlite_master WHERE name = 'NOTE_AGG'", "AGG_TB<CREATE TABLE NOTE_AGG (TESTO TEXT)",
                     "NO_STR<INSERT INTO NOTE_AGG VALUES ('manuale')", "UPD_01", "DEL_01<'1AT5'"})
         Dim X_Testo As String = ""
@@ -292,7 +296,7 @@ Public Class NetTests
             Click(X_Main.tsm_Agg_Man)
         End Using
         Assert.Contains("Aggiornamenti Eseguiti con Successo", X_Testo)
-        Assert.Equal(File.ReadAllText(Path.Combine(X_Dir, "web", "Agg_Man", "File_Agg_Man_2020.dat")), File.ReadAllText(X_Per_Dow & "\File_Agg_Man_2020.dat"))
+        Assert.Equal(File.ReadAllText(Path.Combine(X_Dir, "web", "Agg_Man", "File_Agg_Man_" & X_Anno_Log & ".dat")), File.ReadAllText(X_Per_Dow & "\File_Agg_Man_" & X_Anno_Log & ".dat"))
         Assert.Equal({"1AT5 LUIGI", "1AT9 GINO"}, Sql("Db_Gen.db", "SELECT CALL || ' ' || OPER FROM DIR_GEN ORDER BY CALL, OPER").
                      Rows.Cast(Of DataRow).Select(Function(X_R) CStr(X_R(0))))
         Assert.Equal(1, Sql("Db_Gen.db", "SELECT * FROM NOTE_AGG").Rows.Count)
@@ -301,7 +305,7 @@ Public Class NetTests
     ''' <summary>Cerca accepts the year's file from any folder by its name, and Esegui runs that file.</summary>
     <Fact>
     Public Sub Manual_Update_Runs_The_File_Picked_With_Cerca()
-        Dim X_Scelto As String = Path.Combine(X_Dir, "Scaricati", "File_Agg_Man_2020.dat")
+        Dim X_Scelto As String = Path.Combine(X_Dir, "Scaricati", "File_Agg_Man_" & X_Anno_Log & ".dat")
         Directory.CreateDirectory(Path.GetDirectoryName(X_Scelto))
         File.WriteAllLines(X_Scelto, {"Aggiornamento manuale", "DB_AGG", "INS_01<" & Stazione("1AT4", "PIETRO")})
         Dim X_Abil As Boolean
