@@ -287,6 +287,9 @@ Public Class frm_Print
                     prd_Log.Document.Print()
                 End If
         End Select
+        ' On OK Mono's printer dialog leaves its status controller on the document: without a standard one again, a
+        ' preview after a print would go to the printer.
+        prd_Log.Document.PrintController = New System.Drawing.Printing.StandardPrintController
 
     End Sub
 
@@ -1016,11 +1019,13 @@ Public Class frm_Print
         '
         print_Dc.DefaultPageSettings.Landscape = True
         ' logoup.png must exist in the application folder, since Image.FromFile throws if it is
-        ' missing. A new image is loaded for every drawing.
-        e.Graphics.DrawImage(System.Drawing.Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "logoup.png")), 50, 35, 90, 80)
+        ' missing. It is loaded once a page, drawn twice and then freed.
+        Dim X_Logo As System.Drawing.Image = System.Drawing.Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "logoup.png"))
+        e.Graphics.DrawImage(X_Logo, 50, 35, 90, 80)
         e.Graphics.DrawString("LOG By " & X_Name, Font2, Brushes.Blue, 572, 50, X_cent)
         e.Graphics.DrawString(X_String_Print(0) & "Contest Italia ed Italiani all'estero", Font2, Brushes.Red, 572, 75, X_cent)
-        e.Graphics.DrawImage(System.Drawing.Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "logoup.png")), 1000, 35, 90, 80)
+        e.Graphics.DrawImage(X_Logo, 1000, 35, 90, 80)
+        X_Logo.Dispose()
         '
         'Stampa il Riepilogo
         '
@@ -1227,10 +1232,12 @@ Public Class frm_Print
         'Dichiara la presenza del Logo voluto dall'OW che verrà inserito
         '
         print_Dn.DefaultPageSettings.Landscape = False
-        e.Graphics.DrawImage(System.Drawing.Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "logoup.png")), 50, 35, 90, 80)
+        Dim X_Logo As System.Drawing.Image = System.Drawing.Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "logoup.png"))
+        e.Graphics.DrawImage(X_Logo, 50, 35, 90, 80)
         e.Graphics.DrawString("LOG By " & X_Name, Font2, Brushes.Blue, 372, 50, X_cent)
         e.Graphics.DrawString(X_String_Print(0) & "Contest Italia ed Italiani all'estero", Font2, Brushes.Red, 372, 75, X_cent)
-        e.Graphics.DrawImage(System.Drawing.Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "logoup.png")), 675, 35, 90, 80)
+        e.Graphics.DrawImage(X_Logo, 675, 35, 90, 80)
+        X_Logo.Dispose()
         '
         'Stampa il Riepilogo
         '
@@ -1411,10 +1418,12 @@ Public Class frm_Print
         'Dichiara la presenza del Logo voluto dall'OW che verrà inserito
         '
         print_Dn.DefaultPageSettings.Landscape = False
-        e.Graphics.DrawImage(System.Drawing.Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "logoup.png")), 50, 35, 90, 80)
+        Dim X_Logo As System.Drawing.Image = System.Drawing.Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "logoup.png"))
+        e.Graphics.DrawImage(X_Logo, 50, 35, 90, 80)
         e.Graphics.DrawString("LOG By " & X_Name, Font2, Brushes.Blue, 382, 50, X_cent)
         e.Graphics.DrawString(X_String_Print(0) & "Contest Italia ed Italiani all'estero", Font2, Brushes.Red, 382, 75, X_cent)
-        e.Graphics.DrawImage(System.Drawing.Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "logoup.png")), 700, 35, 90, 80)
+        e.Graphics.DrawImage(X_Logo, 700, 35, 90, 80)
+        X_Logo.Dispose()
         '
         'Stampa il Riepilogo
         '

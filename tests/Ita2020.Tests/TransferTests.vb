@@ -3,6 +3,7 @@ Public Class TransferTests
     Implements IDisposable
 
     Private X_Errore As Exception
+    Private X_Anteprima As Integer
 
     Public Sub New()
         NewDataDir()
@@ -214,10 +215,10 @@ Public Class TransferTests
 
     ''' <summary>
     ''' Prints the log from frm_Print as a user does (X_Scelta: the layout, maybe a preview first; then Print, and OK in
-    ''' the printer dialog) and returns the PDF that the CUPS PDF printer wrote into the PDF folder of the user's home
-    ''' (as the password file has it).
+    ''' the printer dialog; then X_Dopo, if given) and returns the PDF that the CUPS PDF printer wrote into the PDF
+    ''' folder of the user's home (as the password file has it).
     ''' </summary>
-    Private Function Stampa(ByVal X_Dlg As Dialogs, ByVal X_Scelta As Action(Of frm_Print)) As String
+    Private Function Stampa(ByVal X_Dlg As Dialogs, ByVal X_Scelta As Action(Of frm_Print), Optional ByVal X_Dopo As Action(Of frm_Print) = Nothing) As String
         Dim X_Home As String = File.ReadAllLines("/etc/passwd").First(Function(l) l.StartsWith(Environment.UserName & ":")).Split(":"c)(5)
         Dim X_Inizio As Date = Date.Now
         Dal_Menu(X_Dlg, Function(m) m.tsm_Print, "frm_Print", Sub(f)
@@ -225,6 +226,7 @@ Public Class TransferTests
                                                                 X_Scelta(X_Print)
                                                                 Rispondi(X_Dlg, "OK")
                                                                 Click(X_Print.btn_Print)
+                                                                If X_Dopo IsNot Nothing Then X_Dopo(X_Print)
                                                             End Sub)
         Dim X_Cartella As New DirectoryInfo(Path.Combine(X_Home, "PDF"))
         Dim X_Pdf As String = Nothing
@@ -285,6 +287,19 @@ Public Class TransferTests
         Assert.True(Pagina_1(X_Pdf).Rossi > 20, "annulled QSO not red")
     End Sub
 
+    ''' <summary>Ticks Anteprima and previews: the preview goes to its last page, whose number is kept in X_Anteprima.</summary>
+    Private Sub Anteprima(ByVal X_Dlg As Dialogs, ByVal X_Print As frm_Print)
+        X_Dlg.OnDialog("print_PD") = Sub(f)
+                                         Dim X_Ctl As PrintPreviewControl = DirectCast(f, PrintPreviewDialog).PrintPreviewControl
+                                         X_Ctl.Refresh()
+                                         X_Ctl.StartPage = 99
+                                         X_Anteprima = X_Ctl.StartPage + 1
+                                         f.Close()
+                                     End Sub
+        X_Print.chb_Ante.Checked = True
+        Click(X_Print.btn_Ante_P)
+    End Sub
+
     ''' <summary>
     ''' The preview of the landscape layout shows its log pages and the summary page; a print after it still reaches
     ''' the printer, with the rows' separator lines.
@@ -292,24 +307,29 @@ Public Class TransferTests
     <Fact>
     Public Sub Preview_Shows_The_Pages_And_A_Print_After_It_Reaches_The_Printer()
         Log_Con_Qso(40)
-        Dim X_Anteprima As Integer
         Dim X_Pdf As String
         Using X_Dlg As New Dialogs
-            X_Dlg.OnDialog("print_PD") = Sub(f)
-                                             Dim X_Ctl As PrintPreviewControl = DirectCast(f, PrintPreviewDialog).PrintPreviewControl
-                                             X_Ctl.StartPage = 99
-                                             X_Anteprima = X_Ctl.StartPage + 1
-                                             f.Close()
-                                         End Sub
             X_Pdf = Stampa(X_Dlg, Sub(p)
                                       p.rdb_Print00.Checked = True
-                                      p.chb_Ante.Checked = True
-                                      Click(p.btn_Ante_P)
+                                      Anteprima(X_Dlg, p)
                                   End Sub)
         End Using
         Assert.Equal(3, X_Anteprima)
         Assert.Contains("Pages:           3", Esegui("pdfinfo", """" & X_Pdf & """"))
         Assert.True(Pagina_1(X_Pdf).Linee > 20, "no separator lines")
+    End Sub
+
+    ''' <summary>A preview after a print (OK in the printer dialog) of the same layout shows its pages and prints nothing.</summary>
+    <Fact>
+    Public Sub Preview_After_A_Print_Shows_The_Pages_And_Prints_Nothing()
+        Log_Con_Qso(3)
+        Dim X_Lavoro As Func(Of Integer) = Function() Text.RegularExpressions.Regex.Matches(Esegui("lpstat", "-W all -o PDF"), "PDF-(\d+)").Cast(Of Text.RegularExpressions.Match).Select(Function(m) CInt(m.Groups(1).Value)).DefaultIfEmpty(0).Max
+        Dim X_Primo As Integer = X_Lavoro()
+        Using X_Dlg As New Dialogs
+            Stampa(X_Dlg, Sub(p) p.rdb_Print01.Checked = True, Sub(p) Anteprima(X_Dlg, p))
+        End Using
+        Assert.Equal(2, X_Anteprima)
+        Assert.Equal(X_Primo + 1, X_Lavoro())
     End Sub
 
 End Class
