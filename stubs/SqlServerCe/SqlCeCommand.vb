@@ -36,6 +36,10 @@ Namespace System.Data.SqlServerCe
             End Using
         End Function
 
+        ''' <summary>Nothing stays open between runs: each run makes and frees its own SQLite command.</summary>
+        Public Sub Dispose()
+        End Sub
+
         Friend Function Build() As SqliteCommand
             If String.IsNullOrEmpty(X_Text) Then
                 Throw New InvalidOperationException("ExecuteReader: CommandText property has not been initialized")

@@ -40,6 +40,10 @@ Namespace System.Data.SqlServerCe
         Public Sub Close()
             X_Pos = X_Rows.Count
         End Sub
+
+        Public Sub Dispose()
+            Close()
+        End Sub
     End Class
 
     Public Class SqlCeDataAdapter
