@@ -160,6 +160,7 @@ End Sub
             Dim myLinearGradientBrush As New System.Drawing.Drawing2D.LinearGradientBrush _
            (New Point(0, 0), New Point(0, Me.Height), startColor, endColor)
             e.Graphics.FillRectangle(myLinearGradientBrush, 0, 0, Me.Width, Me.Height)
+            myLinearGradientBrush.Dispose()
         End If
     End Sub
     '
@@ -241,6 +242,8 @@ End Sub
             X_Form_Pos_X = Rdr.Item("POS_X").ToString()
             X_Form_Pos_Y = Rdr.Item("POS_Y").ToString()
         End While
+        Rdr.Close()
+        X_Cmd.Dispose()
         ' If POS_FORM has no row for X_Form_Num the position stays 0,0 and the window opens at the
         ' top left corner. If there are several rows, the last one read wins. Setting Location
         ' raises LocationChanged, so X_Pos_Form_X/Y take the loaded values and are saved back
