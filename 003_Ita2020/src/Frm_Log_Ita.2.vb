@@ -191,7 +191,7 @@ Partial Public Class frm_Log_Ita
         Frm_Log_Ita_Sit.Calcolo_Score()
 
         ' Focus is set last so that none of the loading steps above can move it.
-        txt_Unit.Focus()
+        Me.ActiveControl = txt_Unit
 
 
     End Sub
