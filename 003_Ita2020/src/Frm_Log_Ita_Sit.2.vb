@@ -339,7 +339,7 @@ Partial Public Class Frm_Log_Ita_Sit
     Private Sub Frm_Log_Ita_Sit_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
 
         Dim Col1, Col2 As Color
-        Dim myBrush As Drawing2D.LinearGradientBrush
+        Dim myBrush As Drawing2D.LinearGradientBrush = Nothing
 
         ' Only the log keys N, F10, F11 and F12 get a gradient. Any other key, or X_Color False,
         ' leaves the default background.
@@ -353,7 +353,7 @@ Partial Public Class Frm_Log_Ita_Sit
                     Col2 = Color.Yellow
 
                     myBrush = New Drawing2D.LinearGradientBrush(New Point(0, 0),
-                    New Point(0, Width), Col1, Col2)
+                    New Point(0, Height), Col1, Col2)
 
                     e.Graphics.FillRectangle(myBrush, 0, 0, Me.Width, Me.Height)
 
@@ -363,7 +363,7 @@ Partial Public Class Frm_Log_Ita_Sit
                     Col2 = Color.Yellow
 
                     myBrush = New Drawing2D.LinearGradientBrush(New Point(0, 0),
-                    New Point(0, Width), Col1, Col2)
+                    New Point(0, Height), Col1, Col2)
 
                     e.Graphics.FillRectangle(myBrush, 0, 0, Me.Width, Me.Height)
 
@@ -373,7 +373,7 @@ Partial Public Class Frm_Log_Ita_Sit
                     Col2 = Color.Blue
 
                     myBrush = New Drawing2D.LinearGradientBrush(New Point(0, 0),
-                    New Point(0, Width), Col1, Col2)
+                    New Point(0, Height), Col1, Col2)
 
                     e.Graphics.FillRectangle(myBrush, 0, 0, Me.Width, Me.Height)
 
@@ -383,11 +383,13 @@ Partial Public Class Frm_Log_Ita_Sit
                     Col2 = Color.Lime
 
                     myBrush = New Drawing2D.LinearGradientBrush(New Point(0, 0),
-                    New Point(0, Width), Col1, Col2)
+                    New Point(0, Height), Col1, Col2)
 
                     e.Graphics.FillRectangle(myBrush, 0, 0, Me.Width, Me.Height)
 
             End Select
+
+            If myBrush IsNot Nothing Then myBrush.Dispose()
 
         End If
 
