@@ -47,7 +47,7 @@ Partial Public Class Frm_Log_Ita_Sit
         Else
             ' Without a slash, only the leading digits (ASCII 48–57) are kept. For example, "1AT5"
             ' gives "_1".
-            For W_Ct As Integer = 0 To Len(X_Row(2))
+            For W_Ct As Integer = 0 To Len(X_Row(2)) - 1
                 Dim X_Car As String = X_Row(2).Substring(W_Ct, 1)
                 If Asc(X_Car) > 47 And Asc(X_Car) < 58 Then
                     X_Str &= X_Car
@@ -146,7 +146,7 @@ Partial Public Class Frm_Log_Ita_Sit
     Public Sub btn_Find_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Find.Click
 
         Dim w_Pref As String
-        If txt_Prefix.Text = "" Then
+        If Trim(txt_Prefix.Text) = "" Then
             txt_Prefix.Focus()
             Exit Sub
         End If
@@ -301,6 +301,8 @@ Partial Public Class Frm_Log_Ita_Sit
             If X_Error = True Then
                 lbl_Avvi.Text = "Quest Call non è un Italiano All'estero"
                 lbl_Avvi.Visible = True
+                btn_Sav.Enabled = False
+                txt_Prog_R.Enabled = False
                 Exit Sub
             End If
 
@@ -483,6 +485,7 @@ Partial Public Class Frm_Log_Ita_Sit
         tst_New_Cou_P.BackColor = Color.DimGray
         tst_New_Pv_P.BackColor = Color.DimGray
         X_Dupe = False
+        X_Annul = False
         X_Err_Num = 0
         X_Error = False
         ' The stroke mode is reset, so a new call is parsed without a slash unless X_Stroke is set
@@ -569,6 +572,7 @@ Partial Public Class Frm_Log_Ita_Sit
     Private Sub btn_Ch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Ch.Click
 
         pan_Time.Visible = False
+        btn_Sav.Enabled = True
         ' "Select Date" means no date was chosen, so the clock resumes. Otherwise the clock stays
         ' stopped and seconds are always 00. For example, hour "14" and minute "35" give "<date>
         ' 14:35:00".
@@ -643,19 +647,23 @@ Partial Public Class Frm_Log_Ita_Sit
 
         Crea_sSQL(21)
         X_Cmd = New SqlServerCe.SqlCeCommand(sSQL(21), X_Con_Dbg)
-        Dim X_Reader As SqlServerCe.SqlCeDataReader
-        If X_Con_Dbg.State = ConnectionState.Closed Then X_Con_Dbg.Open()
-        X_Reader = X_Cmd.ExecuteReader()
-        ' If the query returns several rows, the last one wins. If it returns none, X_Punt_C1
-        ' keeps its earlier values.
-        While X_Reader.Read()
-            X_Punt_C1(1) = X_Reader("PU_COUNTRY_RTX").ToString()
-            X_Punt_C1(2) = X_Reader("PU_COUNTRY_EXT").ToString()
-            X_Punt_C1(3) = X_Reader("PU_PV_NEW").ToString()
-            X_Punt_C1(4) = X_Reader("PU_20_ITA").ToString()
-            X_Punt_C1(5) = X_Reader("PU_COUNTRY_NEW").ToString()
-        End While
-        X_Con_Dbg.Close()
+        Dim X_Reader As SqlServerCe.SqlCeDataReader = Nothing
+        Try
+            If X_Con_Dbg.State = ConnectionState.Closed Then X_Con_Dbg.Open()
+            X_Reader = X_Cmd.ExecuteReader()
+            ' If the query returns several rows, the last one wins. If it returns none, X_Punt_C1
+            ' keeps its earlier values.
+            While X_Reader.Read()
+                X_Punt_C1(1) = X_Reader("PU_COUNTRY_RTX").ToString()
+                X_Punt_C1(2) = X_Reader("PU_COUNTRY_EXT").ToString()
+                X_Punt_C1(3) = X_Reader("PU_PV_NEW").ToString()
+                X_Punt_C1(4) = X_Reader("PU_20_ITA").ToString()
+                X_Punt_C1(5) = X_Reader("PU_COUNTRY_NEW").ToString()
+            End While
+        Finally
+            If X_Reader IsNot Nothing Then X_Reader.Close()
+            X_Con_Dbg.Close()
+        End Try
         ' The values are read as text and passed to Str, so each column must hold numeric text.
         lbl_P01.Text = Trim(Str(X_Punt_C1(1)))
         lbl_P02.Text = Trim(Str(X_Punt_C1(2)))
