@@ -31,6 +31,8 @@ Partial Public Class Frm_Log_Ita_Sit
         While X_Qs.Read
             X_N1 = CInt(X_Qs.Item("X_Tot").ToString)
         End While
+        X_Qs.Close()
+        X_Cmd.Dispose()
         X_Con_Ita.Close()
 
         ' Str puts a leading space before non-negative numbers and Trim removes it. For example,
@@ -52,6 +54,8 @@ Partial Public Class Frm_Log_Ita_Sit
         While X_P1.Read
             X_N1 = CInt(X_P1.Item("X_Tot").ToString)
         End While
+        X_P1.Close()
+        X_Cmd.Dispose()
         X_Con_Ita.Close()
 
 
@@ -76,6 +80,8 @@ Partial Public Class Frm_Log_Ita_Sit
             ' This query only sets lbl_An. It adds nothing to the score.
             lbl_An.Text = X_P2.Item("X_Np").ToString
         End While
+        X_P2.Close()
+        X_Cmd.Dispose()
         X_Con_Ita.Close()
 
         X_N1 = 0
@@ -91,6 +97,8 @@ Partial Public Class Frm_Log_Ita_Sit
         While X_P3.Read
             X_N1 = X_N1 + 1
         End While
+        X_P3.Close()
+        X_Cmd.Dispose()
         X_Con_Ita.Close()
 
         lbl_Qn5.Text = Trim(Str(X_N1))
@@ -111,6 +119,8 @@ Partial Public Class Frm_Log_Ita_Sit
         While X_P5.Read
             X_N1 = X_N1 + 1
         End While
+        X_P5.Close()
+        X_Cmd.Dispose()
         X_Con_Ita.Close()
 
         lbl_Qn3.Text = Trim(Str(X_N1))
@@ -135,6 +145,8 @@ Partial Public Class Frm_Log_Ita_Sit
             ' InvalidCastException.
             X_N1 = X_P4.Item("X_Pnum").ToString
         End While
+        X_P4.Close()
+        X_Cmd.Dispose()
         X_Con_Ita.Close()
 
         ' The raw count is shown first and is overwritten only when it reaches the cap.
