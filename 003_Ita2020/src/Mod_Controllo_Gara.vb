@@ -23,7 +23,7 @@ Module Mod_Controllo_Gara
         End If
 
         ' This runs after the start-day test, so when start and end fall on the same day, this
-        ' result wins.
+        ' result wins unless the start minute has not yet been reached.
         If X_Day_Att = X_Day_End Then
             If X_Min_Att > X_Min_End Then
                 X_Ft = "P"
@@ -32,7 +32,7 @@ Module Mod_Controllo_Gara
                 Frm_Log_Ita_Sit.tst_Ok.Image = My.Resources.Resources.Rosso_1
             End If
 
-            If X_Min_Att <= X_Min_End Then
+            If X_Min_Att <= X_Min_End AndAlso Not (X_Day_Att = X_Day_Ini AndAlso X_Min_Att < X_Min_Ini) Then
                 X_Ft = "N"
                 frm_Main.tst_Abil.Image = My.Resources.Resources.Verde_2
                 frm_Log_Ita.tst_Ok.Image = My.Resources.Resources.Verde_2
@@ -40,8 +40,14 @@ Module Mod_Controllo_Gara
             End If
         End If
 
-        ' A day strictly between start and end matches no test, so X_Ft and the icons keep their
-        ' previous state.
+        ' A day strictly between start and end means the race is running.
+        If X_Day_Att > X_Day_Ini AndAlso X_Day_Att < X_Day_End Then
+            X_Ft = "N"
+            frm_Main.tst_Abil.Image = My.Resources.Resources.Verde_2
+            frm_Log_Ita.tst_Ok.Image = My.Resources.Resources.Verde_2
+            Frm_Log_Ita_Sit.tst_Ok.Image = My.Resources.Resources.Verde_2
+        End If
+
         If X_Day_Att < X_Day_Ini Then
             X_Ft = "A"
             frm_Main.tst_Abil.Image = My.Resources.Resources.Rosso_1
