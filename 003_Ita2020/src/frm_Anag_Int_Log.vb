@@ -103,6 +103,7 @@ Public Class frm_Anag_Int_Log
             ' The gradient runs down from Yellow and reaches Lime only at y = Me.Width. With this
             ' layout (client area 606 x 360), the fill stops roughly 60% of the way to Lime.
             e.Graphics.FillRectangle(LGBrush, 0, 0, Me.Width, Me.Height)
+            LGBrush.Dispose()
         End If
     End Sub
 
@@ -831,6 +832,8 @@ Public Class frm_Anag_Int_Log
         Do While myReader.Read()
             W_Nome = myReader("CODE_NAME").ToString
         Loop
+        myReader.Close()
+        X_Cmd.Dispose()
         txt_Gen.Text = W_Nome
     End Sub
 
@@ -862,17 +865,25 @@ Public Class frm_Anag_Int_Log
                 Do While myReader.Read()
                     lbl_Re_Re.Text = myReader("REG_SIG").ToString
                 Loop
+                myReader.Close()
             Case 2
                 Call Crea_sSQL(3)
                 X_Cmd = New SqlCeCommand(sSQL(3), X_Con_Dbg)
                 If X_Con_Dbg.State = ConnectionState.Closed Then X_Con_Dbg.Open()
+                Dim W_Prov As String = X_Prov_Cer
+                Dim W_Reg As String = lbl_Re_Tx.Text
                 Dim myReader As SqlCeDataReader = X_Cmd.ExecuteReader()
                 Do While myReader.Read()
                     lbl_Re_Tx.Text = myReader("REG_SIG").ToString
+                    W_Reg = lbl_Re_Tx.Text
                     ' Setting the prefix can raise cmb_Country_Ut_SelectedIndexChanged, which
                     ' reloads the Rtx province list before Legge_Country below runs.
                     cmb_Country_Ut.Text = myReader("PREFIX").ToString
                 Loop
+                myReader.Close()
+                ' The reload may clear or replace the chosen province and region, so both are set again.
+                lbl_Re_Tx.Text = W_Reg
+                cmb_PV_Rt.Text = W_Prov
 
                 ' Refreshes the country name, default CQ zone and continent for the prefix just
                 ' set.
@@ -895,6 +906,7 @@ Public Class frm_Anag_Int_Log
         Do While myReader.Read()
             cmb_Pv_Re.Items.Add(myReader("PROV_SIG").ToString)
         Loop
+        myReader.Close()
 
         cmb_PV_Rt.Items.Clear()
         Call Crea_sSQL(13)
@@ -904,6 +916,7 @@ Public Class frm_Anag_Int_Log
         Do While myReader1.Read()
             cmb_PV_Rt.Items.Add(myReader1("PROV_SIG").ToString)
         Loop
+        myReader1.Close()
 
         cmb_Country_Ut.Items.Clear()
         ' Typing in this combo is blocked, so only these five prefixes can be chosen.
@@ -928,6 +941,7 @@ Public Class frm_Anag_Int_Log
         Do While myReader.Read()
             cmb_PV_Rt.Items.Add(myReader("PROV_SIG").ToString)
         Loop
+        myReader.Close()
 
     End Sub
 
@@ -979,6 +993,7 @@ Public Class frm_Anag_Int_Log
             X_Old_S(30) = myReader("CQ_ZONE").ToString
             lbl_Pref.Text = myReader("PREFIX").ToString
         Loop
+        myReader.Close()
 
         Call Assegna_Dati()
         txt_Oper.Focus()
@@ -1146,6 +1161,7 @@ Public Class frm_Anag_Int_Log
         Do While myReader.Read()
             X_Flg = True
         Loop
+        myReader.Close()
         If X_Flg Then
            
             Call Crea_sSQL(17)
