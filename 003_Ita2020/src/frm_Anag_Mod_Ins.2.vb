@@ -82,7 +82,7 @@ Partial Public Class frm_Anag_Mod_Ins
 
             Case Keys.Escape
 
-                Call btn_Clear_I_Click(sender, e)
+                If btn_Clear_I.Enabled = True Then Call btn_Clear_I_Click(sender, e)
 
             Case e.Alt And e.Shift And Keys.D
 
@@ -191,9 +191,10 @@ Partial Public Class frm_Anag_Mod_Ins
                 CO = Color.Yellow
                 Co_2 = Color.Red
                 P = New Point(0, 0)
-                p_2 = New Point(0, Me.Width)
+                p_2 = New Point(0, Me.Height)
                 lgbr = New Drawing2D.LinearGradientBrush(P, p_2, CO, Co_2)
                 e.Graphics.FillRectangle(lgbr, 0, 0, (Me.Width), (Me.Height))
+                lgbr.Dispose()
         End Select
 
         Select Case X_Insert
@@ -202,9 +203,10 @@ Partial Public Class frm_Anag_Mod_Ins
                 CO_3 = Color.Cyan
                 CO_4 = Color.DarkBlue
                 p_2 = (New Point(0, 0))
-                P = (New Point(0, Me.Width))
+                P = (New Point(0, Me.Height))
                 l_gbr = (New Drawing2D.LinearGradientBrush(p_2, P, CO_3, CO_4))
                 e.Graphics.FillRectangle(l_gbr, 0, 0, Me.Width, Me.Height)
+                l_gbr.Dispose()
 
         End Select
 
