@@ -132,7 +132,7 @@ Partial Public Class frm_Anag_Mod_Ins
                 X_Riprist = True
 
                 lbl_Avvi_I.ForeColor = Color.Red
-                lbl_Avvi_I.Text = "Numero Unità AT Onorario Errato" & vbCr & "Impossibile Proseguire"
+                lbl_Avvi_I.Text = If(X_Old_S(22) = "Y", "Nominativo Eliminato/Annullato", "Numero Unità AT Onorario Errato") & vbCr & "Impossibile Proseguire"
 
 
                 btn_Clear_I.Focus()
