@@ -41,10 +41,8 @@ Partial Public Class frm_Anag_Mod_Ins
             Exit Sub
         End If
 
-        ' Separators need more than one character already in the box. With exactly one character,
-        ' "_" matches neither test and the final catch-all drops it, while txt_Ema_2_I accepts
-        ' separators from the second character.
-        If wAsc = 95 And txt_Ema_1_I.TextLength > 1 Then
+        ' Separators need at least one character already in the box, as in txt_Ema_2_I.
+        If wAsc = 95 And txt_Ema_1_I.TextLength > 0 Then
             ' Refuses a separator that repeats X_Last_chr, the last character of the text, so "__"
             ' cannot be typed in a row.
             If X_Last_chr = Chr(wAsc) Then
@@ -59,7 +57,7 @@ Partial Public Class frm_Anag_Mod_Ins
             Exit Sub
         End If
 
-        If wAsc = 45 And txt_Ema_1_I.TextLength > 1 Then
+        If wAsc = 45 And txt_Ema_1_I.TextLength > 0 Then
             If X_Last_chr = Chr(wAsc) Then
                 wAsc = 0
             End If
@@ -72,7 +70,7 @@ Partial Public Class frm_Anag_Mod_Ins
             Exit Sub
         End If
 
-        If wAsc = 46 And txt_Ema_1_I.TextLength > 1 Then
+        If wAsc = 46 And txt_Ema_1_I.TextLength > 0 Then
             If X_Last_chr = Chr(wAsc) Then
                 wAsc = 0
             End If
@@ -323,11 +321,19 @@ Partial Public Class frm_Anag_Mod_Ins
             ' so it is not left open between hovers.
             X_Con_Dbg.Open()
         End If
-        rsT = X_Cmd.ExecuteReader
-        While rsT.Read
-            wrk_desc = rsT("PROV_NAM").ToString
-        End While
-        X_Con_Dbg.Close()
+        Try
+            rsT = X_Cmd.ExecuteReader
+            Try
+                While rsT.Read
+                    wrk_desc = rsT("PROV_NAM").ToString
+                End While
+            Finally
+                rsT.Close()
+            End Try
+        Finally
+            X_Cmd.Dispose()
+            X_Con_Dbg.Close()
+        End Try
         toolTip2.SetToolTip(cmb_Pvre, wrk_desc)
 
     End Sub
@@ -378,11 +384,19 @@ Partial Public Class frm_Anag_Mod_Ins
         If X_Con_Dbg.State = ConnectionState.Closed Then
             X_Con_Dbg.Open()
         End If
-        rsT = X_Cmd.ExecuteReader
-        While rsT.Read
-            wrk_desc = rsT("PROV_NAM").ToString
-        End While
-        X_Con_Dbg.Close()
+        Try
+            rsT = X_Cmd.ExecuteReader
+            Try
+                While rsT.Read
+                    wrk_desc = rsT("PROV_NAM").ToString
+                End While
+            Finally
+                rsT.Close()
+            End Try
+        Finally
+            X_Cmd.Dispose()
+            X_Con_Dbg.Close()
+        End Try
         toolTip3.SetToolTip(cmb_Pvrt, wrk_desc)
     End Sub
 
@@ -508,15 +522,22 @@ Partial Public Class frm_Anag_Mod_Ins
             X_Con_Ita.Open()
         End If
         Dim rsT As SqlCeDataReader
-        rsT = X_Cmd.ExecuteReader
-        While rsT.Read
-            ' Values arrive as text and are converted to Integer, so a non-numeric value raises
-            ' InvalidCastException. With no row, the previous X_Form_Pos_X/Y (0 on first use)
-            ' place the form; with several rows, the last one wins.
-            X_Form_Pos_X = rsT("POS_X").ToString
-            X_Form_Pos_Y = rsT("POS_Y").ToString
-        End While
-        X_Con_Ita.Close()
+        Try
+            rsT = X_Cmd.ExecuteReader
+            Try
+                While rsT.Read
+                    ' Values arrive as text and are converted to Integer, so a non-numeric value raises
+                    ' InvalidCastException. With no row, the previous X_Form_Pos_X/Y (0 on first use)
+                    ' place the form; with several rows, the last one wins.
+                    X_Form_Pos_X = rsT("POS_X").ToString
+                    X_Form_Pos_Y = rsT("POS_Y").ToString
+                End While
+            Finally
+                rsT.Close()
+            End Try
+        Finally
+            X_Con_Ita.Close()
+        End Try
         Me.Location = New Point(X_Form_Pos_X, X_Form_Pos_Y)
     End Sub
     Private Sub Salva_Pos()
