@@ -56,7 +56,7 @@ Public Class frm_Backup
             Case Keys.F1
 
             Case Keys.F2
-                btn_Op_exit_Click(sender, e)
+                If btn_Op_exit.Enabled Then btn_Op_exit_Click(sender, e)
             Case Keys.F3
 
             Case Keys.F4
@@ -70,7 +70,7 @@ Public Class frm_Backup
             Case Keys.F8
 
             Case Keys.F9
-                btn_Back_Click(sender, e)
+                If btn_Back.Enabled Then btn_Back_Click(sender, e)
             Case Keys.F10
 
             Case Keys.F11
@@ -104,8 +104,9 @@ Public Class frm_Backup
         If X_Color = True Then
             Dim X_Color1 As Color = Color.Yellow
             Dim X_Color2 As Color = Color.Red
-            Dim X_Lineargbrush As New System.Drawing.Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), X_Color1, X_Color2)
-            e.Graphics.FillRectangle(X_Lineargbrush, 0, 0, Me.Width, Me.Height)
+            Using X_Lineargbrush As New System.Drawing.Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), X_Color1, X_Color2)
+                e.Graphics.FillRectangle(X_Lineargbrush, 0, 0, Me.Width, Me.Height)
+            End Using
         End If
     End Sub    
 
@@ -217,7 +218,12 @@ Public Class frm_Backup
             Me.X_Con_Ita.Open()
         End If
 
-        X_X_Cmd.ExecuteNonQuery()
+        Try
+            X_X_Cmd.ExecuteNonQuery()
+        Finally
+            X_X_Cmd.Dispose()
+            Me.X_Con_Ita.Close()
+        End Try
     End Sub
 
     Private Sub Esegui_Backup()
