@@ -143,6 +143,7 @@ Partial Public Class frm_Crea_Log
             Dim b As LinearGradientBrush = New LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), d1, d2)
 
             e.Graphics.FillRectangle(b, 0, 0, Me.Width, Me.Height)
+            b.Dispose()
 
         End If
 
