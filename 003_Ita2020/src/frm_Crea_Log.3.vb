@@ -395,7 +395,7 @@ Partial Public Class frm_Crea_Log
                 sSQL(4) = sSQL(4) & X_Log_Num & ","
                 ' CALL_LOG is prefix, club and unit joined with no separator. Example: "1", "A",
                 ' "25" gives "1A25". CALL_M0 at the end gets the same value.
-                sSQL(4) = sSQL(4) & "'" & Sql_Txt(Trim(Txt_Pref.Text) & Txt_Club.Text & Trim(txt_Uni.Text)) & "',"
+                sSQL(4) = sSQL(4) & "'" & Sql_Txt(Trim(Txt_Pref.Text) & Trim(Txt_Club.Text) & Trim(txt_Uni.Text)) & "',"
                 sSQL(4) = sSQL(4) & "'" & Sql_Txt(Trim(txt_Ope.Text)) & "',"
                 sSQL(4) = sSQL(4) & "" & X_Anno_Use & ","
                 sSQL(4) = sSQL(4) & "" & 2 & ","
@@ -464,7 +464,7 @@ Partial Public Class frm_Crea_Log
                 sSQL(4) = sSQL(4) & "'N',"   ' X_Chl
                 sSQL(4) = sSQL(4) & "'" & Sql_Txt(Trim(txt_Ema.Text)) & "',"
 
-                sSQL(4) = sSQL(4) & "'" & Sql_Txt(Trim(Txt_Pref.Text) & Txt_Club.Text & Trim(txt_Uni.Text)) & "')"
+                sSQL(4) = sSQL(4) & "'" & Sql_Txt(Trim(Txt_Pref.Text) & Trim(Txt_Club.Text) & Trim(txt_Uni.Text)) & "')"
 
             Case 5
 
@@ -538,6 +538,8 @@ Partial Public Class frm_Crea_Log
 
         End While
 
+        reader.Close()
+
         Me.Location = New System.Drawing.Point(X_Form_Pos_X, X_Form_Pos_Y)
 
     End Sub
@@ -586,6 +588,8 @@ Partial Public Class frm_Crea_Log
             End If
 
         End While
+
+        reader.Close()
 
         ' MAX returns NULL when the year has no numbered log yet. That reads as an empty string,
         ' X_Log_Num stays 0, and numbering starts at 1.
