@@ -32,6 +32,12 @@ Partial Public Class frm_Crea_Log
                         ' it, "12", becomes X_Pref_Use and lbl_Pre_S, and the 4 - 3 = 1 character
                         ' after it, "5", becomes lbl_Pre.
                         X_Pos_Del = InStr(1, Txt_Pref.Text, "/", CompareMethod.Text)
+                        If X_Pos_Del = 1 Then
+                            lbl_Avvi.Text = "Prefix mancante prima dello Stroke"
+                            lbl_Pre_S.Text = ""
+                            lbl_Pre.Text = ""
+                            Exit Sub
+                        End If
                         Dim X_Pos As Integer = X_Pos_Del - 1
                         X_Lb(0) = Txt_Pref.Text
                         X_Pref_Use = X_Text.Substring(0, X_Pos)
@@ -143,16 +149,22 @@ Partial Public Class frm_Crea_Log
         If X_Con_Dbg.State = ConnectionState.Closed Then
             X_Con_Dbg.Open()
         End If
-        Dim reader As SqlCeDataReader = cmd.ExecuteReader()
-        ' Every returned row overwrites the labels, so the last row wins. With no row the labels
-        ' keep the previous country.
-        Do While reader.Read()
-            txt_Cou_Rtx.Text = reader("COUNTRY_NAME").ToString()
-            lbl_Cou_Res.Text = reader("COUNTRY_NAME").ToString()
-            X_Pref_Del = reader("PREF_DEL").ToString()
-            lbl_Prtx.Text = reader("PREFIX").ToString()
-        Loop
-        X_Con_Dbg.Close()
+        Dim reader As SqlCeDataReader = Nothing
+        Try
+            reader = cmd.ExecuteReader()
+            ' Every returned row overwrites the labels, so the last row wins. With no row the labels
+            ' keep the previous country.
+            Do While reader.Read()
+                txt_Cou_Rtx.Text = reader("COUNTRY_NAME").ToString()
+                lbl_Cou_Res.Text = reader("COUNTRY_NAME").ToString()
+                X_Pref_Del = reader("PREF_DEL").ToString()
+                lbl_Prtx.Text = reader("PREFIX").ToString()
+            Loop
+        Finally
+            If reader IsNot Nothing Then reader.Dispose()
+            cmd.Dispose()
+            X_Con_Dbg.Close()
+        End Try
     End Sub
     Private Sub Txt_Club_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_Club.GotFocus
         Txt_Club.SelectionStart = 1
