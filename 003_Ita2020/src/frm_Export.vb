@@ -234,6 +234,8 @@ Public Class frm_Export
 
         e.Graphics.FillRectangle(flBrush, 0, 0, Me.Width, Me.Height)
 
+        flBrush.Dispose()
+
     End Sub
 
 #Region "Pulsanti"
@@ -532,6 +534,8 @@ Public Class frm_Export
 
         End While
 
+        X_DataRead.Close()
+
         ' Setting Location raises LocationChanged, which copies these coordinates into
         ' X_Pos_Form_X/Y, the values Salva_Pos writes back. If POS_FORM has no row, the window
         ' goes to (0,0).
@@ -676,6 +680,8 @@ Public Class frm_Export
 
         End While
 
+        X_DataRead.Close()
+
     End Sub
 
 #End Region
@@ -706,6 +712,8 @@ Public Class frm_Export
             X_Max = X_DataRead.Item("X_Conta").ToString
 
         End While
+
+        X_DataRead.Close()
 
         ' A count of zero marks the log as empty, and Load then disables every format.
         If X_Max < 1 Then
@@ -758,9 +766,17 @@ Public Class frm_Export
 
         X_Excel_Open = True
 
-        oExcel = CreateObject("Excel.Application")
+        Try
 
-        X_Conta = oExcel.Version
+            oExcel = CreateObject("Excel.Application")
+
+            X_Conta = oExcel.Version
+
+        Catch ex As Exception
+
+            X_Conta = 0
+
+        End Try
 
         If X_Conta = 0 Then
 
