@@ -240,6 +240,12 @@ Public Class frm_Ftp_Send
             ' C'è il Log quindi assegna dati
             '----------------------------------------------------------------------------------------
             Assegna_Dati()
+            If X_Error = True Then
+                rtb_Avv_Send.Text = "Il Log di Test non può essere Inviato al Contest Manager"
+                Allinea()
+                btn_Send.Enabled = False
+                Exit Sub
+            End If
             '-----------------------------------------------------------------------
             ' Legge il Log in Uso
             '-----------------------------------------------------------------------
@@ -285,9 +291,10 @@ Public Class frm_Ftp_Send
             X_Color_1 = Color.Orange
             X_Color_2 = Color.Yellow
 
-            Dim LGB As New LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), X_Color_1, X_Color_2)
+            Using LGB As New LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), X_Color_1, X_Color_2)
 
-            e.Graphics.FillRectangle(LGB, 0, 0, Me.Width, Me.Height)
+                e.Graphics.FillRectangle(LGB, 0, 0, Me.Width, Me.Height)
+            End Using
         End If
 
     End Sub
@@ -900,6 +907,7 @@ Public Class frm_Ftp_Send
             X_Per_Ftp = CRs("PERC_FTP").ToString
             X_Ftp_Var = CRs("FTP_VAR").ToString
         End While
+        CRs.Close()
         ' Index 0 is the login, 1 the password, 2 the server.
         X_Info_Dat(0) = X_Login_Ftp
         X_Info_Dat(1) = X_Pwd_Ftp
@@ -932,6 +940,7 @@ Public Class frm_Ftp_Send
             lbl_Sco.Text = CRs("SCORE").ToString
             X_Email_Use = CRs("EMAIL").ToString
         End While
+        CRs.Close()
         ' X_Email_Use is assigned only inside the loop, so with no matching row the box shows
         ' whatever the shared field already held.
         txt_Ema.Text = X_Email_Use
@@ -1002,6 +1011,7 @@ Public Class frm_Ftp_Send
             X_Form_Pos_X = CRs("POS_X").ToString
             X_Form_Pos_Y = CRs("POS_Y").ToString
         End While
+        CRs.Close()
         ' The last matching row wins, and with no row the form goes to (0,0). Setting Location
         ' raises LocationChanged, which copies the values into X_Pos_Form_X/Y, so closing without
         ' moving saves the same position.
@@ -1034,6 +1044,7 @@ Public Class frm_Ftp_Send
 
             X_Rec_Num = CRs("X_Tot").ToString
         End While
+        CRs.Close()
         ' COUNT always returns one row, so X_Rec_Num is always assigned. Only contacts with
         ' COL_ANN = 'N' are counted.
         If X_Rec_Num < 1 Then
@@ -1154,7 +1165,7 @@ Public Class frm_Ftp_Send
 
         Try
 
-            Dim request As New System.Net.WebClient
+            Using request As New System.Net.WebClient
 
             request.Credentials = New System.Net.NetworkCredential(X_Login_Ftp, X_Pwd_Ftp)
 
@@ -1163,7 +1174,8 @@ Public Class frm_Ftp_Send
             ' X_Ftp_Server, so the server path must end with its own separator. UploadFile blocks
             ' the UI thread, so the form neither repaints nor handles timer ticks until it
             ' returns.
-            request.UploadFile(x_FTP_Path & "/" & X_Log, X_Per_Log & "\" & X_Log)
+            request.UploadFile(x_FTP_Path & X_Log, X_Per_Log & "\" & X_Log)
+            End Using
 
         Catch ex As Exception
             ' Any exception from creating the client or from the upload ends here. The message box
