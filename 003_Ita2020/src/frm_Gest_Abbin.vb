@@ -48,6 +48,8 @@ Public Class frm_Gest_Abbin
     Private Sub frm_Gest_Abbin_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         'Salvataggio della Posizione di chiusura del Form
         Salva_Pos()
+        X_Con_Ita.Dispose()
+        X_Con_Dbg.Dispose()
         Me.Dispose()
     End Sub
 
@@ -142,6 +144,7 @@ Public Class frm_Gest_Abbin
             Dim myBrush As Drawing2D.LinearGradientBrush
             myBrush = New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), Color.Cyan, Color.Yellow)
             e.Graphics.FillRectangle(myBrush, 0, 0, Me.Width, Me.Height)
+            myBrush.Dispose()
         End If
     End Sub
     Private Sub frm_Gest_Abbin_SizeChanged(sender As Object, e As System.EventArgs) Handles Me.SizeChanged
@@ -160,6 +163,7 @@ Public Class frm_Gest_Abbin
         btn_F10.Enabled = False
         btn_F10.Visible = False
         btn_Canc_F10.Visible = True
+        btn_Canc_F10.Enabled = True
         lbl_F_10.Text = Trim(X_Cal_Abb)
         ' X_Id_Log_sc comes from column 12 (ID_LOG) of the row last accepted by dgv_Log_CellClick.
         ' Salva turns this label back into a number.
@@ -182,6 +186,7 @@ Public Class frm_Gest_Abbin
         btn_F11.Enabled = False
         btn_F11.Visible = False
         btn_Canc_F11.Visible = True
+        btn_Canc_F11.Enabled = True
         ' Only the newest slot can be undone. Once F11 is taken the F10 cancel button is disabled,
         ' and btn_Canc_F11_Click enables it again.
         btn_Canc_F10.Enabled = False
@@ -299,6 +304,7 @@ Public Class frm_Gest_Abbin
 
     Private Sub btn_Clear_Click(sender As Object, e As System.EventArgs) Handles btn_Clear.Click
 
+        X_Del_Abb = False
         lbl_Id_F10.Text = ""
         lbl_Id_F11.Text = ""
         lbl_Id_F12.Text = ""
@@ -417,7 +423,8 @@ Public Class frm_Gest_Abbin
                 sSQL(0) = sSQL(0) & "ORDER BY CALL_LOG"
             Case 1
                 'Crea_sSQL_1 - Conta ABBIN_LOG "Y"
-                sSQL(1) = "SELECT COUNT(*) AS X_Tot FROM ELENCO_LOG WHERE ABBIN_LOG = 'Y'"
+                sSQL(1) = "SELECT COUNT(*) AS X_Tot FROM ELENCO_LOG WHERE ABBIN_LOG = 'Y' "
+                sSQL(1) = sSQL(1) & "AND YEAR_LOG = " & X_Anno_Use
             Case 2
                 'Crea_sSQL_2 - Aggiorna LOG come abbinato con Id_Log e tipo di Abbinamento
                 sSQL(2) = "UPDATE ELENCO_LOG SET "
@@ -506,6 +513,7 @@ Public Class frm_Gest_Abbin
             X_Form_Pos_X = CInt((X_rdr("POS_X").ToString()))
             X_Form_Pos_Y = CInt((X_rdr("POS_Y").ToString()))
         End While
+        X_rdr.Close()
         Me.Location = New Point(X_Form_Pos_X, X_Form_Pos_Y)
 
     End Sub
@@ -536,6 +544,7 @@ Public Class frm_Gest_Abbin
         While X_rdr.Read()
             lbl_Use.Text = X_rdr("CALL_LOG").ToString() & " " & X_rdr("OPER_LOG").ToString()
         End While
+        X_rdr.Close()
 
     End Sub
 
@@ -551,6 +560,7 @@ Public Class frm_Gest_Abbin
             X_Num_Log_P = CInt((X_rdr("X_Nlog").ToString()))
 
         End While
+        X_rdr.Close()
 
     End Sub
     Private Sub Conta_Abbin()
@@ -564,6 +574,7 @@ Public Class frm_Gest_Abbin
         While X_rdr.Read()
             X_Num_Abb = CInt((X_rdr("X_Tot").ToString()))
         End While
+        X_rdr.Close()
         ' Setting this text also fires lbl_N_Ab_TextChanged, which enables or disables btn_Del_A.
         lbl_N_Ab.Text = Trim(Str(X_Num_Abb))
 
@@ -619,6 +630,7 @@ Public Class frm_Gest_Abbin
                 btn_F11.Visible = True
                 btn_F12.Visible = True
                 btn_Canc_F10.Visible = True
+                btn_Canc_F10.Enabled = True
                 btn_Canc_F11.Visible = False
                 btn_Canc_F12.Visible = False
             Case 2
@@ -671,6 +683,7 @@ Public Class frm_Gest_Abbin
                         lbl_Id_F12.Text = X_rdr("ID_LOG").ToString()
                 End Select
             End While
+            X_rdr.Close()
         Next
 
     End Sub
