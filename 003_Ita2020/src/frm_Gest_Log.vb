@@ -177,6 +177,7 @@ Public Class frm_Gest_Log
                  New Point(0, 0), New Point(0, Me.Width), c2, c3)
 
             e.Graphics.FillRectangle(m_BrushSC1, 0, 0, Me.Width, Me.Height)
+            m_BrushSC1.Dispose()
 
         End If
     End Sub
@@ -440,6 +441,7 @@ Public Class frm_Gest_Log
             X_Form_Pos_Y = CInt((tReader.Item("POS_Y")).ToString)
 
         End While
+        tReader.Dispose()
 
         Me.Location = New Point(X_Form_Pos_X, X_Form_Pos_Y)
 
@@ -658,6 +660,7 @@ Public Class frm_Gest_Log
             X_Log_Val(38) = (tReader.Item("OPER_M2")).ToString
             X_Log_Val(39) = (tReader.Item("ITA_EST")).ToString
         End While
+        tReader.Dispose()
 
         X_Con_Dbg.Close()
     End Sub
