@@ -62,8 +62,9 @@ Public Class frm_Info
     Private Sub frm_Info_Paint(ByVal sender As Object, ByVal e As PaintEventArgs) Handles Me.Paint
 
         If X_Color = True Then
-            Dim myBrush As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), Color.Yellow, Color.Lime)
-            e.Graphics.FillRectangle(myBrush, 0, 0, Me.Width, Me.Height)
+            Using myBrush As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), Color.Yellow, Color.Lime)
+                e.Graphics.FillRectangle(myBrush, 0, 0, Me.Width, Me.Height)
+            End Using
         End If
     End Sub
 
