@@ -253,6 +253,7 @@ Public Class frm_Ins_Anag_Log
                New Point(0, 0), New Point(0, Me.Height), c1, c2)
             e.Graphics.FillRectangle(linearGradientBrush, 0, 0, _
              Me.Width, Me.Height)
+            linearGradientBrush.Dispose()
         End If
     End Sub
 
@@ -650,6 +651,8 @@ Public Class frm_Ins_Anag_Log
 
 
         Loop
+        sr.Close()
+        X_Con_Dbg.Close()
 
 
     End Sub
@@ -693,6 +696,7 @@ Public Class frm_Ins_Anag_Log
         ' Asc returns the code in the system ANSI code page, so the extra codes accepted below
         ' depend on that page.
         ch = Asc(e.KeyChar)
+        X_Last_chr = If(txt_Oper_I.SelectionStart > 0, txt_Oper_I.Text.Substring(txt_Oper_I.SelectionStart - 1, 1), "")
 
         If ch = 8 And txt_Oper_I.TextLength > 0 Then
             e.KeyChar = Chr(ch)
@@ -767,6 +771,8 @@ Public Class frm_Ins_Anag_Log
 
 
         Loop
+        sr.Close()
+        X_Cmd.Dispose()
         ' A name with no match leaves the gender box empty, overwriting anything typed there. With
         ' several rows, the last one wins.
         txt_Gen_M.Text = X_Nome_t
