@@ -38,21 +38,25 @@ Partial Public Class frm_Log_Ita
                     Dim X_Col2 As Color = Color.Yellow
                     Dim X_M_Col As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), X_Col1, X_Col2)
                     e.Graphics.FillRectangle(X_M_Col, 0, 0, Me.Width, Me.Height)
+                    X_M_Col.Dispose()
                 Case "F10"
                     Dim X_Col1 As Color = Color.Cyan
                     Dim X_Col2 As Color = Color.Yellow
                     Dim X_M_Col As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), X_Col1, X_Col2)
                     e.Graphics.FillRectangle(X_M_Col, 0, 0, Me.Width, Me.Height)
+                    X_M_Col.Dispose()
                 Case "F11"
                     Dim X_Col1 As Color = Color.Cyan
                     Dim X_Col2 As Color = Color.Blue
                     Dim X_M_Col As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), X_Col1, X_Col2)
                     e.Graphics.FillRectangle(X_M_Col, 0, 0, Me.Width, Me.Height)
+                    X_M_Col.Dispose()
                 Case "F12"
                     Dim X_Col1 As Color = Color.Yellow
                     Dim X_Col2 As Color = Color.Lime
                     Dim X_M_Col As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), X_Col1, X_Col2)
                     e.Graphics.FillRectangle(X_M_Col, 0, 0, Me.Width, Me.Height)
+                    X_M_Col.Dispose()
             End Select
 
         End If
@@ -108,7 +112,7 @@ Partial Public Class frm_Log_Ita
             pic_Coll.Image = My.Resources.ResourceManager.GetObject(x_Col_Str)
         Else
 
-            For X_Ix = 0 To Len(X_Row(2))
+            For X_Ix = 0 To Len(X_Row(2)) - 1
                 x_Row_Car = X_Row(2).Substring(X_Ix, 1)
 
                 ' Codes 48 to 57 are the ASCII digits 0 to 9. Copying stops at the first
@@ -216,7 +220,7 @@ Partial Public Class frm_Log_Ita
         Dim X_Rice_C As String
 
 
-        If txt_Prefix.Text = "" Then
+        If Trim(txt_Prefix.Text) = "" Then
             txt_Prefix.Focus()
             Exit Sub
         End If
@@ -366,6 +370,8 @@ Partial Public Class frm_Log_Ita
         If X_Error Then
             lbl_Avvi.Text = "Quest Call non è un Italiano All'estero"
             lbl_Avvi.Visible = True
+            btn_Sav.Enabled = False
+            txt_Prog_R.Enabled = False
             Exit Sub
 
         End If
@@ -546,6 +552,7 @@ Partial Public Class frm_Log_Ita
         tst_New_Pv_P.BackColor = Color.DimGray
 
         X_Dupe = False
+        X_Annul = False
         X_Err_Num = 0
         X_Error = False
         X_Stroke = False
@@ -644,6 +651,7 @@ Partial Public Class frm_Log_Ita
     Private Sub btn_Ch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Ch.Click
 
         pan_Time.Visible = False
+        btn_Sav.Enabled = True
         If cmb_Date.Text <> "Select Date" Then
             lbl_Data.Text = cmb_Date.Text + " " + cmb_Ora.Text + ":" + cmb_Time.Text + ":00"
         Else
