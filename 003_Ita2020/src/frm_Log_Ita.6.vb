@@ -841,6 +841,7 @@ Partial Public Class frm_Log_Ita
             X_Con_Ita.Close()
             MsgBox("Errore nel salvataggio- Controlla ed eventualmente Inserisci nuovamente il Qso")
             btn_Clear.PerformClick()
+            Exit Sub
 
         End Try
 
