@@ -31,6 +31,7 @@ Public Class frm_Option
     ''' The form disposes itself after closing, so each use needs a new instance.
     ''' </summary>
     Private Sub frm_Option_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Call Salva_Pos()
         X_Con_ita.Close()
         X_Con_Dbg.Close()
         Me.Dispose()
@@ -105,11 +106,13 @@ Public Class frm_Option
             Dim Color2 As Color = Color.Yellow
             Dim MyBrush As New System.Drawing.Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), Color1, Color2)
             e.Graphics.FillRectangle(MyBrush, 0, 0, Me.Width, Me.Height)
+            MyBrush.Dispose()
         Else
             Dim Color1 As Color = Color.Transparent
             Dim Color2 As Color = Color.Transparent
             Dim MyBrush As New System.Drawing.Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), Color1, Color2)
             e.Graphics.FillRectangle(MyBrush, 0, 0, Me.Width, Me.Height)
+            MyBrush.Dispose()
         End If
     End Sub
 
@@ -331,6 +334,7 @@ Public Class frm_Option
             X_Con_ita.Open()
         End If
         Dim X_Reader As SqlCeDataReader = cmd.ExecuteReader()
+        Try
         Do While X_Reader.Read()
             X_Old_S(1) = X_Reader("COLOR_FORM").ToString
             X_Old_S(2) = X_Reader("ABIL_P20").ToString
@@ -344,7 +348,10 @@ Public Class frm_Option
             X_Old_S(10) = X_Reader("PER_DOWN_OLD").ToString
             X_Old_S(11) = X_Reader("ABIL_SITUA").ToString
         Loop
-        X_Con_ita.Close()
+        Finally
+            X_Reader.Close()
+            X_Con_ita.Close()
+        End Try
         Call Assegna_Dati()
     End Sub
     Private Sub Assegna_Stringhe()
@@ -466,13 +473,17 @@ Public Class frm_Option
             X_Con_ita.Open()
         End If
         Dim X_Reader As SqlCeDataReader = cmd.ExecuteReader()
+        Try
         Do While X_Reader.Read()
             ' The string is converted implicitly to Integer, so a non-numeric value raises an
             ' exception here.
             X_Form_Pos_X = X_Reader("POS_X").ToString
             X_Form_Pos_Y = X_Reader("POS_Y").ToString
         Loop
-        X_Con_ita.Close()
+        Finally
+            X_Reader.Close()
+            X_Con_ita.Close()
+        End Try
         Me.Location = New Point(X_Form_Pos_X, X_Form_Pos_Y)
 
     End Sub
