@@ -152,6 +152,7 @@ Public Class frm_Partecip
             Dim objectBrush As New LinearGradientBrush(New Point(0, 0), _
                                 New Point(0, Me.Width), Color.Yellow, Color.Green)
             e.Graphics.FillRectangle(objectBrush, 0, 0, Me.Width, Me.Height)
+            objectBrush.Dispose()
         End If
     End Sub
     '
@@ -334,7 +335,7 @@ Public Class frm_Partecip
 
                     Case 4  'Province
                         sSQL(1) = "SELECT CALL,OPER,M_F,PROV_RTX_SIG_IT,REG_RTX_SIG_IT,COUNTRY_RTX_IT,"
-                        sSQL(1) = sSQL(1) & "ABIL_NAZ,ABIL_SOSPESA,PRIMI_20_ITA,PREFIX,UNIT,PROV_RES_SIG,REG_RES_SIG FROM DIR_GEN "
+                        sSQL(1) = sSQL(1) & "ABIL_ITA,ABIL_SOSPESA,PRIMI_20_ITA,PREFIX,UNIT,PROV_RES_SIG,REG_RES_SIG FROM DIR_GEN "
                         sSQL(1) = sSQL(1) & "WHERE ABIL_ITA = 'Y' "
                         sSQL(1) = sSQL(1) & "AND ABIL_SOSPESA = 'N' "
                         sSQL(1) = sSQL(1) & "AND UNIT > 0 "
@@ -477,6 +478,7 @@ Public Class frm_Partecip
             X_Pref = dr("PREFIX").ToString
             cmb_Pref.Items.Add(X_Pref)
         End While
+        dr.Close()
         '
         cmb_Prov.Items.Clear()
         Dim X_Provinc As String = ""
@@ -490,6 +492,7 @@ Public Class frm_Partecip
             X_Provinc = ds("PROV_SIG").ToString
             cmb_Prov.Items.Add(X_Provinc)
         End While
+        ds.Close()
         '
         Dim X_Regione As String = ""
         cmb_Reg.Items.Clear()
@@ -504,6 +507,7 @@ Public Class frm_Partecip
             cmb_Reg.Items.Add(X_Regione)
 
         End While
+        dt.Close()
         '
     End Sub
     '
@@ -767,6 +771,7 @@ Public Class frm_Partecip
     End Sub
     '
     Private Sub cmb_Pref_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmb_Pref.SelectedIndexChanged
+        If Trim(cmb_Pref.Text) = "" Then Exit Sub
         X_Rdb = 6   ' etichetta Prefix x Valutaz. Display  
         Crea_sSQL(1)
         X_sSQL(0) = sSQL(1)
@@ -782,6 +787,7 @@ Public Class frm_Partecip
         ' search.
         Select Case X_Rdb
             Case 9  ' Unity
+                If Trim(txt_Uni_L.Text) = "" Then Exit Select
                 Crea_sSQL(9)
                 X_sSQL(0) = sSQL(9)
                 Show_Data()
