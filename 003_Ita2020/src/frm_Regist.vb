@@ -102,8 +102,9 @@ Public Class frm_Regist
         If X_Color Then
             Dim MyColorFrom As Color = Color.Lime
             Dim MyColorTo As Color = Color.Yellow
-            Dim myPanelBrush As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), MyColorFrom, MyColorTo)
-            e.Graphics.FillRectangle(myPanelBrush, 0, 0, Me.Width, Me.Height)
+            Using myPanelBrush As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), MyColorFrom, MyColorTo)
+                e.Graphics.FillRectangle(myPanelBrush, 0, 0, Me.Width, Me.Height)
+            End Using
         End If
     End Sub
     Private Sub frm_Regist_SizeChanged(sender As Object, e As System.EventArgs) Handles Me.SizeChanged
