@@ -40,9 +40,9 @@ Public Class frm_Volume
     End Sub
 
     Private Sub frm_Volume_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Closing is cancelled unless X_Esci is set, and only btn_Uscit_Click sets it, so the
+        ' Closing by the user is cancelled unless X_Esci is set, and only btn_Uscit_Click sets it, so the
         ' title-bar close button and Alt+F4 leave the window open.
-        If X_Esci = False Then
+        If X_Esci = False AndAlso e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True
         End If
     End Sub
@@ -117,10 +117,11 @@ Public Class frm_Volume
             aColor1 = Color.Yellow
             aColor2 = Color.Red
             ' The gradient runs top to bottom, from yellow to red.
-            Dim brush As New LinearGradientBrush( _
-                New Point(0, 0), New Point(0, Me.Width), _
+            Using brush As New LinearGradientBrush( _
+                New Point(0, 0), New Point(0, Me.Height), _
                 aColor1, aColor2)
-            e.Graphics.FillRectangle(brush, 0, 0, Me.Width, Me.Height)
+                e.Graphics.FillRectangle(brush, 0, 0, Me.Width, Me.Height)
+            End Using
         End If
     End Sub
 
@@ -194,6 +195,8 @@ Public Class frm_Volume
         While X_Lettore.Read
             Me.X_Vol_Old = ((X_Lettore("VAL_AUDIO")).ToString)
         End While
+        X_Lettore.Close()
+        X_Cmd.Dispose()
         ' All three levels start equal after a load.
         X_Value_Rif = Me.X_Vol_Old
         Me.X_Vol_New = Me.X_Vol_Old
