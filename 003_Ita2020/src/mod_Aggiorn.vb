@@ -17,6 +17,7 @@ Module mod_Aggiorn
         Dim X_Cmd As SqlCeCommand
         X_Com(0) = "SELECT * FROM AGG_STATUS WHERE CONTEST_TIPO = 2 AND TIPO_AGG= 'D'"
         X_Cmd = New SqlCeCommand(X_Com(0), X_Con_D)
+        Try
 
         If X_Con_D.State = ConnectionState.Closed Then
             X_Con_D.Open()
@@ -28,6 +29,7 @@ Module mod_Aggiorn
             X_Valo_Del = ((X_Reader_D("AGG_NUM_D")).ToString)
             X_Anno_Del = ((X_Reader_D("AGG_YEAR")).ToString)
         End While
+        X_Reader_D.Close()
 
         X_Com(1) = "SELECT * FROM AGG_STATUS WHERE CONTEST_TIPO = 2 AND TIPO_AGG= 'L'"
 
@@ -42,12 +44,15 @@ Module mod_Aggiorn
         While X_Reader_L.Read
             X_Valo_Lis = ((X_Reader_L("AGG_NUM_L")).ToString)
         End While
+        X_Reader_L.Close()
 
         ' This takes characters 3 and 4 of each number. For example, 0512 and 0703 give 12.03,
         ' followed by the year. A value shorter than 4 characters, including one left empty
         ' because no row matched, throws here.
         X_Agg_Num = X_Valo_Del.Substring(2, 2) & "." & X_Valo_Lis.Substring(2, 2) & "." & X_Anno_Del
+        Finally
         X_Con_D.Close()
+        End Try
 
     End Sub
 
