@@ -10,7 +10,7 @@ Module mod_Contest_Date
         Dim X_Comando As Sqlcecommand
         Dim X_Tx_Comando() As String
         Dim X_Continua As Boolean
-        Dim X_Lettore As Sqlcedatareader
+        Dim X_Lettore As Sqlcedatareader = Nothing
         Dim conn As SqlCeConnection
 
         conn = New SqlCeConnection("Data Source=|DataDirectory|\Ita_db.sdf;Password=YOUR_DB_PASSWORD")
@@ -29,6 +29,7 @@ Module mod_Contest_Date
             conn.Open()
         End If
 
+        Try
         X_Lettore = X_Comando.ExecuteReader
         X_Stringa = ""
         ' With several rows the last row wins. With no rows the shared fields keep their earlier
@@ -46,7 +47,10 @@ Module mod_Contest_Date
             X_Send_Log_Ou = X_Lettore("DAY_NUM_LOG").ToString '16/09/2014
         End While
 
-        conn.Close()
+        Finally
+            If X_Lettore IsNot Nothing Then X_Lettore.Close()
+            conn.Close()
+        End Try
 
         frm_Init.lbl_Tim_In.Text = X_Date_I(0) & " " & X_Time_I(0)
         frm_Init.lbl_Tim_End.Text = X_Date_I(1) & " " & X_Time_I(1)
