@@ -18,7 +18,7 @@ Module mod_Giorni
             X_Fuori_Term = "Ya"
             Exit Sub
         End If
-        If X_Ora_Att > X_Day_Ini Then
+        If X_Ora_Att > X_Day_Out Then
             frm_Init.lbl_Desc.Text = "Giorni"
             frm_Init.lbl_Day.Text = "+ " & Trim(Str(X_Ora_Att - X_Day_Ini))
             X_Fuori_Term = "Yd"
