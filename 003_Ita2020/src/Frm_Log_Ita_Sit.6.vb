@@ -399,10 +399,9 @@ Partial Public Class Frm_Log_Ita_Sit
             X_Con_Ita.Close()
             MsgBox("Errore nel salvataggio- Controlla ed eventualmente Inserisci nuovamente il Qso")
             btn_Clear.PerformClick()
+            Exit Sub
         End Try
 
-        ' This runs whether or not the insert succeeded, so the progressive number advances even
-        ' after the error message.
         X_Log_Prog = X_Log_Prog + 1
         lbl_Prog_I.Text = Trim(Str(X_Log_Prog))
         ' Lets the progressive label repaint before the next step.
