@@ -489,14 +489,13 @@ Public Class frm_Anag_Int_Log
             Exit Sub
         End If
 
-        ' In this box, '_', '-' and '.' need at least two characters before them; at length 1 they
-        ' fall through and are rejected. txt_Email_2 accepts them after one.
+        ' In this box, as in txt_Email_2, '_', '-' and '.' need at least one character before them.
         If W_S = 95 And txt_Email_1.TextLength = 0 Then
             W_S = 0
             e.KeyChar = Chr(W_S)
             Exit Sub
         End If
-        If W_S = 95 And txt_Email_1.TextLength > 1 Then
+        If W_S = 95 And txt_Email_1.TextLength > 0 Then
             If X_Last_chr = Chr(W_S) Then
                 W_S = 0
             End If
@@ -509,7 +508,7 @@ Public Class frm_Anag_Int_Log
             e.KeyChar = Chr(W_S)
             Exit Sub
         End If
-        If W_S = 45 And txt_Email_1.TextLength > 1 Then
+        If W_S = 45 And txt_Email_1.TextLength > 0 Then
             If X_Last_chr = Chr(W_S) Then
                 W_S = 0
             End If
@@ -521,7 +520,7 @@ Public Class frm_Anag_Int_Log
             e.KeyChar = Chr(W_S)
             Exit Sub
         End If
-        If W_S = 46 And txt_Email_1.TextLength > 1 Then
+        If W_S = 46 And txt_Email_1.TextLength > 0 Then
             If X_Last_chr = Chr(W_S) Then
                 W_S = 0
             End If

@@ -489,15 +489,14 @@ Public Class frm_Anag_User
             e.KeyChar = Chr(i)
             Exit Sub
         End If
-        ' In this field '_', '-' and '.' are refused in the first two positions. A TextLength of 1
-        ' matches neither branch and ends in the drop at the bottom. From the third character on,
-        ' they are refused only when doubled.
+        ' In this field '_', '-' and '.' are refused in the first position. From the second
+        ' character on, they are refused only when doubled.
         If i = 95 And txt_Ema1_Us.TextLength = 0 Then
             i = 0
             e.KeyChar = Chr(i)
             Exit Sub
         End If
-        If i = 95 And txt_Ema1_Us.TextLength > 1 Then
+        If i = 95 And txt_Ema1_Us.TextLength > 0 Then
             If X_Last_chr = Chr(i) Then
                 i = 0
             End If
@@ -509,7 +508,7 @@ Public Class frm_Anag_User
             e.KeyChar = Chr(i)
             Exit Sub
         End If
-        If i = 45 And txt_Ema1_Us.TextLength > 1 Then
+        If i = 45 And txt_Ema1_Us.TextLength > 0 Then
             If X_Last_chr = Chr(i) Then
                 i = 0
             End If
@@ -521,7 +520,7 @@ Public Class frm_Anag_User
             e.KeyChar = Chr(i)
             Exit Sub
         End If
-        If i = 46 And txt_Ema1_Us.TextLength > 1 Then
+        If i = 46 And txt_Ema1_Us.TextLength > 0 Then
             If X_Last_chr = Chr(i) Then
                 i = 0
             End If
