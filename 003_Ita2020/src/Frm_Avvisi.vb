@@ -35,7 +35,7 @@ Public Class frm_Avvisi
         If X_Color Then
             Dim daColor As Color = Color.Yellow
             Dim aColor As Color = Color.Red
-            Using lgb As Drawing2D.LinearGradientBrush = New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), daColor, aColor)
+            Using lgb As Drawing2D.LinearGradientBrush = New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), daColor, aColor)
                 e.Graphics.FillRectangle(lgb, 0, 0, Me.Width, Me.Height) 'Il tratto iniziale fa capire in che posizione si deve 
             End Using
         End If

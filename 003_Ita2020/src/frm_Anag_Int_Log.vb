@@ -99,7 +99,7 @@ Public Class frm_Anag_Int_Log
             Dim Color2 As Color = Color.Lime 'Color finale
 
             Dim LGBrush As System.Drawing.Drawing2D.LinearGradientBrush = _
-              New System.Drawing.Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), Color1, Color2)
+              New System.Drawing.Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), Color1, Color2)
             ' The gradient runs down from Yellow and reaches Lime only at y = Me.Width. With this
             ' layout (client area 606 x 360), the fill stops roughly 60% of the way to Lime.
             e.Graphics.FillRectangle(LGBrush, 0, 0, Me.Width, Me.Height)

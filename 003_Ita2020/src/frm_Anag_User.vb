@@ -115,7 +115,7 @@ Public Class frm_Anag_User
             Dim nColor1 As Color = Color.Lime
             Dim nColor2 As Color = Color.Yellow
 
-            Dim blend As New LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), nColor1, nColor2)
+            Dim blend As New LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), nColor1, nColor2)
 
             e.Graphics.FillRectangle(blend, 0, 0, Me.Width, Me.Height)
         End If

@@ -104,7 +104,7 @@ Public Class frm_Backup
         If X_Color = True Then
             Dim X_Color1 As Color = Color.Yellow
             Dim X_Color2 As Color = Color.Red
-            Using X_Lineargbrush As New System.Drawing.Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), X_Color1, X_Color2)
+            Using X_Lineargbrush As New System.Drawing.Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), X_Color1, X_Color2)
                 e.Graphics.FillRectangle(X_Lineargbrush, 0, 0, Me.Width, Me.Height)
             End Using
         End If

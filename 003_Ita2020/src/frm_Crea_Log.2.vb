@@ -140,7 +140,7 @@ Partial Public Class frm_Crea_Log
             Dim d2 As System.Drawing.Color = Color.Yellow
             ' The gradient depends on the form size, which is why SizeChanged invalidates the
             ' whole form.
-            Dim b As LinearGradientBrush = New LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), d1, d2)
+            Dim b As LinearGradientBrush = New LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), d1, d2)
 
             e.Graphics.FillRectangle(b, 0, 0, Me.Width, Me.Height)
             b.Dispose()

@@ -142,7 +142,7 @@ Public Class frm_Gest_Abbin
         If X_Color = True Then
 
             Dim myBrush As Drawing2D.LinearGradientBrush
-            myBrush = New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), Color.Cyan, Color.Yellow)
+            myBrush = New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), Color.Cyan, Color.Yellow)
             e.Graphics.FillRectangle(myBrush, 0, 0, Me.Width, Me.Height)
             myBrush.Dispose()
         End If

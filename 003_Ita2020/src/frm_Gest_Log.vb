@@ -174,7 +174,7 @@ Public Class frm_Gest_Log
             Dim c3 As Color = Color.Lime
 
             Dim m_BrushSC1 As System.Drawing.Drawing2D.LinearGradientBrush = New System.Drawing.Drawing2D.LinearGradientBrush( _
-                 New Point(0, 0), New Point(0, Me.Width), c2, c3)
+                 New Point(0, 0), New Point(0, Me.Height), c2, c3)
 
             e.Graphics.FillRectangle(m_BrushSC1, 0, 0, Me.Width, Me.Height)
             m_BrushSC1.Dispose()

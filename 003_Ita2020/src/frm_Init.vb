@@ -88,7 +88,7 @@ Public Class frm_Init
             Col_2 = Drawing.Color.Lime
 
             Dim point1 As New Point(0, 0)
-            Dim point2 As New Point(0, Me.Width)
+            Dim point2 As New Point(0, Me.Height)
 
             myLinearGradientBrush1 = New LinearGradientBrush(point1, point2, Col_1, Col_2)
 

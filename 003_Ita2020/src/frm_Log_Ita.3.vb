@@ -36,25 +36,25 @@ Partial Public Class frm_Log_Ita
 
                     Dim X_Col1 As Color = Color.Lime
                     Dim X_Col2 As Color = Color.Yellow
-                    Dim X_M_Col As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), X_Col1, X_Col2)
+                    Dim X_M_Col As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), X_Col1, X_Col2)
                     e.Graphics.FillRectangle(X_M_Col, 0, 0, Me.Width, Me.Height)
                     X_M_Col.Dispose()
                 Case "F10"
                     Dim X_Col1 As Color = Color.Cyan
                     Dim X_Col2 As Color = Color.Yellow
-                    Dim X_M_Col As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), X_Col1, X_Col2)
+                    Dim X_M_Col As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), X_Col1, X_Col2)
                     e.Graphics.FillRectangle(X_M_Col, 0, 0, Me.Width, Me.Height)
                     X_M_Col.Dispose()
                 Case "F11"
                     Dim X_Col1 As Color = Color.Cyan
                     Dim X_Col2 As Color = Color.Blue
-                    Dim X_M_Col As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), X_Col1, X_Col2)
+                    Dim X_M_Col As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), X_Col1, X_Col2)
                     e.Graphics.FillRectangle(X_M_Col, 0, 0, Me.Width, Me.Height)
                     X_M_Col.Dispose()
                 Case "F12"
                     Dim X_Col1 As Color = Color.Yellow
                     Dim X_Col2 As Color = Color.Lime
-                    Dim X_M_Col As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), X_Col1, X_Col2)
+                    Dim X_M_Col As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), X_Col1, X_Col2)
                     e.Graphics.FillRectangle(X_M_Col, 0, 0, Me.Width, Me.Height)
                     X_M_Col.Dispose()
             End Select

@@ -159,7 +159,7 @@ Public Class frm_Log_Modif
             Dim color1 As Color = Color.Yellow
             Dim color2 As Color = Color.Red
             'se si ridimensiona il form ridisegno o ricalcolo lo sfondo sfumato 
-            Dim brush As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), color1, color2)
+            Dim brush As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), color1, color2)
             e.Graphics.FillRectangle(brush, 0, 0, Me.Width, Me.Height)
         End If
     End Sub

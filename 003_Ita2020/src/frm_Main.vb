@@ -85,7 +85,7 @@ Public Class frm_Main
 
     Private Sub frm_Main_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         If X_Color = True Then
-            Dim myBrush As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), Color.Yellow, Color.Lime)
+            Dim myBrush As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), Color.Yellow, Color.Lime)
             e.Graphics.FillRectangle(myBrush, 0, 0, Me.Width, Me.Height)
         End If
     End Sub

@@ -104,13 +104,13 @@ Public Class frm_Option
         If X_Color = True Then
             Dim Color1 As Color = Color.Cyan
             Dim Color2 As Color = Color.Yellow
-            Dim MyBrush As New System.Drawing.Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), Color1, Color2)
+            Dim MyBrush As New System.Drawing.Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), Color1, Color2)
             e.Graphics.FillRectangle(MyBrush, 0, 0, Me.Width, Me.Height)
             MyBrush.Dispose()
         Else
             Dim Color1 As Color = Color.Transparent
             Dim Color2 As Color = Color.Transparent
-            Dim MyBrush As New System.Drawing.Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), Color1, Color2)
+            Dim MyBrush As New System.Drawing.Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), Color1, Color2)
             e.Graphics.FillRectangle(MyBrush, 0, 0, Me.Width, Me.Height)
             MyBrush.Dispose()
         End If

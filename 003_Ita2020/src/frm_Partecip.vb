@@ -150,7 +150,7 @@ Public Class frm_Partecip
             ' The gradient is drawn only when X_Color is set. Otherwise the form keeps its normal
             ' background.
             Dim objectBrush As New LinearGradientBrush(New Point(0, 0), _
-                                New Point(0, Me.Width), Color.Yellow, Color.Green)
+                                New Point(0, Me.Height), Color.Yellow, Color.Green)
             e.Graphics.FillRectangle(objectBrush, 0, 0, Me.Width, Me.Height)
             objectBrush.Dispose()
         End If

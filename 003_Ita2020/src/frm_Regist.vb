@@ -102,7 +102,7 @@ Public Class frm_Regist
         If X_Color Then
             Dim MyColorFrom As Color = Color.Lime
             Dim MyColorTo As Color = Color.Yellow
-            Using myPanelBrush As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Width), MyColorFrom, MyColorTo)
+            Using myPanelBrush As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), MyColorFrom, MyColorTo)
                 e.Graphics.FillRectangle(myPanelBrush, 0, 0, Me.Width, Me.Height)
             End Using
         End If
