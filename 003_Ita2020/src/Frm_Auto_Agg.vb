@@ -106,6 +106,7 @@ Public Class frm_Auto_Agg
             Dim X_Color1 As Color = Drawing.Color.Red
             Dim linGrBrush As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Height), X_Color, X_Color1)
             e.Graphics.FillRectangle(linGrBrush, 0, 0, Width, Height)
+            linGrBrush.Dispose()
         End If
     End Sub
     Private Sub frm_Auto_Agg_SizeChanged(sender As Object, e As System.EventArgs) Handles Me.SizeChanged

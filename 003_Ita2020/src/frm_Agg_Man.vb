@@ -74,6 +74,7 @@ Public Class frm_Agg_Man
             Dim clrBase As Color = Color.Red
             Dim lgb As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), clrTop, clrBase)
             e.Graphics.FillRectangle(lgb, 0, 0, Me.Width, Me.Height)
+            lgb.Dispose()
         End If
     End Sub
 

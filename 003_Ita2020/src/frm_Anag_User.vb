@@ -118,6 +118,7 @@ Public Class frm_Anag_User
             Dim blend As New LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), nColor1, nColor2)
 
             e.Graphics.FillRectangle(blend, 0, 0, Me.Width, Me.Height)
+            blend.Dispose()
         End If
     End Sub
 

@@ -118,6 +118,7 @@ Public Class frm_Import_Log
             Dim myEndColor As Color = Color.Green
             Dim myBrush As LinearGradientBrush = New LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), myStartColor, myEndColor)
             e.Graphics.FillRectangle(myBrush, 0, 0, Me.Width, Me.Height)
+            myBrush.Dispose()
         End If
     End Sub
 

@@ -93,6 +93,7 @@ Public Class frm_Init
             myLinearGradientBrush1 = New LinearGradientBrush(point1, point2, Col_1, Col_2)
 
             e.Graphics.FillRectangle(myLinearGradientBrush1, 0, 0, Me.Width, Me.Height)
+            myLinearGradientBrush1.Dispose()
 
         End If
 

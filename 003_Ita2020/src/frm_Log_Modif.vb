@@ -161,6 +161,7 @@ Public Class frm_Log_Modif
             'se si ridimensiona il form ridisegno o ricalcolo lo sfondo sfumato 
             Dim brush As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), color1, color2)
             e.Graphics.FillRectangle(brush, 0, 0, Me.Width, Me.Height)
+            brush.Dispose()
         End If
     End Sub
 

@@ -144,6 +144,7 @@ Public Class frm_Mod_Qso
             Dim cl2 As Color = Color.OrangeRed
             Dim Gr As New LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), cl1, cl2)
             e.Graphics.FillRectangle(Gr, 0, 0, Me.Width, Me.Height)
+            Gr.Dispose()
         End If
     End Sub
 

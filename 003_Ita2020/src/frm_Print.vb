@@ -221,6 +221,7 @@ Public Class frm_Print
                  As New Drawing2D.LinearGradientBrush(New Point(0, 0), _
                  New Point(0, Me.Height), Col1, col2)
             e.Graphics.FillRectangle(gradientBrush, 0, 0, Me.Width, Me.Height)
+            gradientBrush.Dispose()
         End If
 
 

@@ -127,6 +127,7 @@ Public Class frm_Restore
         If X_Color Then
             fillBrush = New System.Drawing.Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(0, Me.Height), Color.Yellow, Color.Red)
             e.Graphics.FillRectangle(fillBrush, 0, 0, Me.Width, Me.Height)
+            fillBrush.Dispose()
         End If
 
 
