@@ -896,12 +896,19 @@ Public Class frm_Anag_User
                 If X_Con_Dbg.State = ConnectionState.Closed Then
                     X_Con_Dbg.Open()
                 End If
+                Dim W_Prov As String = X_Prov_Cer
+                Dim W_Reg As String = lbl_Reg_Rt_Us.Text
                 Dim X_Reader As SqlCeDataReader
                 X_Reader = X_Cmd.ExecuteReader
                 Do While X_Reader.Read
                     lbl_Reg_Rt_Us.Text = (X_Reader("REG_SIG")).ToString()
+                    W_Reg = lbl_Reg_Rt_Us.Text
                     cmb_Country_F.Text = (X_Reader("PREFIX")).ToString()
                 Loop
+                ' A new prefix raises cmb_Country_F_SelectedIndexChanged, which may clear or replace the
+                ' chosen province and region, so both are set again.
+                lbl_Reg_Rt_Us.Text = W_Reg
+                cmb_Pvrt_U.Text = W_Prov
                 Call Legge_Country()
 
         End Select
