@@ -350,6 +350,14 @@ Public Class LogManagementTests
             Dal_Menu(Of frm_Gest_Abbin)(X_Dlg, Function(m) m.GestioneMultilogToolStripMenuItem,
                 Sub(a)
                     Click(a.btn_Del_A)
+                    Click(a.btn_Clear)
+                    Click(a.btn_Sav)
+                    Click(a.btn_Uscit)
+                End Sub)
+            Assert.Equal({"YF10", "YF11", "NN"}, X_Chiavi())
+            Dal_Menu(Of frm_Gest_Abbin)(X_Dlg, Function(m) m.GestioneMultilogToolStripMenuItem,
+                Sub(a)
+                    Click(a.btn_Del_A)
                     Click(a.btn_Sav)
                     Click(a.btn_Uscit)
                 End Sub)

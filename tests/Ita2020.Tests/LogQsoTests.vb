@@ -215,6 +215,21 @@ Public Class LogQsoTests
         Assert.Equal("2", Elenco("PROG_LOG"))
     End Sub
 
+    ''' <summary>A Delete dropped with Clear: the next QSO is saved and the last one stays.</summary>
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub A_Delete_Dropped_With_Clear_Does_Not_Run_On_The_Next_Save(ByVal X_Sit As Boolean)
+        Qso(1, "1AT6", 1, "MI", "LOM")
+        Nel_Log(X_Sit, Sub(f, d)
+                           Riga(Ctl(f, "dgv_Log"), 0)
+                           Press(f, Keys.D Or Keys.Alt Or Keys.Shift)
+                           Click(Ctl(f, "btn_Clear"))
+                           Registra(f, "1", "5", "4")
+                       End Sub)
+        Assert.Equal({"1AT6", "1AT5"}, Qsos("CALL_COL"))
+    End Sub
+
     ''' <summary>
     ''' Job 4: on a paper log, frm_Mod_Qso (the grid row's ID_COL) changes a QSO's date and then its mode (COD_MOD MDT-MMO);
     ''' a second QSO is annulled with Annulla, Salva, after that modify: it stays ANU.
@@ -450,12 +465,16 @@ Public Class LogQsoTests
         Assert.Equal({"20/1AT5 GERMANIA 14 EU EUROPE", "1AT6 ITALIA   "}, Qsos("CALL_COL", "COUNTRY_COL", "CQ_ZONE", "AT_CONT", "CONT_DESC"))
     End Sub
 
-    ''' <summary>The log's own call and the members of the multi (CALL_M1) are refused by the lookup.</summary>
+    ''' <summary>
+    ''' The log's own call, the members of the multi (CALL_M1) and a station of another country that is not Italian abroad are
+    ''' refused by the lookup; the last can't be saved with Enter either.
+    ''' </summary>
     <Theory>
     <InlineData(False)>
     <InlineData(True)>
-    Public Sub Own_Call_And_Multi_Members_Are_Refused(ByVal X_Sit As Boolean)
+    Public Sub Own_Call_Multi_Members_And_A_Station_Not_Abroad_Are_Refused(ByVal X_Sit As Boolean)
         Sql("Ita_db", "UPDATE ELENCO_LOG SET CALL_M0 = '1AT7', CALL_M1 = '1AT6'")
+        SeedStation(20, "AT", 5, "JOHN")
         Nel_Log(X_Sit, Sub(f, d)
                            Cerca(f, "1", "7")
                            Assert.Equal("Non puoi mettere a Log il Tuo Nominativo", CStr(Ctl(f, "lbl_Avvi").Text))
@@ -463,6 +482,10 @@ Public Class LogQsoTests
                            Cerca(f, "1", "6")
                            Assert.Contains("componenti", CStr(Ctl(f, "lbl_Avvi").Text))
                            Assert.False(CBool(Ctl(f, "btn_Sav").Enabled))
+                           Click(Ctl(f, "btn_Clear"))
+                           Cerca(f, "20", "5")
+                           Assert.Equal("Quest Call non è un Italiano All'estero", CStr(Ctl(f, "lbl_Avvi").Text))
+                           Assert.False(CBool(Ctl(f, "txt_Prog_R").Enabled))
                        End Sub)
     End Sub
 

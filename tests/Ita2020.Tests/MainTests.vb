@@ -45,11 +45,13 @@ Public Class MainTests
         End Using
     End Sub
 
-    ''' <summary>DATE_CONTEST holds a window of today; the clock then sets the light and X_Ft as it ticks.</summary>
+    ''' <summary>DATE_CONTEST holds a window around today; the clock then sets the light and X_Ft as it ticks.</summary>
     <Theory>
     <InlineData(0, -60, 0, 60, "N")>
     <InlineData(0, 2, 1, 0, "A")>
     <InlineData(-1, 0, 0, -2, "P")>
+    <InlineData(0, 2, 0, 60, "A")>
+    <InlineData(-1, 0, 1, 0, "N")>
     Public Sub The_Clock_Sets_The_Contest_Light_From_The_Date_Contest_Window(X_Day_From As Integer, X_From As Integer,
                                                                              X_Day_To As Integer, X_To As Integer, X_Atteso As String)
         Dim X_Now As Date = Date.Now

@@ -206,6 +206,26 @@ Public Class NetTests
         Assert.Equal({"N", "0"}, {CStr(X_Riga(0)), CStr(X_Riga(1))})
     End Sub
 
+    ''' <summary>The test log (LOG_NUM 0), with its QSOs, is not sent: the form says so and Send stays disabled.</summary>
+    <Fact>
+    Public Sub The_Test_Log_Is_Not_Sent()
+        Sql("Ita_db", "UPDATE ELENCO_LOG SET LOG_NUM = 0")
+        Sql("Ita_db", "UPDATE LOG_ITA SET NUM_LOG = 0")
+        Dim X_Testo As String = "", X_Abil As Boolean = True
+        Using X_Dlg As New Dialogs
+            Dim X_Main As frm_Main = Avvia(X_Dlg)
+            X_Dlg.OnDialog("frm_Ftp_Send") = Sub(f)
+                                                 Dim X_Frm As frm_Ftp_Send = DirectCast(f, frm_Ftp_Send)
+                                                 X_Testo = X_Frm.rtb_Avv_Send.Text
+                                                 X_Abil = X_Frm.btn_Send.Enabled
+                                                 Click(X_Frm.btn_Uscit)
+                                             End Sub
+            Click(X_Main.tsm_Ftp_Send)
+        End Using
+        Assert.Equal("Il Log di Test non può essere Inviato al Contest Manager", X_Testo)
+        Assert.False(X_Abil)
+    End Sub
+
     ''' <summary>Offline the send form and the update form say so; the update form then counts down to its close.</summary>
     <Fact>
     Public Sub Offline_The_Send_And_The_Update_Say_So_And_Do_Nothing()
