@@ -89,11 +89,16 @@ Public Class MainTests
         Dim X_Errori As New List(Of String)
         Using X_Dlg As New Dialogs
             Avvia(X_Dlg)
+            ' Each clock tick reads the log forms' default instances and so makes them again once closed. Mono owns a form's
+            ' new ContextMenuStrip by the running dialog, which fails while a dialog that has disposed itself is still
+            ' ending; so the ticks that make them are let run here, with no dialog open.
+            Pump(1100)
             For Each X_Voce As KeyValuePair(Of ToolStripMenuItem, String) In X_Voci
                 X_Dlg.OnDialog(X_Voce.Value) = AddressOf Chiudi
                 Try
                     Assert.True(X_Voce.Key.Enabled, "disabled")
                     Click(X_Voce.Key)
+                    If X_Voce.Value = "frm_Log_Ita" Then Pump(1100)
                     Assert.Contains(X_Voce.Value, X_Dlg.Seen)
                 Catch ex As Exception
                     X_Errori.Add(X_Voce.Value & ": " & If(ex.InnerException, ex).Message)
