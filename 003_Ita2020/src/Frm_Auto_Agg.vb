@@ -53,7 +53,7 @@ Public Class frm_Auto_Agg
         Me.Dispose()
     End Sub
     Private Sub frm_Auto_Agg_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        If Not Me.X_Esci Then
+        If Not Me.X_Esci AndAlso e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True
         End If
     End Sub

@@ -7,10 +7,10 @@ Public Class frm_Avvisi
     End Sub
 
     ''' <summary>
-    ''' Cancels every close unless X_Esci is set, so Alt+F4 and other closes are ignored.
+    ''' Cancels every close by the user unless X_Esci is set, so Alt+F4 and other closes are ignored.
     ''' </summary>
     Private Sub frm_Avvisi_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If Not X_Esci Then
+        If Not X_Esci AndAlso e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True
         End If
     End Sub

@@ -80,9 +80,9 @@ Public Class frm_Indir_Util
     '
     Private Sub frm_Indir_Util_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' The window closes only after X_Esci is set to True, which btn_Clos_Click does for the
-        ' Uscita button and F2. Every other close request, such as the title bar button, is
-        ' cancelled here.
-        If Not X_Esci Then
+        ' Uscita button and F2. Every other close request by the user, such as the title bar
+        ' button, is cancelled here.
+        If Not X_Esci AndAlso e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True
         End If
     End Sub

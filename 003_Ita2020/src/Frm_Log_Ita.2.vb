@@ -19,9 +19,9 @@ Partial Public Class frm_Log_Ita
 
     Private Sub frm_Log_Ita_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
-        ' The window closes only when X_Esci is True; any other close request is cancelled and the
-        ' form stays open.
-        If X_Esci = False Then
+        ' The window closes only when X_Esci is True; any other close request by the user is
+        ' cancelled and the form stays open.
+        If X_Esci = False AndAlso e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True
         End If
 

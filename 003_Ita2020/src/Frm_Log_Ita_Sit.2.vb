@@ -60,7 +60,7 @@ Partial Public Class Frm_Log_Ita_Sit
 
         ' Closing is cancelled unless X_Esci is set, so the window's close box alone never closes
         ' the form.
-        If X_Esci = False Then
+        If X_Esci = False AndAlso e.CloseReason = CloseReason.UserClosing Then
 
             e.Cancel = True
 

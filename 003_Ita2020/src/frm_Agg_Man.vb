@@ -33,7 +33,7 @@ Public Class frm_Agg_Man
     End Sub
 
     Private Sub frm_Agg_Man_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If X_Esci = False Then
+        If X_Esci = False AndAlso e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True
         End If
     End Sub

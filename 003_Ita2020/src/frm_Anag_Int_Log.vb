@@ -48,7 +48,7 @@ Public Class frm_Anag_Int_Log
     Private Sub frm_Anag_Int_Log_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Only btn_Usit_01 or F2 sets X_Esci, so the title-bar close button and Alt+F4 are
         ' cancelled.
-        If X_Esci = False Then
+        If X_Esci = False AndAlso e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True
         End If
     End Sub

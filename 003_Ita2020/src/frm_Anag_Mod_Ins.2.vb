@@ -28,7 +28,7 @@ Partial Public Class frm_Anag_Mod_Ins
 
         ' Closing is cancelled unless X_Esci is True, and here only btn_Usit_02_Click sets it, so
         ' the title-bar close button and Alt+F4 do nothing; use F2 or the exit button.
-        If X_Esci = False Then e.Cancel = True
+        If X_Esci = False AndAlso e.CloseReason = CloseReason.UserClosing Then e.Cancel = True
 
     End Sub
 

@@ -14,7 +14,7 @@ Public Class frm_Anag_User
     Dim X_Con_Dbg As New SqlServerCe.SqlCeConnection("Data Source=|DataDirectory|\Db_Gen.db.sdf;Password=YOUR_DB_PASSWORD")
     Dim X_Con_Ita As New SqlServerCe.SqlCeConnection("Data Source=|DataDirectory|\Ita_db.sdf;Password=YOUR_DB_PASSWORD")
     ''' <summary>
-    ''' FormClosing cancels every close while this is False. Only the Exit button or F2 sets it, so
+    ''' FormClosing cancels every close by the user while this is False. Only the Exit button or F2 sets it, so
     ''' the title-bar close does nothing.
     ''' </summary>
     Dim X_Esci As Boolean = False
@@ -64,7 +64,7 @@ Public Class frm_Anag_User
     End Sub
 
     Private Sub frm_Anag_User_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        If Not X_Esci Then
+        If Not X_Esci AndAlso e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True
         End If
     End Sub

@@ -44,7 +44,7 @@ Public Class frm_Backup
     Private Sub frm_Backup_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Closing is cancelled unless X_esci is set, so the title-bar close does nothing; only
         ' btn_Op_exit_Click, called by the Exit button, F2 or the countdown, lets the form close.
-        If X_esci = False Then
+        If X_esci = False AndAlso e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True
         End If
     End Sub

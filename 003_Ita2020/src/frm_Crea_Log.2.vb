@@ -21,7 +21,7 @@ Partial Public Class frm_Crea_Log
     ''' first.
     ''' </summary>
     Private Sub frm_Crea_Log_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If X_Esci = False Then
+        If X_Esci = False AndAlso e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True
             Exit Sub
         End If

@@ -97,7 +97,7 @@ Public Class frm_Export
 
         ' Closing is cancelled unless X_Esci was set, so the title-bar close button does nothing.
         ' Only btn_Exi_Click (also reached with F2) can close the window.
-        If X_Esci = False Then
+        If X_Esci = False AndAlso e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True
         End If
 

@@ -96,7 +96,7 @@ Public Class frm_Ftp_Send
         ' Closing is refused until X_Esci is set. Only btn_Uscit_Click sets it, reached from the
         ' button, from F2 and from the countdown. The title-bar close therefore does nothing, and
         ' a disabled btn_Uscit keeps the form open during a send.
-        If Not X_Esci Then e.Cancel = True
+        If Not X_Esci AndAlso e.CloseReason = CloseReason.UserClosing Then e.Cancel = True
     End Sub
 
     Private Sub frm_Ftp_Send_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown

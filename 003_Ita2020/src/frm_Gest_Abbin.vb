@@ -54,7 +54,7 @@ Public Class frm_Gest_Abbin
     End Sub
 
     Private Sub frm_Gest_Abbin_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        If X_Esci = False Then
+        If X_Esci = False AndAlso e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True
         End If
 

@@ -72,7 +72,7 @@ Public Class frm_Gest_Log
     ''' </summary>
     Private Sub frm_Gest_Log_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
-        If X_Esci = False Then
+        If X_Esci = False AndAlso e.CloseReason = CloseReason.UserClosing Then
 
             e.Cancel = True
 

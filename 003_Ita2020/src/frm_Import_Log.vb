@@ -55,7 +55,7 @@ Public Class frm_Import_Log
 
         ' Closing is refused unless btn_Exi_Click set X_Esci, so the title-bar button and Alt+F4
         ' do nothing.
-        If X_Esci = False Then
+        If X_Esci = False AndAlso e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True
         End If
     End Sub

@@ -26,7 +26,7 @@ Public Class frm_Info
     Private Sub frm_Info_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         ' Closing is refused unless X_Esci is set, and only btn_Exi_Click sets it. So the
         ' title-bar close button is ignored, and the timer closes the form through that same path.
-        If X_Esci = False Then
+        If X_Esci = False AndAlso e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True
         End If
     End Sub

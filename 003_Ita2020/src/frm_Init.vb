@@ -27,9 +27,9 @@ Public Class frm_Init
 
     Private Sub frm_Init_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
-        ' Any close is cancelled until X_Esci is set, and only the timer tick sets it, so other
+        ' Any close by the user is cancelled until X_Esci is set, and only the timer tick sets it, so other
         ' close requests are ignored until then.
-        If X_Esci = False Then
+        If X_Esci = False AndAlso e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True
             Return
         End If

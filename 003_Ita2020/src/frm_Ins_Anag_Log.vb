@@ -34,9 +34,9 @@ Public Class frm_Ins_Anag_Log
     End Sub
 
     Private Sub frm_Ins_Anag_Log_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Only btn_Exi_M_Click sets X_Esci, so any other close request, Alt+F4 included, is
+        ' Only btn_Exi_M_Click sets X_Esci, so any other close by the user, Alt+F4 included, is
         ' cancelled. Exit, F2 and a successful save are the only ways out.
-        If X_Esci = False Then e.Cancel = True
+        If X_Esci = False AndAlso e.CloseReason = CloseReason.UserClosing Then e.Cancel = True
     End Sub
 
     Private Sub frm_Ins_Anag_Log_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown

@@ -67,7 +67,7 @@ Public Class frm_Log_Modif
     Private Sub frm_Log_Modif_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' The close is cancelled unless X_Esci was set, so only Exit (button or F2) can close the
         ' dialog.
-        If X_Esci = False Then
+        If X_Esci = False AndAlso e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True
         End If
     End Sub

@@ -67,11 +67,11 @@ Public Class frm_Mod_Qso
     End Sub
 
     ''' <summary>
-    ''' Any close not started through btn_Uscit_Click is cancelled. This covers closes from the
-    ''' system or from the keyboard, which matters because the form has no border.
+    ''' Any close by the user not started through btn_Uscit_Click is cancelled. This covers closes
+    ''' from the keyboard, which matters because the form has no border.
     ''' </summary>
     Private Sub frm_Mod_Qso_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If X_Esci = False Then
+        If X_Esci = False AndAlso e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True
         End If
     End Sub

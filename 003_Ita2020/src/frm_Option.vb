@@ -42,7 +42,7 @@ Public Class frm_Option
     ''' title-bar close and Alt+F4 do nothing, while Exit, F2 and a successful Save close the form.
     ''' </summary>
     Private Sub frm_Option_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If X_Esci = False Then
+        If X_Esci = False AndAlso e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True
         End If
     End Sub

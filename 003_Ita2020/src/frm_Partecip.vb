@@ -78,7 +78,7 @@ Public Class frm_Partecip
     Private Sub frm_Partecip_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Closing is refused unless btn_Exi_Click (button or F2) set X_Esci first, so the
         ' title-bar close does nothing.
-        If X_Esci = False Then
+        If X_Esci = False AndAlso e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True
         End If
     End Sub

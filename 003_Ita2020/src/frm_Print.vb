@@ -20,7 +20,7 @@ Public Class frm_Print
     ''' </summary>
     Private X_Form_Num As Integer = 21
     ''' <summary>
-    ''' While this is False, FormClosing cancels every close. Only btn_Exi_Click sets it, and F2
+    ''' While this is False, FormClosing cancels every close by the user. Only btn_Exi_Click sets it, and F2
     ''' reaches it as well.
     ''' </summary>
     Private X_Esci As Boolean
@@ -110,7 +110,7 @@ Public Class frm_Print
     Private Sub frm_Print_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Title-bar close and Alt+F4 are refused, which leaves the Exit button or F2 as the only
         ' way out.
-        If X_Esci = False Then
+        If X_Esci = False AndAlso e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True
         End If
     End Sub

@@ -42,7 +42,7 @@ Public Class frm_Regist
     End Sub
     Private Sub frm_Regist_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' The form stays open unless X_Esci is True, and only a completed registration sets it.
-        If Not X_Esci Then
+        If Not X_Esci AndAlso e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True
         End If
     End Sub

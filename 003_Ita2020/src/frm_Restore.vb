@@ -42,7 +42,7 @@ Public Class frm_Restore
 
         ' Closing is cancelled unless X_esci is set, so the close box and Alt+F4 do nothing; only
         ' btn_Exit_Click, F2 and the timer close the form.
-        If X_esci = False Then
+        If X_esci = False AndAlso e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True
         End If
 
