@@ -310,7 +310,7 @@ Partial Public Class Frm_Log_Ita_Sit
 
         Calcolo_Score() 'Score QSO
 
-        txt_Prefix.Focus()
+        Me.ActiveControl = txt_Prefix
 
     End Sub
 
