@@ -1,4 +1,4 @@
-''' <summary>frm_Anag_Mod_Ins, the directory editor, opened as frm_Crea_Log and frm_Regist open it (issue 4).</summary>
+''' <summary>frm_Anag_Mod_Ins, the directory editor, opened as frm_Crea_Log and frm_Regist open it.</summary>
 Public Class AnagModInsTests
     Implements IDisposable
 

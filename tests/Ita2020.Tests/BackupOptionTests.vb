@@ -1,6 +1,6 @@
 Imports Ionic.Zip
 
-''' <summary>Backup, restore, options, volume, splash and useful addresses (issue 10), opened from frm_Main's menu.</summary>
+''' <summary>Backup, restore, options, volume, splash and useful addresses, opened from frm_Main's menu.</summary>
 Public Class BackupOptionTests
     Implements IDisposable
 

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Log management (issue 6): frm_Crea_Log, frm_Gest_Log with frm_Log_Modif, frm_Gest_Abbin, opened from frm_Main's
+''' Log management: frm_Crea_Log, frm_Gest_Log with frm_Log_Modif, frm_Gest_Abbin, opened from frm_Main's
 ''' menu. Every test starts with 1AT5 MARIO, 1AT6 LUCA and 1AT7 ANNA in the directory and a log of 1AT6 in use.
 ''' </summary>
 Public Class LogManagementTests

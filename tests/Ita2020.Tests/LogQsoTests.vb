@@ -1,5 +1,5 @@
 ''' <summary>
-''' Logging QSOs (issue 5): frm_Log_Ita and Frm_Log_Ita_Sit opened from frm_Main's menu, frm_Mod_Qso, frm_Ins_Anag_Log and the
+''' Logging QSOs: frm_Log_Ita and Frm_Log_Ita_Sit opened from frm_Main's menu, frm_Mod_Qso, frm_Ins_Anag_Log and the
 ''' log file. The operator 1AT7 (PAOLO) logs in log 1 of 2020; 1AT5 (D'ANGELO, Roma) is in the directory.
 ''' </summary>
 Public Class LogQsoTests
@@ -148,7 +148,7 @@ Public Class LogQsoTests
 #Region "Jobs"
 
     ''' <summary>
-    ''' Job 1: RST and mode chosen with their pickers, 1 AT 5 Enter, 12 Enter: a LOG_ITA row with the form's values and the
+    ''' RST and mode chosen with their pickers, 1 AT 5 Enter, 12 Enter: a LOG_ITA row with the form's values and the
     ''' points of a new province (5) and a new country (GEST_PUNTI weight 7), the log's progressive and score updated.
     ''' The operator's apostrophe and the Sit form's mode picker must reach the row too.
     ''' </summary>
@@ -180,7 +180,7 @@ Public Class LogQsoTests
         Assert.Equal("13", Elenco("SCORE"))
     End Sub
 
-    ''' <summary>Job 2: a station already worked is refused; F5 unlocks the progressive and Save annuls the old QSO.</summary>
+    ''' <summary>A station already worked is refused; F5 unlocks the progressive and Save annuls the old QSO.</summary>
     <Fact>
     Public Sub A_Duplicate_Is_Refused_Until_F5_Forces_It()
         Qso(1, "1AT5", 1, "RM", "LAZ")
@@ -196,7 +196,7 @@ Public Class LogQsoTests
         Assert.Equal("3", Elenco("PROG_LOG"))
     End Sub
 
-    ''' <summary>Job 3: the last row, Delete, Save: the QSO goes and the log's progressive (written to the log in use) goes back.</summary>
+    ''' <summary>The last row, Delete, Save: the QSO goes and the log's progressive (written to the log in use) goes back.</summary>
     <Theory>
     <InlineData(False)>
     <InlineData(True)>
@@ -231,7 +231,7 @@ Public Class LogQsoTests
     End Sub
 
     ''' <summary>
-    ''' Job 4: on a paper log, frm_Mod_Qso (the grid row's ID_COL) changes a QSO's date and then its mode (COD_MOD MDT-MMO);
+    ''' On a paper log, frm_Mod_Qso (the grid row's ID_COL) changes a QSO's date and then its mode (COD_MOD MDT-MMO);
     ''' a second QSO is annulled with Annulla, Salva, after that modify: it stays ANU.
     ''' </summary>
     <Fact>
@@ -266,7 +266,7 @@ Public Class LogQsoTests
     End Sub
 
     ''' <summary>
-    ''' Job 5: on a paper log "Cambia data" offers the contest days (DATE_CONTEST); the chosen day, hour and minute date the QSO.
+    ''' On a paper log "Cambia data" offers the contest days (DATE_CONTEST); the chosen day, hour and minute date the QSO.
     ''' F6 then stores the annulled placeholder of a blank paper line.
     ''' </summary>
     <Theory>
@@ -293,7 +293,7 @@ Public Class LogQsoTests
     End Sub
 
     ''' <summary>
-    ''' Job 6: an unknown station; F3 opens frm_Ins_Anag_Log, whose Save inserts it into DIR_GEN and uploads the notice to the
+    ''' An unknown station; F3 opens frm_Ins_Anag_Log, whose Save inserts it into DIR_GEN and uploads the notice to the
     ''' FTP server of DATA_FTP; the lookup then finds it.
     ''' </summary>
     <Fact>
@@ -335,7 +335,7 @@ Public Class LogQsoTests
     End Sub
 
     ''' <summary>
-    ''' Job 7: Frm_Log_Ita_Sit's panels: points by category with the GEST_PUNTI weights (own prefix 1, other prefixes 2,
+    ''' Frm_Log_Ita_Sit's panels: points by category with the GEST_PUNTI weights (own prefix 1, other prefixes 2,
     ''' provinces 5, first twenty 15, countries 5), the provinces worked, the first twenty (the worked one lime), the countries.
     ''' </summary>
     <Fact>
@@ -364,7 +364,7 @@ Public Class LogQsoTests
                       End Sub)
     End Sub
 
-    ''' <summary>Job 8: F8 in frm_Log_Ita opens Frm_Log_Ita_Sit in its place (Situazione Si), and F8 there goes back.</summary>
+    ''' <summary>F8 in frm_Log_Ita opens Frm_Log_Ita_Sit in its place (Situazione Si), and F8 there goes back.</summary>
     <Fact>
     Public Sub F8_Switches_Between_The_Two_Entry_Forms()
         Using X_Dlg As New Dialogs
@@ -389,7 +389,7 @@ Public Class LogQsoTests
     End Sub
 
     ''' <summary>
-    ''' Job 8: with Multi Log on and three logs linked to the keys as frm_Gest_Abbin links them, F10, F12 and F11 make each the
+    ''' With Multi Log on and three logs linked to the keys as frm_Gest_Abbin links them, F10, F12 and F11 make each the
     ''' log in use and show its score (only log 1 has a QSO).
     ''' </summary>
     <Theory>
@@ -417,7 +417,7 @@ Public Class LogQsoTests
     End Sub
 
     ''' <summary>
-    ''' Job 9: Exit from frm_Log_Ita writes X_Per_Log\1AT7_1.log (NAME_LOG 1AT7_1.2020 up to its first '.'): header, one
+    ''' Exit from frm_Log_Ita writes X_Per_Log\1AT7_1.log (NAME_LOG 1AT7_1.2020 up to its first '.'): header, one
     ''' line per QSO, END_LOG.
     ''' </summary>
     <Fact>

@@ -1,4 +1,4 @@
-''' <summary>frm_Main and the program's start (issue 3).</summary>
+''' <summary>frm_Main and the program's start.</summary>
 Public Class MainTests
     Implements IDisposable
 

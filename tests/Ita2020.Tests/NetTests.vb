@@ -1,5 +1,5 @@
 ''' <summary>
-''' The jobs that talk to the contest's servers (issue 9): the internet test and its lights, the FTP send of the log,
+''' The jobs that talk to the contest's servers: the internet test and its lights, the FTP send of the log,
 ''' the automatic and the manual update. Each test starts its own FTP/HTTP server (Debian's python3-pyftpdlib and
 ''' python3's http.server) on a free port and points the temp databases' DATA_FTP and UTIL_ADDRESS rows at it.
 ''' </summary>

@@ -1,4 +1,4 @@
-''' <summary>Registration and people: frm_Regist, frm_Anag_User, frm_Anag_Int_Log, frm_Partecip (issue 7).</summary>
+''' <summary>Registration and people: frm_Regist, frm_Anag_User, frm_Anag_Int_Log, frm_Partecip.</summary>
 Public Class RegistTests
     Implements IDisposable
     ''' <summary>Fresh databases for each test (xunit makes a new instance per test).</summary>

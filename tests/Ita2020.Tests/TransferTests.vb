@@ -1,4 +1,4 @@
-''' <summary>Export to Excel and to a transfer file, import of a transfer file, printing (issue 8).</summary>
+''' <summary>Export to Excel and to a transfer file, import of a transfer file, printing.</summary>
 Public Class TransferTests
     Implements IDisposable
 
