@@ -385,6 +385,7 @@ Public Class frm_Auto_Agg
             X_Agg_D(6) = myreader.Item("FILE_AGG").ToString()
             X_File_Legge_Agg(0) = myreader.Item("FILE_NAM_AGG").ToString()
         Loop
+        myreader.Close()
         X_Con_Dbg.Close()
 
         Call Crea_sSQL(2)
@@ -403,6 +404,7 @@ Public Class frm_Auto_Agg
             X_Agg_L(6) = myreader1.Item("FILE_AGG").ToString()
             X_File_Legge_Agg(1) = myreader1.Item("FILE_NAM_AGG").ToString()
         Loop
+        myreader1.Close()
         X_Con_Dbg.Close()
     End Sub
     Private Sub Carica_Aggiorn(ByVal X_Sc As Integer, ByVal X_Num As Integer)
@@ -645,6 +647,7 @@ Public Class frm_Auto_Agg
                     X_String_Db &= X_str_dati(0) & ","
                     X_Conta = X_Conta + 1
                 Loop
+                myreader.Close()
                 X_Lung = Len(X_String_Db)
                 X_String_Db = X_String_Db.Substring(0, X_Lung - 1)
                 X_String_Db &= ") VALUES ("
@@ -679,6 +682,7 @@ Public Class frm_Auto_Agg
                     Do While myreader.Read
                         X_Str_Init_DbG(index) = myreader.Item("STRING_DATA").ToString()
                     Loop
+                    myreader.Close()
                 Next
 
             Case 2
@@ -699,6 +703,7 @@ Public Class frm_Auto_Agg
                     Do While myreader1.Read
                         X_Str_Init_DbL(index) = myreader1.Item("STRING_DATA").ToString()
                     Loop
+                    myreader1.Close()
                 Next
         End Select
     End Sub

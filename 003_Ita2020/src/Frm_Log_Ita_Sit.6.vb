@@ -117,6 +117,7 @@ Partial Public Class Frm_Log_Ita_Sit
             X_Form_Pos_X = CInt(X_R("POS_X").ToString)
             X_Form_Pos_Y = CInt(X_R("POS_Y").ToString)
         Loop
+        X_R.Close()
         X_Con_Ita.Close()
         Me.Location = New Point(X_Form_Pos_X, X_Form_Pos_Y)
 
@@ -470,6 +471,7 @@ Partial Public Class Frm_Log_Ita_Sit
         Do While X_R.Read
             X_V20 = CInt(X_R("X_Pventi").ToString)
         Loop
+        X_R.Close()
         X_Con_Ita.Close()
 
         ' With no row, X_V20 stays 0 and the limit is not reached. Twenty or more stops
@@ -498,6 +500,7 @@ Partial Public Class Frm_Log_Ita_Sit
             X_User_Dbg(3) = X_R("CALL_M2").ToString
 
         Loop
+        X_R.Close()
         X_Con_Ita.Close()
 
         ' The checks run in this order: a match with CALL_M0 gives error 1, a match with CALL_M1
@@ -536,6 +539,7 @@ Partial Public Class Frm_Log_Ita_Sit
             X_Qso_S(28) = X_R("DESC_CON").ToString
             X_P = X_R("PREF_DEL").ToString
         Loop
+        X_R.Close()
         If X_P = "Y" Then X_Country_Del = True
         X_Con_Dbg.Close()
 
@@ -556,6 +560,7 @@ Partial Public Class Frm_Log_Ita_Sit
         Do While X_R.Read
             X_Pr = CInt(X_R("X_Prov").ToString)
         Loop
+        X_R.Close()
 
         X_Con_Ita.Close()
         If X_Pr = 0 Then
@@ -576,6 +581,7 @@ Partial Public Class Frm_Log_Ita_Sit
         Do While X_R.Read
             X_Co = CInt(X_R("X_Cou").ToString)
         Loop
+        X_R.Close()
 
         X_Con_Ita.Close()
         If X_Co = 0 Then
@@ -622,6 +628,7 @@ Partial Public Class Frm_Log_Ita_Sit
             X_P = X_R("PREF_DEL").ToString
 
         Loop
+        X_R.Close()
         X_Con_Dbg.Close()
         If X_P = "Y" Then X_Country_Del = True
 
@@ -662,6 +669,7 @@ Partial Public Class Frm_Log_Ita_Sit
             X_Error = False
 
         Loop
+        X_R.Close()
 
         X_Con_Dbg.Close()
 

@@ -33,6 +33,7 @@ Partial Public Class Frm_Log_Ita_Sit
 
             X_Row(17) = MyReadEr.Item("ID_COL").ToString
         End While
+        MyReadEr.Close()
         X_Con_Ita.Close()
         If X_Error Then
             Dim msg As String
@@ -106,6 +107,7 @@ Partial Public Class Frm_Log_Ita_Sit
 
             St_Reg_Qso = MyReadEr.Item("REG_SIG").ToString
         End While
+        MyReadEr.Close()
         X_Con_Dbg.Close()
         ' Error 5 when the region read from the database differs from the one shown in
         ' lbl_Reg_Col.
@@ -471,6 +473,7 @@ Partial Public Class Frm_Log_Ita_Sit
             frm_Gest_Log.lbl_Id_Log.Text = MyReadEr.Item("ID_LOG").ToString
             X_Error = False
         End While
+        MyReadEr.Close()
         X_Con_Ita.Close()
     End Sub
 

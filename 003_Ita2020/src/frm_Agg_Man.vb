@@ -290,6 +290,7 @@ Public Class frm_Agg_Man
                         While X_Reader.Read()
                             X_Present = True
                         End While
+                        X_Reader.Close()
                     Case Is = "AGG_TB"
                         If X_Present = False Then
                             X_Com = X_Line(1)
@@ -349,6 +350,7 @@ Public Class frm_Agg_Man
                 While myReader.Read()
                     X_String_Init = myReader.Item("STRING_DATA").ToString
                 End While
+                myReader.Close()
             Case Is = 2
                 Crea_sSQL(5)
                 cmd = New SqlCeCommand(sSQL(5), X_Con_Naz)
@@ -365,6 +367,7 @@ Public Class frm_Agg_Man
                     X_Cod_Cond(4) = myReader2.Item("CONDIZ_04").ToString
                     X_Cod_Cond(5) = myReader2.Item("CONDIZ_05").ToString
                 End While
+                myReader2.Close()
         End Select
     End Sub
 

@@ -674,6 +674,7 @@ Public Class frm_Anag_Int_Log
             X_Form_Pos_X = myReader("POS_X").ToString
             X_Form_Pos_Y = myReader("POS_Y").ToString
         Loop
+        myReader.Close()
         Me.Location = New System.Drawing.Point(X_Form_Pos_X, X_Form_Pos_Y)
     End Sub
     Private Sub Salva_Pos()
@@ -848,6 +849,7 @@ Public Class frm_Anag_Int_Log
             lbl_Sig_Con_I.Text = myReader("CONT_AT").ToString
             lbl_Desc_Con_I.Text = myReader("DESC_CON").ToString
         Loop
+        myReader.Close()
     End Sub
 
     Private Sub Legge_Prov_Ita(ByVal X_Sc As Integer)

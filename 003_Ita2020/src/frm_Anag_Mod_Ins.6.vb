@@ -59,6 +59,7 @@ Partial Public Class frm_Anag_Mod_Ins
             X_Id_Dir = CInt(rsT("ID_DIR"))
             x_Error = True
         End While
+        rsT.Close()
         X_Con_Dbg.Close()
     End Sub
 
@@ -186,6 +187,7 @@ Partial Public Class frm_Anag_Mod_Ins
             cmb_Pvre.Items.Add(rsT("PROV_SIG").ToString)
             cmb_Pvrt.Items.Add(rsT("PROV_SIG").ToString)
         End While
+        rsT.Close()
 
         ' Numeric prefixes only: cmb_Country_I_SelectedIndexChanged assigns the text to an Integer.
         Crea_sSQL(13)
@@ -194,6 +196,7 @@ Partial Public Class frm_Anag_Mod_Ins
         While rsT.Read
             cmb_Country_I.Items.Add(rsT("PREFIX").ToString)
         End While
+        rsT.Close()
         X_Con_Dbg.Close()
 
         ' Typing is blocked in cmb_Anni, so the year can only come from this list.
@@ -245,6 +248,7 @@ Partial Public Class frm_Anag_Mod_Ins
                     lbl_Desc_Con.Text = rsT("DESC_CON").ToString
             End Select
         End While
+        rsT.Close()
         X_Con_Dbg.Close()
     End Sub
 
@@ -269,6 +273,7 @@ Partial Public Class frm_Anag_Mod_Ins
                     lbl_Reg_Rt_I.Text = sr("REG_SIG").ToString
             End Select
         Loop
+        sr.Close()
     End Sub
 
     ''' <summary>
@@ -285,6 +290,7 @@ Partial Public Class frm_Anag_Mod_Ins
         While rsT.Read
             X_Nome_t = rsT("CODE_NAME").ToString
         End While
+        rsT.Close()
         X_Con_Dbg.Close()
         txt_Gen_I.Text = X_Nome_t
     End Sub
@@ -584,6 +590,7 @@ Partial Public Class frm_Anag_Mod_Ins
         While rsT.Read
             wrk_desc = rsT("REG_NAM").ToString
         End While
+        rsT.Close()
         X_Con_Dbg.Close()
         toolTip4.SetToolTip(sender, wrk_desc)
     End Sub

@@ -684,6 +684,7 @@ Public Class frm_Anag_User
             X_Form_Pos_X = ((X_Reader("POS_X")).ToString())
             X_Form_Pos_Y = ((X_Reader("POS_Y")).ToString())
         Loop
+        X_Reader.Close()
         Me.Location = New Drawing.Point(X_Form_Pos_X, X_Form_Pos_Y)
     End Sub
     Private Sub Salva_Pos()
@@ -851,6 +852,7 @@ Public Class frm_Anag_User
         Do While X_Reader.Read
             X_Name = ((X_Reader("CODE_NAME")).ToString())
         Loop
+        X_Reader.Close()
         txt_Gen_U.Text = X_Name
     End Sub
     ''' <summary>
@@ -872,6 +874,7 @@ Public Class frm_Anag_User
             lbl_Desc_Con_U.Text = (X_Reader("DESC_CON")).ToString()
 
         Loop
+        X_Reader.Close()
     End Sub
     Private Sub Legge_Prov_Ita(ByVal X_Sc As Integer)
 
@@ -890,6 +893,7 @@ Public Class frm_Anag_User
                 Do While X_Reader.Read
                     lbl_Reg_Re_Us.Text = (X_Reader("REG_SIG")).ToString()
                 Loop
+                X_Reader.Close()
             Case 2
                 Call Crea_sSQL(3)
                 X_Cmd = Crea_Cmd(sSQL(3), X_Con_Dbg)
@@ -905,6 +909,7 @@ Public Class frm_Anag_User
                     W_Reg = lbl_Reg_Rt_Us.Text
                     cmb_Country_F.Text = (X_Reader("PREFIX")).ToString()
                 Loop
+                X_Reader.Close()
                 ' A new prefix raises cmb_Country_F_SelectedIndexChanged, which may clear or replace the
                 ' chosen province and region, so both are set again.
                 lbl_Reg_Rt_Us.Text = W_Reg
@@ -932,6 +937,7 @@ Public Class frm_Anag_User
         Do While X_Reader.Read
             cmb_Pvre_U.Items.Add((X_Reader("PROV_SIG")).ToString())
         Loop
+        X_Reader.Close()
         cmb_Pvrt_U.Items.Clear()
         Call Crea_sSQL(13)
         X_Cmd = Crea_Cmd(sSQL(13), X_Con_Dbg)
@@ -942,6 +948,7 @@ Public Class frm_Anag_User
         Do While X_Reader.Read
             cmb_Pvrt_U.Items.Add((X_Reader("PROV_SIG")).ToString())
         Loop
+        X_Reader.Close()
         cmb_Country_F.Items.Clear()
         cmb_Country_F.Items.Add(1)
         cmb_Country_F.Items.Add(15)
@@ -962,6 +969,7 @@ Public Class frm_Anag_User
         Do While X_Reader.Read
             cmb_Pvrt_U.Items.Add((X_Reader("PROV_SIG")).ToString())
         Loop
+        X_Reader.Close()
     End Sub
     ''' <summary>
     ''' Only these two zones are listed. Legge_Country can still write a different zone text from
@@ -1016,6 +1024,7 @@ Public Class frm_Anag_User
             X_Old_S(30) = ((X_Reader("CQ_ZONE")).ToString())
             lbl_Pref_Us.Text = ((X_Reader("PREFIX")).ToString())
         Loop
+        X_Reader.Close()
         ' PREFIX is compared as text. Any other prefix locks both province combos.
         If lbl_Pref_Us.Text = "1" Or lbl_Pref_Us.Text = "165" Or lbl_Pref_Us.Text = "138" Or lbl_Pref_Us.Text = "36" Or lbl_Pref_Us.Text = "15" Then
             cmb_Pvre_U.Enabled = True
@@ -1166,6 +1175,7 @@ Public Class frm_Anag_User
         Do While X_Reader.Read
             X_Log = True
         Loop
+        X_Reader.Close()
         If X_Log Then
             Call Crea_sSQL(17)
             X_Cmd = Crea_Cmd(sSQL(17), X_Con_Ita)

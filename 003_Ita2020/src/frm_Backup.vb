@@ -204,6 +204,7 @@ Public Class frm_Backup
             Me.X_Form_Pos_X = CInt(reader("POS_X").ToString)
             Me.X_Form_Pos_Y = CInt(reader("POS_Y").ToString)
         Loop
+        reader.Close()
         X_Pos = New Point(Me.X_Form_Pos_X, Me.X_Form_Pos_Y)
         Me.Location = X_Pos
     End Sub

@@ -57,6 +57,7 @@ Partial Public Class frm_Crea_Log
 
             X_No_Dir = False
         End While
+        X_Dir.Close()
     End Sub
 
     Private Sub Assegna_Dati_New_Log()
@@ -188,6 +189,7 @@ Partial Public Class frm_Crea_Log
         While Dir_Log.Read
             X_Conta = Dir_Log("X_Conta").ToString
         End While
+        Dir_Log.Close()
         ' A count of zero, or no row at all, leaves X_Error False. Any positive count from the
         ' last row read marks the log as already present.
         If X_Conta > 0 Then

@@ -537,6 +537,7 @@ Public Class frm_Import_Log
 
             X_Form_Pos_Y = ((myDR.Item("POS_Y")).ToString)
         Loop
+        myDR.Close()
 
         ' With no POS_FORM row for form 11, the position stays at the previous values, 0,0 on
         ' first load.
@@ -680,6 +681,7 @@ Public Class frm_Import_Log
             ' and X_Dat_Str keeps the values of the last row read.
             X_Error = True
         Loop
+        myDR.Close()
 
     End Sub
 
@@ -699,6 +701,7 @@ Public Class frm_Import_Log
             ' With no log yet MAX is NULL: Val gives 0, so the first log is number 1.
             X_Log_Num = Val((myDR.Item("X_Num")).ToString)
         Loop
+        myDR.Close()
 
         ' The next log number is the highest LOG_NUM plus one, e.g. 7 becomes 8.
         X_Log_Num = X_Log_Num + 1
@@ -723,6 +726,7 @@ Public Class frm_Import_Log
             X_Max = ((myDR.Item("X_Conta")).ToString)
 
         Loop
+        myDR.Close()
 
         If X_Max < 1 Then
             X_Error = True

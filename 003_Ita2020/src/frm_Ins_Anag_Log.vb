@@ -237,6 +237,7 @@ Public Class frm_Ins_Anag_Log
             X_Abil_i = sr("PREF_DEL").ToString
 
         Loop
+        sr.Close()
 
         If X_Abil_i = "Y" Then X_Country_Del = True
 
@@ -516,6 +517,7 @@ Public Class frm_Ins_Anag_Log
                     cmb_Pvrt.Items.Add(X_Prov)
 
                 Loop
+                sr.Close()
 
             Case Is = 15
                 ' Prefix 15 offers TI and IE with nothing preselected, so both provinces must be
@@ -559,6 +561,7 @@ Public Class frm_Ins_Anag_Log
                     cmb_Pvrt.Items.Add(X_Prov)
 
                 Loop
+                sr.Close()
 
             ' Any other prefix offers only IE, preselected. Through the residence handler this
             ' also sets Cmb_Ite to "Y".
@@ -618,6 +621,7 @@ Public Class frm_Ins_Anag_Log
 
 
         Loop
+        sr.Close()
     End Sub
 
     ''' <summary>

@@ -242,6 +242,7 @@ Partial Public Class frm_Log_Ita
             X_Form_Pos_X = CInt(Dr_Log.Item("POS_X").ToString)
             X_Form_Pos_Y = CInt(Dr_Log.Item("POS_Y").ToString)
         Loop
+        Dr_Log.Close()
         ' Each method opens the connection only if it is closed and closes it again after its
         ' query.
         X_Con_Ita.Close()
@@ -276,6 +277,7 @@ Partial Public Class frm_Log_Ita
             Agg_Num_Log = Dr_Agg_Con.Item("AGG_NUM_L").ToString
             Eta = Dr_Agg_Con.Item("AGG_YEAR").ToString
         Loop
+        Dr_Agg_Con.Close()
         X_Con_Dbg.Close()
         Crea_sSQL(18)
         X_Cmd = New SqlCeCommand(sSQL(18), X_Con_Dbg)
@@ -288,6 +290,7 @@ Partial Public Class frm_Log_Ita
             Agg_Num_Log = Dr_Agg_Log.Item("AGG_NUM_L").ToString
             Eta_Con = Dr_Agg_Log.Item("AGG_YEAR").ToString
         Loop
+        Dr_Agg_Log.Close()
         X_Con_Dbg.Close()
         ' The title ends as D number.D year-L number.L year, and it replaces the title set in
         ' Assegna_Stringhe.
@@ -423,6 +426,7 @@ Partial Public Class frm_Log_Ita
             X_Oper = Dr_Log.Item("NOME_OPER").ToString
             X_Row(17) = Dr_Log.Item("ID_COL").ToString
         Loop
+        Dr_Log.Close()
         X_Con_Ita.Close()
         If X_Error = True Then
             Dim SB As String
@@ -451,6 +455,7 @@ Partial Public Class frm_Log_Ita
             frm_Gest_Log.lbl_Id_Log.Text = Dr_Elenco_Log.Item("ID_LOG").ToString
             X_Error = False
         Loop
+        Dr_Elenco_Log.Close()
         X_Con_Ita.Close()
     End Sub
 End Class

@@ -292,6 +292,7 @@ Partial Public Class frm_Log_Ita
             X_Sigla = X_Con.Item("REG_SIG").ToString()
 
         End While
+        X_Con.Close()
 
         X_Con_Dbg.Close()
 
@@ -334,6 +335,7 @@ Partial Public Class frm_Log_Ita
             X_Record_Prov = CInt(X_Con.Item("X_Prov").ToString())
 
         End While
+        X_Con.Close()
 
         X_Con_Ita.Close()
 
@@ -375,6 +377,7 @@ Partial Public Class frm_Log_Ita
             X_Record_Count = CInt(X_Con1.Item("X_Cou").ToString())
 
         End While
+        X_Con1.Close()
 
         X_Con_Ita.Close()
 
@@ -432,6 +435,7 @@ Partial Public Class frm_Log_Ita
             X_Record_Pventi = CInt(X_Con.Item("X_Pventi").ToString())
 
         End While
+        X_Con.Close()
 
         X_Con_Ita.Close()
 
@@ -511,6 +515,7 @@ Partial Public Class frm_Log_Ita
             X_State = X_Cou.Item("PREF_DEL").ToString()
 
         End While
+        X_Cou.Close()
 
         ' The deleted flag is reset on every call and set only by a "Y". With several rows, the
         ' last row read decides.
@@ -563,6 +568,7 @@ Partial Public Class frm_Log_Ita
             X_State = X_Cou.Item("PREF_DEL").ToString()
 
         End While
+        X_Cou.Close()
 
         X_Con_Dbg.Close()
 
@@ -607,6 +613,7 @@ Partial Public Class frm_Log_Ita
             X_Error = False
 
         End While
+        myReaderUte.Close()
 
         X_Con_Dbg.Close()
 

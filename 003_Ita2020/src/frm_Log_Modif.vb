@@ -480,6 +480,7 @@ Public Class frm_Log_Modif
             X_Form_Pos_X = CInt(dr("POS_X").ToString)
             X_Form_Pos_Y = CInt(dr("POS_Y").ToString)
         End While
+        dr.Close()
         X_Con_Ita.Close()
         'riassegna posizione form 
         Me.Location = New Point(X_Form_Pos_X, X_Form_Pos_Y)

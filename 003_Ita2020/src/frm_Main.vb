@@ -377,6 +377,7 @@ Public Class frm_Main
             X_Per_Dow = X_Path_Doc & X_Reader("PER_DOW").ToString
             X_Per_Dow_Old = X_Path_Doc & X_Reader("PER_DOWN_OLD").ToString
         End While
+        X_Reader.Close()
         X_Con_Ita.Close()
         Sit_Si_Mst.Checked = X_Situa
         Sit_No_Mst.Checked = Not X_Situa
@@ -398,6 +399,7 @@ Public Class frm_Main
             X_Impos(2) = X_Reader("MAX_UNI_ONOR").ToString
             X_Impos(3) = X_Reader("MAX_UNI_NO_AT").ToString
         End While
+        X_Reader.Close()
         X_Con_Dbg.Close()
     End Sub
 
@@ -416,6 +418,7 @@ Public Class frm_Main
             X_First_Oper = X_Reader("OPER").ToString
             X_First = False
         End While
+        X_Reader.Close()
         X_Con_Ita.Close()
     End Sub
 
@@ -449,6 +452,7 @@ Public Class frm_Main
             X_Mult(1) = X_Reader("CALL_M1").ToString
             X_Mult(2) = X_Reader("CALL_M2").ToString
         End While
+        X_Reader.Close()
         X_Con_Ita.Close()
     End Sub
 
@@ -470,6 +474,7 @@ Public Class frm_Main
             While X_Reader.Read
                 X_Id(Ns) = X_Reader("ID_LOG").ToString
             End While
+            X_Reader.Close()
             If X_Id(Ns) > 0 Then X_Num = X_Num + 1
         Next
         X_Con_Ita.Close()
@@ -497,6 +502,7 @@ Public Class frm_Main
             While X_Reader.Read
                 X_Qso = X_Reader("X_Tot").ToString
             End While
+            X_Reader.Close()
             X_Con_Ita.Close()
             lbl_Log.Text = "Log in uso: " & X_Call_Use & " " & X_Name_Use & " - " & X_Log_Name_Use & vbCr & "Qso: " & X_Qso
         Else
@@ -521,12 +527,14 @@ Public Class frm_Main
         While X_Reader.Read
             X_Web_Addr(CInt(X_Reader("WEB_NUM"))) = X_Reader("WEB_ADD").ToString
         End While
+        X_Reader.Close()
         Crea_sSQL(7)
         cmd = New SqlCeCommand(sSQL(7), X_Con_Dbg)
         X_Reader = cmd.ExecuteReader
         While X_Reader.Read
             X_Emai_Addr(CInt(X_Reader("EMA_NUM"))) = X_Reader("EMA_ADD").ToString
         End While
+        X_Reader.Close()
         X_Con_Dbg.Close()
     End Sub
 
@@ -542,6 +550,7 @@ Public Class frm_Main
             X_Pos_Form_X = X_Reader("POS_X").ToString
             X_Pos_Form_Y = X_Reader("POS_Y").ToString
         End While
+        X_Reader.Close()
         X_Con_Ita.Close()
         Me.Location = New Point(X_Pos_Form_X, X_Pos_Form_Y)
     End Sub

@@ -835,6 +835,7 @@ Public Class frm_Mod_Qso
         Do While dr.Read
             X_Error = True
         Loop
+        dr.Close()
         X_Con_Dbg.Close()
 
     End Sub
@@ -892,6 +893,7 @@ Public Class frm_Mod_Qso
 
             cmb_Pv_Col.Items.Add(wmsg)
         Loop
+        dr.Close()
 
         X_Con_Dbg.Close()
 
@@ -1085,6 +1087,7 @@ Public Class frm_Mod_Qso
         Do While dr.Read
             wmsg = dr("PREF_DEL").ToString
         Loop
+        dr.Close()
         X_Con_Dbg.Close()
 
         If wmsg = "Y" Then
@@ -1125,6 +1128,7 @@ Public Class frm_Mod_Qso
             X_Qso_S(9) = dr("PRIMI_20_ITA").ToString
             X_Error = False
         Loop
+        dr.Close()
         X_Con_Dbg.Close()
     End Sub
     ''' <summary>
@@ -1155,6 +1159,7 @@ Public Class frm_Mod_Qso
             wrkPr_Rm = dr("PROG_RIC").ToString
             wmsg = dr("NOME_OPER").ToString
         Loop
+        dr.Close()
         X_Con_Ita.Close()
         If X_Error = True Then
             wrk_Avvi = My.Resources.ResourceManager.GetString("String" & Trim(Str(18))) + " " & wrkPr_inv & "-" & wrkPr_Rm & vbCr
@@ -1203,6 +1208,7 @@ Public Class frm_Mod_Qso
             Call Assegna_dati()
 
         Loop
+        dr.Close()
         X_Con_Dbg.Close()
     End Sub
 
@@ -1222,6 +1228,7 @@ Public Class frm_Mod_Qso
         Do While dr.Read
             X_Old_Mod(14) = dr("COUNTRY_NAME").ToString
         Loop
+        dr.Close()
         lbl_Coun_L.Text = X_Old_Mod(14)
 
         X_Con_Dbg.Close()
@@ -1322,6 +1329,7 @@ Public Class frm_Mod_Qso
 
 
         Loop
+        dr.Close()
 
         X_Con_Ita.Close()
         ' When the stored row has no country name, the country is looked up from the prefix and
@@ -1400,6 +1408,7 @@ Public Class frm_Mod_Qso
             lbl_Reg_Col.Text = dr("REG_SIG").ToString
             lbl_Coun_L.Text = dr("COUNTRY").ToString
         Loop
+        dr.Close()
         X_Con_Dbg.Close()
 
         Call Controllo_Modifiche(5)

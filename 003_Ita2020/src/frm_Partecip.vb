@@ -537,6 +537,7 @@ Public Class frm_Partecip
             X_Form_Pos_X = CInt(dr("POS_X").ToString)
             X_Form_Pos_Y = CInt(dr("POS_Y").ToString)
         End While
+        dr.Close()
         X_Con_Ita.Close()
         ' This fires LocationChanged, which copies the position into X_Pos_Form_X/Y.
         Me.Location = New Point(X_Form_Pos_X, X_Form_Pos_Y)

@@ -527,6 +527,7 @@ Public Class frm_Print
             X_Form_Pos_X = ((objReader("POS_X").ToString))
             X_Form_Pos_Y = ((objReader("POS_Y").ToString))
         Loop
+        objReader.Close()
 
         X_Con_Ita.Close()
         Me.Location = New Point(X_Form_Pos_X, X_Form_Pos_Y)
@@ -629,6 +630,7 @@ Public Class frm_Print
 
             X_str(42) = ((objReader("SCORE").ToString))
         Loop
+        objReader.Close()
         '
         ' Conta Estero
         '
@@ -651,6 +653,7 @@ Public Class frm_Print
 
             X_Count = ((objReader_1("X_Tot").ToString))
         Loop
+        objReader_1.Close()
         ' Str puts a leading space in front of non-negative numbers (Str(24) = " 24"), which Trim
         ' removes before the value is printed or fed back to CInt. Points are count × X_Punt_C1
         ' weight: 12 contacts with X_Punt_C1(1) = 2 would give "24" in slot 43.
@@ -682,6 +685,7 @@ Public Class frm_Print
         Do While objReader_2.Read()
             X_Count += 1
         Loop
+        objReader_2.Close()
         X_str(36) = Trim(Str(X_Count))
         'Moltiplichiamo x il punteggio
         X_str(44) = Trim(Str(CInt(X_str(36)) * X_Punt_C1(2)))
@@ -706,6 +710,7 @@ Public Class frm_Print
         Do While objReader_7.Read()
             X_Count += 1
         Loop
+        objReader_7.Close()
         X_str(39) = Trim(Str(X_Count))
         'Moltiplichiamo x il punteggio
         X_str(46) = Trim(Str(CInt(X_str(39)) * X_Punt_C1(5)))
@@ -730,6 +735,7 @@ Public Class frm_Print
         Do While objReader_3.Read()
             X_str(38) = ((objReader_3("X_Tot").ToString))
         Loop
+        objReader_3.Close()
         '
         ' Ricerca Provincie Diverse
         '
@@ -751,6 +757,7 @@ Public Class frm_Print
         Do While objReader_4.Read()
             X_Count += 1
         Loop
+        objReader_4.Close()
         X_str(37) = Trim(Str(X_Count))
         'Moltiplichiamo x il punteggio
         X_str(45) = Trim(Str(CInt(X_str(37)) * X_Punt_C1(3)))
@@ -774,6 +781,7 @@ Public Class frm_Print
         Do While objReader_5.Read()
             X_str(41) = ((objReader_5("X_Tot").ToString))
         Loop
+        objReader_5.Close()
         ' Twenty or more first-20 contacts score a flat 300. Fewer score count × X_Punt_C1(4), so
         ' 7 contacts with a weight of 10 would give 70.
         If CInt(X_str(41)) >= 20 Then
@@ -802,6 +810,7 @@ Public Class frm_Print
         Do While objReader_6.Read()
             X_str(33) = ((objReader_6("X_Tot").ToString))
         Loop
+        objReader_6.Close()
         X_Con_Ita.Close()
     End Sub
     ''' <summary>
@@ -865,6 +874,7 @@ Public Class frm_Print
                         X_str(15) = ((objReader_0("ID_COL").ToString))
                         X_str(16) = ((objReader_0("DESC_MOD").ToString))
                     Loop
+                    objReader_0.Close()
                     X_Con_Ita.Close()
                 Else
                     ' Past the last contact X_str(0–15) stay empty, so the rest of the page prints
@@ -920,6 +930,7 @@ Public Class frm_Print
                         X_str(15) = ((objReader_0("ID_COL").ToString))
                         X_str(16) = ((objReader_0("COD_MOD").ToString))
                     Loop
+                    objReader_0.Close()
 
                     X_Con_Ita.Close()
 
@@ -961,6 +972,7 @@ Public Class frm_Print
                         X_str(12) = ((objReader_0("PROV_COL_SIG").ToString))
                         X_str(14) = ((objReader_0("PRI_20").ToString))
                     Loop
+                    objReader_0.Close()
 
                     X_Con_Ita.Close()
                     X_Prog_cerc = X_Prog_cerc + X_Lin_Pag
@@ -993,6 +1005,7 @@ Public Class frm_Print
                             X_str(13) = ((objReader_2("PROV_COL_SIG").ToString))
                             X_str(15) = ((objReader_2("PRI_20").ToString))
                         Loop
+                        objReader_2.Close()
                         X_Con_Ita.Close()
                     Else
                         X_Fine_Log = True
@@ -1661,6 +1674,7 @@ Public Class frm_Print
             X_Tot_Rec = ((objReader_0("X_Tot").ToString))
             lbl_Qso.Text = ((objReader_0("X_Tot").ToString))
         Loop
+        objReader_0.Close()
 
         X_Con_Ita.Close()
         If X_Tot_Rec < 1 Then

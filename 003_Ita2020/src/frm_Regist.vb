@@ -204,6 +204,7 @@ Public Class frm_Regist
             txt_Onor_Call.Text = myReader("STAZ_ONOR").ToString
             X_No_Dir = False
         End While
+        myReader.Close()
         X_Con_Dbg.Close()
         ' ABIL_SOSPESA "Y" or ABIL_ITA "N" blocks registration and offers Aggiorna.
         If lbl_Abil.Text = "Y" Then
@@ -619,6 +620,7 @@ Public Class frm_Regist
             X_Impos(2) = myReader("MAX_UNI_ONOR").ToString
             X_Impos(3) = myReader("MAX_UNI_NO_AT").ToString
         End While
+        myReader.Close()
         X_Con_Dbg.Close()
     End Sub
     Private Sub Assegna_Dati()
@@ -651,6 +653,7 @@ Public Class frm_Regist
         While myReader.Read
             X_Pref_Del = myReader("PREF_DEL").ToString
         End While
+        myReader.Close()
         X_Con_Dbg.Close()
         If X_Pref_Del = "Y" Then
             X_Country_Del = True
@@ -739,6 +742,7 @@ Public Class frm_Regist
         While myReader.Read
             txt_Cou_R.Text = myReader("COUNTRY_NAME").ToString
         End While
+        myReader.Close()
         X_Con_Dbg.Close()
     End Sub
     Private Sub tim_Rit_Tick(sender As Object, e As EventArgs) Handles tim_Rit.Tick

@@ -94,6 +94,7 @@ Module mod_Log
             X_Dat_Str(43) = ds("CHL").ToString()
             X_Dat_Str(44) = ds("EMAIL").ToString()
         End While
+        ds.Close()
         X_Con_Ita.Close()
 
         Dim X_OS_64 As Boolean = False
@@ -308,6 +309,7 @@ Module mod_Log
             X_St_Tot = ""
             X_Num_Prog = X_Num_Prog + 1
         End While
+        ds_Log_Ita.Close()
         X_Con_Ita.Close()
 
         ' END_LOG is written even when no contact matched.
