@@ -15,6 +15,7 @@ Public Class frm_Import_Log
     Dim X_ESci_1 As Boolean
     Dim X_Pos_Form_X, X_Pos_Form_Y, X_Form_Pos_X, X_Form_Pos_Y As Integer
     Dim X_Cmd As SqlCeCommand
+    Dim X_Tra As SqlCeTransaction
     Dim myDA As SqlCeDataAdapter
     Dim myDataSet As DataSet
     Dim X_Cmd_G As SqlCeCommand
@@ -85,7 +86,7 @@ Public Class frm_Import_Log
         ElseIf MyKeyCode = Keys.F11 Then
         ElseIf MyKeyCode = Keys.F12 Then
         ElseIf MyKeyCode = Keys.Escape Then
-            Call btn_Clear_Click(sender, e)
+            If btn_Clear.Enabled = True Then Call btn_Clear_Click(sender, e)
         ElseIf MyKeyCode = (e.Alt And e.Shift And Keys.D) Then
         End If
     End Sub
@@ -140,13 +141,17 @@ Public Class frm_Import_Log
         btn_Clear.Enabled = False
         btn_Exi.Enabled = False
         btn_Imp.Enabled = False
-        ' The header row is written before any contact. No transaction wraps these steps, so if a
-        ' contact fails, the header and the contacts inserted so far remain, and this handler
-        ' re-enables no button.
+        ' The header row is written before any contact, in one transaction with them: if a
+        ' contact fails, the header and the contacts inserted so far are rolled back, and Clear
+        ' and Exit are enabled again.
         Call Crea_Log()
         Call Legge_Dati_Log_Imp()
         If X_Error = True Then
+            X_Tra.Rollback()
+            btn_Clear.Enabled = True
+            btn_Exi.Enabled = True
         Else
+            X_Tra.Commit()
             Call frm_Main.Legge_Log_Uso()
             X_Backup = True
             pgb_Stato.Value = 0
@@ -753,9 +758,11 @@ Public Class frm_Import_Log
         If X_Con_Naz.State = ConnectionState.Closed Then
             X_Con_Naz.Open()
         End If
+        X_Tra = X_Con_Naz.BeginTransaction()
+        X_Cmd.Transaction = X_Tra
         X_Cmd.ExecuteNonQuery()
 
-        X_Cmd = New SqlCeCommand(sSQL(4), X_Con_Naz)
+        X_Cmd = New SqlCeCommand(sSQL(4), X_Con_Naz, X_Tra)
 
         If X_Con_Naz.State = ConnectionState.Closed Then
             X_Con_Naz.Open()
@@ -775,7 +782,7 @@ Public Class frm_Import_Log
         ' inside a text field shifts every later field by one.
         X_Insert = Split(X_lin, ">")
         Call Crea_sSQL(0)
-        X_Cmd = New SqlCeCommand(sSQL(0), X_Con_Naz)
+        X_Cmd = New SqlCeCommand(sSQL(0), X_Con_Naz, X_Tra)
 
         If X_Con_Naz.State = ConnectionState.Closed Then
             X_Con_Naz.Open()

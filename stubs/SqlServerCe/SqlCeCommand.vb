@@ -17,6 +17,13 @@ Namespace System.Data.SqlServerCe
             X_Connection = connection
         End Sub
 
+        Public Sub New(ByVal commandText As String, ByVal connection As SqlCeConnection, ByVal transaction As SqlCeTransaction)
+            Me.New(commandText, connection)
+            Me.Transaction = transaction
+        End Sub
+
+        Public Property Transaction As SqlCeTransaction
+
         Public ReadOnly Property Parameters As SqlCeParameterCollection
             Get
                 Return X_Parameters
@@ -45,6 +52,7 @@ Namespace System.Data.SqlServerCe
                 Throw New InvalidOperationException("ExecuteReader: CommandText property has not been initialized")
             End If
             Dim X_Cmd As New SqliteCommand(Translate(X_Text), X_Connection.Inner)
+            If Transaction IsNot Nothing Then X_Cmd.Transaction = Transaction.Inner
             For Each X_Par As SqliteParameter In X_Parameters.Items
                 X_Cmd.Parameters.Add(X_Par)
             Next

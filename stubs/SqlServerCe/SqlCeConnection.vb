@@ -47,12 +47,33 @@ Namespace System.Data.SqlServerCe
             End Using
         End Sub
 
+        Public Function BeginTransaction() As SqlCeTransaction
+            Return New SqlCeTransaction(Inner.BeginTransaction())
+        End Function
+
         Public Sub Close()
             Inner.Close()
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose
             Inner.Dispose()
+        End Sub
+    End Class
+
+    ''' <summary>A SQLite transaction: until Commit, every command of its connection runs inside it.</summary>
+    Public Class SqlCeTransaction
+        Friend ReadOnly Inner As SqliteTransaction
+
+        Friend Sub New(ByVal X_Inner As SqliteTransaction)
+            Inner = X_Inner
+        End Sub
+
+        Public Sub Commit()
+            Inner.Commit()
+        End Sub
+
+        Public Sub Rollback()
+            Inner.Rollback()
         End Sub
     End Class
 

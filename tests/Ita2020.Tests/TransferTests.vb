@@ -205,6 +205,34 @@ Public Class TransferTests
         Assert.Equal({"1AT5_1.2020 Y"}, Sql("Ita_db", "SELECT NAME_LOG || ' ' || LOG_USE FROM ELENCO_LOG").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
     End Sub
 
+    ''' <summary>A contact line that does not convert undoes the whole import: Clear and Exit work again, and the file can be chosen again.</summary>
+    <Fact>
+    Public Sub Import_Of_A_Contact_That_Does_Not_Convert_Leaves_No_Part_Of_The_Log()
+        Log_Con_Qso(2)
+        Esporta(Function(f) f.rdb_Tras)
+        Dim X_File As String = Path.Combine(Cartella_Export(), "1AT5_1.exp")
+        Dim X_Righe As String() = File.ReadAllLines(X_File).Select(Function(r) r.Replace("Nome Log     :1AT5_1.2020", "Nome Log     :1AT5_2.2020")).ToArray
+        X_Righe(Array.IndexOf(X_Righe, "LOG") + 2) = "x" & X_Righe(Array.IndexOf(X_Righe, "LOG") + 2)
+        File.WriteAllLines(X_File, X_Righe)
+        Dim X_Stato As Func(Of String) = Function() String.Join(",", Sql("Ita_db", "SELECT NAME_LOG || LOG_USE || (SELECT COUNT(*) FROM LOG_ITA) FROM ELENCO_LOG").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
+        Dim X_Prima As String = X_Stato()
+        Using X_Dlg As New Dialogs
+            Dal_Menu(X_Dlg, Function(m) m.tsm_Import, "frm_Import_Log", Sub(f)
+                                                                             Dim X_Imp As frm_Import_Log = f
+                                                                             Rispondi(X_Dlg, "Open", X_File)
+                                                                             Click(X_Imp.btn_Find)
+                                                                             Click(X_Imp.btn_Imp)
+                                                                             Assert.StartsWith("Errore Importazione", X_Imp.lbl_Avvi_Imp.Text)
+                                                                             Assert.True(X_Imp.btn_Clear.Enabled AndAlso X_Imp.btn_Exi.Enabled)
+                                                                             Assert.Equal(X_Prima, X_Stato())
+                                                                             Press(X_Imp, Keys.Escape)
+                                                                             Rispondi(X_Dlg, "Open", X_File)
+                                                                             Click(X_Imp.btn_Find)
+                                                                             Assert.True(X_Imp.btn_Imp.Enabled)
+                                                                         End Sub)
+        End Using
+    End Sub
+
     Private Shared Function Esegui(ByVal X_Prog As String, ByVal X_Arg As String) As String
         Using X_P As Process = Process.Start(New ProcessStartInfo(X_Prog, X_Arg) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
             Dim X_Out As String = X_P.StandardOutput.ReadToEnd
