@@ -105,7 +105,10 @@ Public Class frm_Log_Modif
             Case Keys.F12
                 Exit Select
             Case Keys.Escape
-                btn_Clear_Click(sender, e)
+                ' Escape follows the Clear button's state too, so a cancelled log stays locked.
+                If btn_Clear.Enabled = True Then
+                    btn_Clear_Click(sender, e)
+                End If
                 Exit Select
             Case e.Alt And e.Shift And Keys.D
                 Exit Select

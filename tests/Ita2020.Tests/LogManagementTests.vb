@@ -261,17 +261,25 @@ Public Class LogManagementTests
         Assert.False(File.Exists(File_Log(X_File)))
     End Sub
 
+    ''' <summary>Once cancelled, the log opens locked: Escape does not free Cancel and Empty again.</summary>
     <Fact>
     Public Sub Annulla_Cancels_The_Log_And_Annuls_Its_Qsos()
         Dim X_Id As Integer = Log_1AT5(2, "1AT5_Ita_S_ 2020.log", 2)
+        Dim X_Libero As Boolean = True
         Using X_Dlg As New Dialogs
             Modifica(X_Dlg, X_Id,
                 Sub(m)
                     Click(m.btn_Ann)
                     Click(m.btn_Sav)
                     Click(m.btn_Uscit)
+                End Sub,
+                Sub(m)
+                    Press(m, Keys.Escape)
+                    X_Libero = m.btn_Ann.Enabled OrElse m.btn_Empty.Enabled
+                    Click(m.btn_Uscit)
                 End Sub)
         End Using
+        Assert.False(X_Libero)
         Assert.Equal("Y", Valore("LOG_ANNUL", X_Id))
         Assert.Equal({"Y", "Y", "N"}, Sql("Ita_db", "SELECT COL_ANN FROM LOG_ITA ORDER BY CALL_USER").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
     End Sub
