@@ -774,13 +774,14 @@ Public Class frm_Anag_Int_Log
                 sSQL(16) = sSQL(16) & "AND YEAR_LOG = " & X_Anno_Use
 
             Case 17
-                ' Unlike query 2, this update has no ANNO_LOG filter, so it changes every LOG_ITA
-                ' row of the call sign in every year.
+                ' Like query 2, this update changes only the call sign's LOG_ITA rows of the
+                ' current year; the caller adds @ANNO_LOG.
                 sSQL(17) = "UPDATE LOG_ITA SET "
                 sSQL(17) = sSQL(17) & "NAME_USER = '" & Sql_Txt(X_Update_S(0)) & "',"
                 sSQL(17) = sSQL(17) & "GEN_USE = '" & Sql_Txt(X_Update_S(1)) & "',"
                 sSQL(17) = sSQL(17) & "PROV_USER_SIG = '" & Sql_Txt(X_Update_S(3)) & "'"
                 sSQL(17) = sSQL(17) & "WHERE CALL_USER = '" & Sql_Txt(X_Call_Use) & "' "
+                sSQL(17) = sSQL(17) & "AND ANNO_LOG = @ANNO_LOG"
 
             Case 18
                 sSQL(18) = "UPDATE ELENCO_LOG SET "
@@ -1168,6 +1169,7 @@ Public Class frm_Anag_Int_Log
             Call Crea_sSQL(17)
 
             X_Cmd = New SqlCeCommand(sSQL(17), X_Con_Ita)
+            X_Cmd.Parameters.AddWithValue("@ANNO_LOG", X_Anno_Use)
             If X_Con_Ita.State = ConnectionState.Closed Then X_Con_Ita.Open()
             X_Cmd.ExecuteNonQuery()
 

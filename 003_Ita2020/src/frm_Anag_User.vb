@@ -803,10 +803,12 @@ Public Class frm_Anag_User
                 sSQL(17) = sSQL(17) & "GEN_USE = @GEN_USE,"
                 sSQL(17) = sSQL(17) & "PROV_USER_SIG = @PROV_USER_SIG "
                 sSQL(17) = sSQL(17) & "WHERE CALL_USER = @CALL_USER "
+                sSQL(17) = sSQL(17) & "AND ANNO_LOG = @ANNO_LOG"
                 X_Par("@NAME_USER") = X_Update_S(0)
                 X_Par("@GEN_USE") = X_Update_S(1)
                 X_Par("@PROV_USER_SIG") = X_Update_S(3)
                 X_Par("@CALL_USER") = X_first_Call
+                X_Par("@ANNO_LOG") = X_Anno_Use
             Case 18
                 sSQL(18) = "UPDATE ELENCO_LOG SET "
                 sSQL(18) = sSQL(18) & "OPER_LOG = @OPER_LOG,"

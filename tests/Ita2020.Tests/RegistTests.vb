@@ -177,7 +177,8 @@ Public Class RegistTests
     ''' <summary>
     ''' Anagrafica > Utente registrato edits the registered user 1AT5, whose log is in use; Proprietario Log edits the
     ''' owner of the log in use, here another call. Operator and transmit province go to DIR_GEN, the open log's
-    ''' ELENCO_LOG and LOG_ITA rows; REG_USER and the status line follow the registered user only.
+    ''' ELENCO_LOG and LOG_ITA rows, not to the QSOs of past years; REG_USER and the status line follow the registered
+    ''' user only.
     ''' </summary>
     <Theory>
     <InlineData("tsm_Anag_User", 1, 5, "LUIGI", "MI", "LUIGI|M|MI|LOM LUIGI|MI|LOM LUIGI|M|MI", "1AT5 LUIGI", "txt_Oper_U", "cmb_Pvrt_U", "btn_Salv_03", "btn_Usit_03")>
@@ -190,6 +191,7 @@ Public Class RegistTests
         Sql("Db_Gen.db", "UPDATE DIR_GEN SET E_MAIL_1 = 'm@x.it', E_MAIL_2 = 'm@x.it'")
         SeedLog(X_Pref, "AT", X_Unit, "OLD", 1)
         Qso(X_Pref & "AT" & X_Unit, "OLD", "RM")
+        Sql("Ita_db", "INSERT INTO LOG_ITA (CALL_USER, NAME_USER, PROV_USER_SIG, ANNO_LOG, NUM_LOG) VALUES (@p0, 'OLD', 'RM', 2019, 1)", X_Pref & "AT" & X_Unit)
         ' The menu item tsm_X opens the form frm_X.
         Dal_Menu(GetType(frm_Main).GetProperty(X_Menu, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Forms.frm_Main), X_Menu.Replace("tsm_", "frm_"),
                  Sub(f)
@@ -198,6 +200,7 @@ Public Class RegistTests
                      Click(f.Controls.Find(X_Ctl(2), True)(0))
                  End Sub, X_Ctl(3))
         Assert.Equal(X_Atteso, Salvato(X_Pref & "AT" & X_Unit))
+        Assert.Equal("OLD|RM", Campo("Ita_db", "SELECT NAME_USER || '|' || PROV_USER_SIG FROM LOG_ITA WHERE ANNO_LOG = 2019"))
         Assert.Equal(X_User, Campo("Ita_db", "SELECT CALL || ' ' || OPER FROM REG_USER"))
         Assert.Equal("User: " & X_User, Forms.frm_Main.tst_Reg.Text)
     End Sub
