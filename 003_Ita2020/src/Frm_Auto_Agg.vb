@@ -126,6 +126,7 @@ Public Class frm_Auto_Agg
         Dim X_Ind_L As Integer
         Dim X_Val_L As Integer
 
+        Try
         If X_Agg_Disp_D = True Then
             Call Carica_Stringhe(1)
             X_Val_D = X_Agg_D(0)
@@ -147,6 +148,12 @@ Public Class frm_Auto_Agg
                 End If
             Next
         End If
+        Catch ex As Exception
+            ' A statement or a file that fails stops the update: the error shows and Exit is enabled.
+            rtb_Text.AppendText("Errore Aggiornamento " & ex.Message & vbLf)
+            btn_End.Enabled = True
+            Exit Sub
+        End Try
 
         Call Impost_Close()
 
@@ -485,7 +492,7 @@ Public Class frm_Auto_Agg
 
                 X_Cond = X_Web_Addr(14) & X_Agg
                 Dim X_Get_D As HttpWebRequest = HttpWebRequest.Create(X_Cond)
-                Dim X_Response_D As HttpWebResponse = X_Get_D.GetResponse()
+                Using X_Response_D As HttpWebResponse = X_Get_D.GetResponse()
                 Dim X_Get_Strm_D As StreamReader = New StreamReader(X_Response_D.GetResponseStream())
                 X_Riga = X_Get_Strm_D.ReadLine
                 X_Str_Ins_D = ""
@@ -521,7 +528,7 @@ Public Class frm_Auto_Agg
                     End If
                 Loop
                 System.Windows.Forms.Application.DoEvents()
-                X_Response_D.Close()
+                End Using
                 Call Allinea_Aggiorn(1)
                 rtb_Text.SelectionAlignment = HorizontalAlignment.Center
                 rtb_Text.AppendText(My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(61 + X_Lang_V))) & vbLf)
@@ -536,7 +543,7 @@ Public Class frm_Auto_Agg
 
                 X_Cond = X_Web_Addr(2) & X_Agg
                 Dim X_Get_L As HttpWebRequest = HttpWebRequest.Create(X_Cond)
-                Dim X_Response_L As HttpWebResponse = X_Get_L.GetResponse()
+                Using X_Response_L As HttpWebResponse = X_Get_L.GetResponse()
                 Dim X_Get_Strm_L As StreamReader = New StreamReader(X_Response_L.GetResponseStream())
                 X_Riga = X_Get_Strm_L.ReadLine
                 X_Str_Ins_L = ""
@@ -580,7 +587,7 @@ Public Class frm_Auto_Agg
 
                 Loop
                 System.Windows.Forms.Application.DoEvents()
-                X_Response_L.Close()
+                End Using
                 Call Allinea_Aggiorn(2)
                 rtb_Text_L.SelectionAlignment = HorizontalAlignment.Center
                 rtb_Text_L.AppendText(My.Resources.Resources.ResourceManager.GetString("String" & Trim(Str(61 + X_Lang_V))) & vbLf)

@@ -291,6 +291,32 @@ Public Class NetTests
                      Rows.Cast(Of DataRow).Select(Function(X_R) CStr(X_R(0))))
     End Sub
 
+    ''' <summary>A statement of an update that fails says so and lets the form be left; the update stays pending.</summary>
+    <Fact>
+    Public Sub A_Failed_Update_Statement_Says_So_And_Enables_Exit()
+        Dim X_Anno As Integer = Date.Now.Year
+        Sql("Db_Gen.db", "UPDATE AGG_STATUS SET AGG_YEAR = @p0", X_Anno)
+        Avvia_Http({"Agg_Dbg/Stato_Dbg.txt", "2>" & X_Anno & ">a>b>c>Agg_Dbg>d>D"},
+                   {"Agg_Log/Stato_Log.txt", "1>" & X_Anno & ">a>b>c>Agg_Log>d>L"},
+                   {"Agg_Dbg/Agg_Dbg_02_" & X_Anno & ".dat", "Agg. 02", "NO_STR<INSERT INTO TABELLA_ASSENTE VALUES (1)"})
+        Dim X_Testo As String = ""
+        Dim X_Esci As Boolean
+        Using X_Dlg As New Dialogs
+            X_Dlg.OnDialog("frm_Auto_Agg") = Sub(f)
+                                                 Dim X_Frm As frm_Auto_Agg = DirectCast(f, frm_Auto_Agg)
+                                                 Click(X_Frm.btn_Conf)
+                                                 X_Testo = X_Frm.rtb_Text.Text
+                                                 X_Esci = X_Frm.btn_End.Enabled
+                                                 Click(X_Frm.btn_End)
+                                             End Sub
+            Avvia(X_Dlg, True)
+            Attendi(Function() X_Dlg.Seen.Contains("frm_Auto_Agg") AndAlso Not Form_Stato("frm_Auto_Agg"))
+        End Using
+        Assert.Contains("Errore Aggiornamento", X_Testo)
+        Assert.True(X_Esci)
+        Assert.Equal("0001", Sql("Db_Gen.db", "SELECT AGG_NUM_D FROM AGG_STATUS WHERE TIPO_AGG = 'D'").Rows(0)(0))
+    End Sub
+
     ''' <summary>
     ''' The year's file, downloaded from slot 10: every statement runs once (also before lines that build none), and
     ''' DEL_01 takes all the conditions of Naz.db's AGGIORN_STRING, the fourth too.
