@@ -48,8 +48,8 @@ Module mod_Aggiorn
 
         ' This takes characters 3 and 4 of each number. For example, 0512 and 0703 give 12.03,
         ' followed by the year. A value shorter than 4 characters, including one left empty
-        ' because no row matched, throws here.
-        X_Agg_Num = X_Valo_Del.Substring(2, 2) & "." & X_Valo_Lis.Substring(2, 2) & "." & X_Anno_Del
+        ' because no row matched, gives only what it has there.
+        X_Agg_Num = Mid(X_Valo_Del, 3, 2) & "." & Mid(X_Valo_Lis, 3, 2) & "." & X_Anno_Del
         Finally
         X_Con_D.Close()
         End Try
