@@ -141,11 +141,18 @@ Public Class frm_Import_Log
         btn_Clear.Enabled = False
         btn_Exi.Enabled = False
         btn_Imp.Enabled = False
-        ' The header row is written before any contact, in one transaction with them: if a
-        ' contact fails, the header and the contacts inserted so far are rolled back, and Clear
-        ' and Exit are enabled again.
-        Call Crea_Log()
-        Call Legge_Dati_Log_Imp()
+        ' The header row is written before any contact, in one transaction with them: if the
+        ' header or a contact fails, what was written so far is rolled back, and Clear and Exit
+        ' are enabled again.
+        If X_Con_Naz.State = ConnectionState.Closed Then X_Con_Naz.Open()
+        X_Tra = X_Con_Naz.BeginTransaction()
+        Try
+            Call Crea_Log()
+            Call Legge_Dati_Log_Imp()
+        Catch ex As Exception
+            lbl_Avvi_Imp.Text = "Errore Importazione " & ex.Message.ToString
+            X_Error = True
+        End Try
         If X_Error = True Then
             X_Tra.Rollback()
             btn_Clear.Enabled = True
@@ -753,13 +760,11 @@ Public Class frm_Import_Log
 
         Call Crea_sSQL(6)
 
-        X_Cmd = New SqlCeCommand(sSQL(6), X_Con_Naz)
+        X_Cmd = New SqlCeCommand(sSQL(6), X_Con_Naz, X_Tra)
 
         If X_Con_Naz.State = ConnectionState.Closed Then
             X_Con_Naz.Open()
         End If
-        X_Tra = X_Con_Naz.BeginTransaction()
-        X_Cmd.Transaction = X_Tra
         X_Cmd.ExecuteNonQuery()
 
         X_Cmd = New SqlCeCommand(sSQL(4), X_Con_Naz, X_Tra)

@@ -187,35 +187,20 @@ Public Class TransferTests
         Next
     End Sub
 
-    ''' <summary>A header field that does not convert stops the import before any log is taken out of use.</summary>
-    <Fact>
-    Public Sub Import_Of_A_Header_That_Does_Not_Convert_Keeps_The_Log_In_Use()
-        Log_Con_Qso(1)
-        Esporta(Function(f) f.rdb_Tras)
-        Dim X_File As String = Path.Combine(Cartella_Export(), "1AT5_1.exp")
-        File.WriteAllText(X_File, File.ReadAllText(X_File).Replace("Nome Log     :1AT5_1.2020", "Nome Log     :1AT5_2.2020").Replace("Score        :77", "Score        :x"))
-        Using X_Dlg As New Dialogs
-            Assert.Throws(Of InvalidCastException)(
-                Sub() Dal_Menu(X_Dlg, Function(m) m.tsm_Import, "frm_Import_Log", Sub(f)
-                                                                                    Rispondi(X_Dlg, "Open", X_File)
-                                                                                    Click(DirectCast(f, frm_Import_Log).btn_Find)
-                                                                                    Click(DirectCast(f, frm_Import_Log).btn_Imp)
-                                                                                End Sub))
-        End Using
-        Assert.Equal({"1AT5_1.2020 Y"}, Sql("Ita_db", "SELECT NAME_LOG || ' ' || LOG_USE FROM ELENCO_LOG").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
-    End Sub
-
-    ''' <summary>A contact line that does not convert undoes the whole import: Clear and Exit work again, and the file can be chosen again.</summary>
-    <Fact>
-    Public Sub Import_Of_A_Contact_That_Does_Not_Convert_Leaves_No_Part_Of_The_Log()
+    ''' <summary>
+    ''' A header field or a contact line that does not convert undoes the whole import: the log in use and the QSOs are as
+    ''' before, Clear and Exit work again, and the file can be chosen again.
+    ''' </summary>
+    <Theory>
+    <InlineData("Score        :77", "Score        :x")>
+    <InlineData(">1002>", ">x1002>")>
+    Public Sub Import_Of_A_Line_That_Does_Not_Convert_Leaves_No_Part_Of_The_Log(X_Riga As String, X_Errata As String)
         Log_Con_Qso(2)
         Esporta(Function(f) f.rdb_Tras)
         Dim X_File As String = Path.Combine(Cartella_Export(), "1AT5_1.exp")
-        Dim X_Righe As String() = File.ReadAllLines(X_File).Select(Function(r) r.Replace("Nome Log     :1AT5_1.2020", "Nome Log     :1AT5_2.2020")).ToArray
-        X_Righe(Array.IndexOf(X_Righe, "LOG") + 2) = "x" & X_Righe(Array.IndexOf(X_Righe, "LOG") + 2)
-        File.WriteAllLines(X_File, X_Righe)
+        File.WriteAllText(X_File, File.ReadAllText(X_File).Replace("Nome Log     :1AT5_1.2020", "Nome Log     :1AT5_2.2020").Replace(X_Riga, X_Errata))
         Dim X_Stato As Func(Of String) = Function() String.Join(",", Sql("Ita_db", "SELECT NAME_LOG || LOG_USE || (SELECT COUNT(*) FROM LOG_ITA) FROM ELENCO_LOG").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
-        Dim X_Prima As String = X_Stato()
+        Assert.Equal("1AT5_1.2020Y2", X_Stato())
         Using X_Dlg As New Dialogs
             Dal_Menu(X_Dlg, Function(m) m.tsm_Import, "frm_Import_Log", Sub(f)
                                                                              Dim X_Imp As frm_Import_Log = f
@@ -224,7 +209,7 @@ Public Class TransferTests
                                                                              Click(X_Imp.btn_Imp)
                                                                              Assert.StartsWith("Errore Importazione", X_Imp.lbl_Avvi_Imp.Text)
                                                                              Assert.True(X_Imp.btn_Clear.Enabled AndAlso X_Imp.btn_Exi.Enabled)
-                                                                             Assert.Equal(X_Prima, X_Stato())
+                                                                             Assert.Equal("1AT5_1.2020Y2", X_Stato())
                                                                              Press(X_Imp, Keys.Escape)
                                                                              Rispondi(X_Dlg, "Open", X_File)
                                                                              Click(X_Imp.btn_Find)
