@@ -10,19 +10,18 @@ Namespace System.Data.SqlServerCe
     Public Class SqlCeCommand
         Private ReadOnly X_Text As String
         Private ReadOnly X_Connection As SqlCeConnection
+        Private ReadOnly X_Transaction As SqlCeTransaction
         Private ReadOnly X_Parameters As New SqlCeParameterCollection
 
         Public Sub New(ByVal commandText As String, ByVal connection As SqlCeConnection)
-            X_Text = commandText
-            X_Connection = connection
+            Me.New(commandText, connection, Nothing)
         End Sub
 
         Public Sub New(ByVal commandText As String, ByVal connection As SqlCeConnection, ByVal transaction As SqlCeTransaction)
-            Me.New(commandText, connection)
-            Me.Transaction = transaction
+            X_Text = commandText
+            X_Connection = connection
+            X_Transaction = transaction
         End Sub
-
-        Public Property Transaction As SqlCeTransaction
 
         Public ReadOnly Property Parameters As SqlCeParameterCollection
             Get
@@ -52,7 +51,7 @@ Namespace System.Data.SqlServerCe
                 Throw New InvalidOperationException("ExecuteReader: CommandText property has not been initialized")
             End If
             Dim X_Cmd As New SqliteCommand(Translate(X_Text), X_Connection.Inner)
-            If Transaction IsNot Nothing Then X_Cmd.Transaction = Transaction.Inner
+            If X_Transaction IsNot Nothing Then X_Cmd.Transaction = X_Transaction.Inner
             For Each X_Par As SqliteParameter In X_Parameters.Items
                 X_Cmd.Parameters.Add(X_Par)
             Next
